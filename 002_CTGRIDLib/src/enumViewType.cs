@@ -1,0 +1,11 @@
+namespace CTGRIDLib
+{
+	/// <summary>
+	/// ViewList is zero and ViewRecord one by declaration order.
+	/// </summary>
+	public enum enumViewType
+	{
+		ViewList,
+		ViewRecord
+	}
+}

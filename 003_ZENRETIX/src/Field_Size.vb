@@ -1,0 +1,3 @@
+Public Class Field_Size
+
+End Class
