@@ -704,6 +704,9 @@ err_Handler:
     Public Str_Company_ID As String
     Public Objec
     Public BUTTON_COLOR As Integer
+    Public Sub Create_File(ByVal File_Name As String)
+        If Not File.Exists(File_Name) Then File.Create(File_Name).Close()
+    End Sub
     '************************************************************************************************************
 
 

@@ -1,0 +1,40 @@
+Public Class MDI
+
+    Private Sub MDI_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        If Trim(Str_Company_Name) = "" Then
+            Frm_Select_Company.Show()
+        End If
+    End Sub
+
+    Private Sub MDI_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Frm_License.Close()
+    End Sub
+
+    'Called after a login and whenever the default currency changes.
+    Public Sub default_currency()
+        Module1.default_currency = ""
+        Define_Currency()
+        lbl_company.Text = Str_Company_Name
+        lbl_currency.Text = "Currency: " & Module1.default_currency
+    End Sub
+
+    'Opens a form of the logged-in company inside the main window; with no company logged in, the login.
+    Public Sub Open_Form(ByVal Child As Form)
+        If Trim(str_path) = "" Then
+            Frm_Select_Company.Show()
+            Exit Sub
+        End If
+        Child.MdiParent = Me
+        Child.Show()
+        Child.Activate()
+    End Sub
+
+    Private Sub mnu_select_company_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_select_company.Click
+        Frm_Select_Company.Show()
+        Frm_Select_Company.Activate()
+    End Sub
+
+    Private Sub mnu_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_exit.Click
+        Me.Close()
+    End Sub
+End Class

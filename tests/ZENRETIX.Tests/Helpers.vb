@@ -1,0 +1,139 @@
+Imports System.Collections.Concurrent
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Runs test bodies on one thread, as the program runs its forms: the VB default form instances
+' (My.Forms) belong to the thread that made them.
+Public Module Ui
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private ReadOnly Worker As Thread = StartWorker()
+
+    Private Function StartWorker() As Thread
+        Dim t As New Thread(Sub()
+                                For Each job As Action In Work.GetConsumingEnumerable()
+                                    job()
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    Public Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Using finished As New ManualResetEventSlim
+            Work.Add(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             finished.Set()
+                         End Try
+                     End Sub)
+            finished.Wait()
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+End Module
+
+' Answers the message boxes that the forms raise while a test runs, and keeps their texts.
+Public Class Dialogs
+    Implements IDisposable
+    Public ReadOnly Texts As New List(Of String)
+    Private ReadOnly Answer As String
+    Private ReadOnly Seen As New HashSet(Of Form)
+    Private WithEvents Clock As New System.Windows.Forms.Timer With {.Interval = 30}
+
+    Public Sub New(Optional ByVal answer As String = "Yes")
+        Me.Answer = answer
+        Clock.Start()
+    End Sub
+
+    Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name <> "MessageBoxForm" OrElse Not Seen.Add(f) Then Continue For
+            Texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            Dim reply As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
+            If reply IsNot Nothing Then reply.PerformClick() Else f.Close()
+        Next
+    End Sub
+
+    Public ReadOnly Property Last() As String
+        Get
+            Return If(Texts.Count = 0, "", Texts(Texts.Count - 1))
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Clock.Stop()
+        Clock.Dispose()
+    End Sub
+End Class
+
+' A company made through Frm_company_creation and logged into through Frm_Select_Company, in the
+' program's folder (Application.StartupPath), which is also made the current folder as the
+' program's shortcut does. Dispose removes the company and gives Test.JMD back as it was.
+Public Class TestCompany
+    Implements IDisposable
+    Public Shared ReadOnly Folder As String = Application.StartupPath
+    Private ReadOnly SavedList As Byte()
+    Private ReadOnly Before As String()
+    Public ReadOnly Id As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 8)
+
+    Public Sub New(Optional ByVal login As Boolean = True)
+        Environment.CurrentDirectory = Folder
+        If File.Exists(JmdPath) Then SavedList = File.ReadAllBytes(JmdPath)
+        Before = Directory.GetDirectories(Folder, "PDSL99*")
+        If Not login Then Return
+        Create(Id, "Test Company " & Id)
+        Dim f As Frm_Select_Company = Program.Forms.Frm_Select_Company
+        f.Show()
+        f.cmb_company.SelectedIndex = f.cmb_company.Items.Count - 1
+        f.txt_user.Text = "admin"
+        f.txt_password.Text = "secret"
+        f.cmd_ok.PerformClick()
+    End Sub
+
+    Public Shared ReadOnly Property JmdPath() As String
+        Get
+            Return Path.Combine(Folder, "Test.JMD")
+        End Get
+    End Property
+
+    ' Fills the company creation form and saves it; returns the messages shown.
+    Public Shared Function Create(ByVal companyId As String, ByVal name As String) As List(Of String)
+        Dim f As Frm_company_creation = Program.Forms.Frm_company_creation
+        f.Show()
+        f.txt_id.Text = companyId
+        f.TXT_companyname.Text = name
+        f.txt_contactname.Text = "Contact"
+        f.txt_company_address.Text = "1 Main Street"
+        f.txt_city.Text = "City"
+        f.txt_state.Text = "State"
+        f.Cmb_Country.Text = "Country"
+        f.txt_user.Text = "admin"
+        f.txt_password.Text = "secret"
+        f.Txt_confirm.Text = "secret"
+        Using boxes As New Dialogs
+            f.Button1.PerformClick()
+            Return boxes.Texts
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each child As Form In Program.Forms.MDI.MdiChildren
+            child.Close()
+        Next
+        For Each d As String In Directory.GetDirectories(Folder, "PDSL99*")
+            If Not Before.Contains(d) Then Directory.Delete(d, True)
+        Next
+        If SavedList Is Nothing Then File.Delete(JmdPath) Else File.WriteAllBytes(JmdPath, SavedList)
+        str_path = ""
+        Str_Company_Name = ""
+    End Sub
+End Class
