@@ -1047,6 +1047,237 @@ namespace AxCTGRIDLib
         #region Events
 
         /// <summary>
+        /// AxctGrid ClickEvent Event
+        /// </summary>
+        public event System.EventHandler ClickEvent
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.a += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.a -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid DblClick Event
+        /// </summary>
+        public event System.EventHandler DblClick
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.b += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.b -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid KeyDownEvent Event
+        /// </summary>
+        public event _DctGridEvents_KeyDownEventHandler KeyDownEvent
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.c += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.c -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid KeyPressEvent Event
+        /// </summary>
+        public event _DctGridEvents_KeyPressEventHandler KeyPressEvent
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.d += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.d -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid KeyUpEvent Event
+        /// </summary>
+        public event _DctGridEvents_KeyUpEventHandler KeyUpEvent
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.f += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.f -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid MouseDownEvent Event
+        /// </summary>
+        public event _DctGridEvents_MouseDownEventHandler MouseDownEvent
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.g += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.g -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid MouseMoveEvent Event
+        /// </summary>
+        public event _DctGridEvents_MouseMoveEventHandler MouseMoveEvent
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.h += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.h -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid MouseUpEvent Event
+        /// </summary>
+        public event _DctGridEvents_MouseUpEventHandler MouseUpEvent
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.i += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.i -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid AfterCellEdit Event
+        /// </summary>
+        public event _DctGridEvents_AfterCellEditEventHandler AfterCellEdit
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.j += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.j -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid AfterCellExit Event
+        /// </summary>
+        public event _DctGridEvents_AfterCellExitEventHandler AfterCellExit
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.k += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.k -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid AfterCellWrite Event
+        /// </summary>
+        public event _DctGridEvents_AfterCellWriteEventHandler AfterCellWrite
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.l += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.l -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid BeforeCellEdit Event
+        /// </summary>
+        public event _DctGridEvents_BeforeCellEditEventHandler BeforeCellEdit
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.m += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.m -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid CellClick Event
+        /// </summary>
+        public event _DctGridEvents_CellClickEventHandler CellClick
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.n += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.n -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid CellDblClick Event
+        /// </summary>
+        public event _DctGridEvents_CellDblClickEventHandler CellDblClick
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.o += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.o -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid Change Event
+        /// </summary>
+        public event _DctGridEvents_ChangeEventHandler Change
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.p += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.p -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid CheckClick Event
+        /// </summary>
+        public event _DctGridEvents_CheckClickEventHandler CheckClick
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.q += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.q -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid ColumnResize Event
+        /// </summary>
+        public event _DctGridEvents_ColumnResizeEventHandler ColumnResize
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.r += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.r -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid CtrlError Event
+        /// </summary>
+        public event _DctGridEvents_CtrlErrorEventHandler CtrlError
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.s += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.s -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid FirstDraw Event
+        /// </summary>
+        public event System.EventHandler FirstDraw
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.t += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.t -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid HeaderClick Event
+        /// </summary>
+        public event _DctGridEvents_HeaderClickEventHandler HeaderClick
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.u += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.u -= value; }
+        }
+
+        /// <summary>
+        /// AxctGrid HeaderDblClick Event
+        /// </summary>
+        public event _DctGridEvents_HeaderDblClickEventHandler HeaderDblClick
+        {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            add { this.v += value; }
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+            remove { this.v -= value; }
+        }
+
+        /// <summary>
         /// AxctGrid RightClick Event
         /// </summary>
         public event _DctGridEvents_RightClickEventHandler RightClick

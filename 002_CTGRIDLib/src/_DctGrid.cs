@@ -14,7 +14,7 @@ namespace CTGRIDLib
     /// interface out, but calls are not limited by it.
     /// </summary>
     [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("ABE627A1-EB82-499B-A686-377FF6AAA909"), System.Runtime.InteropServices.InterfaceType((short)2), System.Runtime.InteropServices.TypeLibType((short)4112)]
-    public interface _DctGrid
+    public partial interface _DctGrid
     {
         /// <summary>
         /// None of these members has a managed body. InternalCall with MethodCodeType.Runtime has
