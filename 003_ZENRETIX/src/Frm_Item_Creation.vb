@@ -1095,6 +1095,7 @@ Err:
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
         PictureBox1.ImageLocation = ""
+        Picture_Path = ""
     End Sub
 
     Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TXT_SERIAL_NO.KeyDown

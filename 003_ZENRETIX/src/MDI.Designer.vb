@@ -24,6 +24,13 @@ Partial Class MDI
         Me.mnu_transactions = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu_reports = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu_help = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_category = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_currency = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_group = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_colour = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_shade = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_item = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_party = New System.Windows.Forms.ToolStripMenuItem
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.lbl_company = New System.Windows.Forms.ToolStripStatusLabel
         Me.lbl_currency = New System.Windows.Forms.ToolStripStatusLabel
@@ -57,6 +64,21 @@ Partial Class MDI
         '
         'mnu_masters
         '
+        Me.mnu_masters.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_category, Me.mnu_currency, Me.mnu_group, Me.mnu_colour, Me.mnu_shade, Me.mnu_item, Me.mnu_party})
+        Me.mnu_category.Name = "mnu_category"
+        Me.mnu_category.Text = "&Category"
+        Me.mnu_currency.Name = "mnu_currency"
+        Me.mnu_currency.Text = "C&urrency"
+        Me.mnu_group.Name = "mnu_group"
+        Me.mnu_group.Text = "&Group"
+        Me.mnu_colour.Name = "mnu_colour"
+        Me.mnu_colour.Text = "C&olour"
+        Me.mnu_shade.Name = "mnu_shade"
+        Me.mnu_shade.Text = "&Shade"
+        Me.mnu_item.Name = "mnu_item"
+        Me.mnu_item.Text = "&Item"
+        Me.mnu_party.Name = "mnu_party"
+        Me.mnu_party.Text = "&Party"
         Me.mnu_masters.Name = "mnu_masters"
         Me.mnu_masters.Text = "&Masters"
         '
@@ -123,4 +145,11 @@ Partial Class MDI
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents lbl_company As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents lbl_currency As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents mnu_category As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_currency As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_group As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_colour As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_shade As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_item As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_party As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -37,4 +37,32 @@ Public Class MDI
     Private Sub mnu_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_exit.Click
         Me.Close()
     End Sub
+
+    Private Sub mnu_category_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_category.Click
+        Open_Form(Frm_Category_creation)
+    End Sub
+
+    Private Sub mnu_currency_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_currency.Click
+        Open_Form(Frm_Currency_Creation)
+    End Sub
+
+    Private Sub mnu_group_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_group.Click
+        Open_Form(Frm_Group_Creation)
+    End Sub
+
+    Private Sub mnu_colour_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_colour.Click
+        Open_Form(Frm_Colour_Creation)
+    End Sub
+
+    Private Sub mnu_shade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_shade.Click
+        Open_Form(Frm_Shade_Creation)
+    End Sub
+
+    Private Sub mnu_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_item.Click
+        Open_Form(Frm_Item_Creation)
+    End Sub
+
+    Private Sub mnu_party_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_party.Click
+        Open_Form(frm_part_create)
+    End Sub
 End Class

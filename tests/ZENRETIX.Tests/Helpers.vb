@@ -126,8 +126,10 @@ Public Class TestCompany
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each child As Form In Program.Forms.MDI.MdiChildren
-            child.Close()
+        For pass As Integer = 1 To 2
+            For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If Not TypeOf open Is MDI Then open.Close()
+            Next
         Next
         For Each d As String In Directory.GetDirectories(Folder, "PDSL99*")
             If Not Before.Contains(d) Then Directory.Delete(d, True)
@@ -137,3 +139,31 @@ Public Class TestCompany
         Str_Company_Name = ""
     End Sub
 End Class
+
+' What a user's mouse and keys do to a control, raised through its own On... methods.
+Public Module Gestures
+    Private Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
+    Public Sub DoubleClick(ByVal target As Control)
+        Raise(target, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    Public Sub Press(ByVal target As Control, ByVal key As Keys)
+        Raise(target, "OnKeyDown", New KeyEventArgs(key))
+    End Sub
+
+    Public Sub Type(ByVal target As Control, ByVal c As Char)
+        Raise(target, "OnKeyPress", New KeyPressEventArgs(c))
+    End Sub
+End Module
+
+Public Module Files
+    Public Function Read_List(ByVal name As String) As ArrayList
+        Using fs As FileStream = File.OpenRead(str_path & "\" & name)
+            If fs.Length = 0 Then Return New ArrayList
+            Return CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(fs), ArrayList)
+        End Using
+    End Function
+End Module

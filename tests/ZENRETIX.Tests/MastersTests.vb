@@ -1,0 +1,190 @@
+Imports System.IO
+Imports System.Runtime.Serialization.Formatters.Binary
+
+Public Class MastersTests
+
+    <Fact>
+    Public Sub Each_master_opens_from_the_main_windows_menu()
+        Ui.Run(Sub()
+                   Using company As New TestCompany
+                       Dim main As MDI = Program.Forms.MDI
+                       For Each item As ToolStripMenuItem In main.mnu_masters.DropDownItems
+                           item.PerformClick()
+                           Assert.Contains(main.ActiveMdiChild, main.MdiChildren)
+                       Next
+                       Assert.Equal(7, main.MdiChildren.Length)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Category_is_added_refused_twice_in_any_case_updated_and_deleted()
+        Ui.Run(Sub()
+                   Using company As New TestCompany, boxes As New Dialogs
+                       Dim f As Frm_Category_creation = Program.Forms.Frm_Category_creation
+                       f.Show()
+                       For Each name As String In {"Books", "Toys", "BOOKS"}
+                           f.CMd_add.PerformClick()
+                           f.TXT_CATEGORY.Text = name
+                           f.CMD_Save.PerformClick()
+                       Next
+                       Assert.Contains("already Exist", boxes.Last)
+                       Assert.Equal(2, Read_List("Category_Creation.BIN").Count)
+                       f.Cmd_Cancel.PerformClick()
+
+                       f.cmd_update.PerformClick()
+                       f.Grid1.Row = 2
+                       DoubleClick(f.Grid1)
+                       Assert.Equal("Toys", f.TXT_CATEGORY.Text)
+                       f.TXT_CATEGORY.Text = "Games"
+                       f.CMD_Save.PerformClick()
+                       Dim list As ArrayList = Read_List("Category_Creation.BIN")
+                       Assert.Equal("Games", CType(list(1), Frm_Category_creation.Contact).Category_Name)
+
+                       f.cmd_update.PerformClick()
+                       f.Grid1.Row = 1
+                       Press(f.Grid1, Keys.Enter)
+                       f.cmd_delete.PerformClick()
+                       list = Read_List("Category_Creation.BIN")
+                       Assert.Equal(1, list.Count)
+                       Assert.Equal("Games", CType(list(0), Frm_Category_creation.Contact).Category_Name)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Group_is_saved_and_an_empty_or_repeated_name_refused()
+        Ui.Run(Sub()
+                   Using company As New TestCompany, boxes As New Dialogs
+                       Dim f As Frm_Group_Creation = Program.Forms.Frm_Group_Creation
+                       f.Show()
+                       For Each name As String In {"", "Retail", "retail"}
+                           f.CMd_add.PerformClick()
+                           f.TXT_Group_NAME.Text = name
+                           f.CMD_Save.PerformClick()
+                       Next
+                       Assert.Contains("Required", boxes.Texts(0))
+                       Assert.Contains("already Exist", boxes.Last)
+                       Assert.Equal(1, Read_List("Group_Creation.BIN").Count)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub The_default_currency_reaches_Module1_and_moves_to_a_new_default()
+        Ui.Run(Sub()
+                   Using company As New TestCompany, boxes As New Dialogs("OK")
+                       Dim f As Frm_Currency_Creation = Program.Forms.Frm_Currency_Creation
+                       f.Show()
+                       For Each name As String In {"USD", "EUR"}
+                           f.CMd_add.PerformClick()
+                           f.txt_currency.Text = name
+                           f.CheckBox1.Checked = True
+                           f.CMD_Save.PerformClick()
+                           Assert.Equal(name, Module1.default_currency)
+                       Next
+                       Dim list As ArrayList = Read_List("Currency_Creation.BIN")
+                       Assert.Equal("0", CType(list(0), Frm_Currency_Creation.Contact).Default_currency)
+                       Assert.Equal("1", CType(list(1), Frm_Currency_Creation.Contact).Default_currency)
+                       Assert.Equal("Currency: EUR", Program.Forms.MDI.lbl_currency.Text)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Item_is_saved_with_a_colour_picked_from_the_colour_list_and_a_repeated_code_refused()
+        Ui.Run(Sub()
+                   Using company As New TestCompany, boxes As New Dialogs
+                       Dim colours As Frm_Colour_Creation = Program.Forms.Frm_Colour_Creation
+                       colours.Show()
+                       For Each name As String In {"Red", "Blue", "red"}
+                           colours.TXT_NAME.Text = name
+                           colours.CMD_Save.PerformClick()
+                       Next
+                       Assert.Contains("already Exist", boxes.Last)
+                       Assert.Equal(2, colours.LST_NAMES.Items.Count)
+
+                       Dim f As Frm_Item_Creation = Program.Forms.Frm_Item_Creation
+                       f.Show()
+                       For Each code As String In {"SH1", "sh1"}
+                           f.CMd_add.PerformClick()
+                           f.TXT_ITEM_NAME.Text = "Shirt"
+                           f.TXT_ITEM_CODE.Text = code
+                           f.TXT_PRICE.Text = "12.50"
+                           f.TXT_CURRENCY.Text = "USD"
+                           Type(f.TXT_COLOUR, "b"c)
+                           Assert.True(f.Lister.Visible)
+                           f.TXT_LIST.Text = "Bl"
+                           Press(f.TXT_LIST, Keys.Enter)
+                           Assert.Equal("Blue", f.TXT_COLOUR.Text)
+                           f.CMD_Save.PerformClick()
+                       Next
+                       Assert.Contains("already Exist", boxes.Last)
+                       Dim items As ArrayList = Read_List("Item_Creation.BIN")
+                       Assert.Equal(1, items.Count)
+                       Assert.Equal("Blue", CType(items(0), Frm_Item_Creation.Contact).Colour)
+                       Assert.Equal(12.5, CType(items(0), Frm_Item_Creation.Contact).Price)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Clearing_an_items_picture_stores_no_picture()
+        Ui.Run(Sub()
+                   Using company As New TestCompany
+                       Dim saved As New ArrayList From {New Frm_Item_Creation.Contact With {.Serial = 1, .Item_Name = "Cap", .Code = "C1", .Price = 3, .Currency = "USD", .Pic_Path = "/tmp/cap.png"}}
+                       Using fs As FileStream = File.Create(str_path & "\Item_Creation.BIN")
+                           Call New BinaryFormatter().Serialize(fs, saved)
+                       End Using
+                       Dim f As Frm_Item_Creation = Program.Forms.Frm_Item_Creation
+                       f.Show()
+                       f.cmd_update.PerformClick()
+                       f.grid1.Row = 1
+                       DoubleClick(f.grid1)
+                       f.Tab1.SelectedIndex = 1
+                       f.Button3.PerformClick()
+                       f.CMD_Save.PerformClick()
+                       Assert.Equal("", CType(Read_List("Item_Creation.BIN")(0), Frm_Item_Creation.Contact).Pic_Path)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Party_is_saved_found_by_CHECK_PARTY_updated_and_a_repeated_code_refused()
+        Ui.Run(Sub()
+                   Using company As New TestCompany, boxes As New Dialogs
+                       Dim f As frm_part_create = Program.Forms.frm_part_create
+                       f.Show()
+                       For Each code As String In {"P1", "p1"}
+                           f.CMd_add.PerformClick()
+                           f.txt_code.Text = code
+                           f.txt_name.Text = "Acme"
+                           f.txt_address.Text = "5 Mill Road"
+                           f.txt_city.Text = "Leeds"
+                           f.txt_credit.Text = "500"
+                           f.CMD_Save.PerformClick()
+                       Next
+                       Assert.Contains("already Exist", boxes.Last)
+                       Assert.True(CHECK_PARTY("P1"))
+                       Assert.Equal("Acme", print_party)
+                       Assert.StartsWith("5 Mill Road,Leeds", print_address)
+                       Assert.False(CHECK_PARTY("P2"))
+
+                       f.cmd_update.PerformClick()
+                       f.Grid1.Row = 1
+                       DoubleClick(f.Grid1)
+                       f.txt_name.Text = "Acme Ltd"
+                       f.CMD_Save.PerformClick()
+                       Dim list As ArrayList = Read_List("Party_Creation.BIN")
+                       Assert.Equal(1, list.Count)
+                       Assert.Equal("Acme Ltd", CType(list(0), frm_part_create.Contact).Party_Name)
+                       Assert.Equal(500.0, CType(list(0), frm_part_create.Contact).Credit_limit)
+
+                       f.cmd_update.PerformClick()
+                       DoubleClick(f.Grid1)
+                       f.cmd_delete.PerformClick()
+                       Assert.Equal(0, Read_List("Party_Creation.BIN").Count)
+                   End Using
+               End Sub)
+    End Sub
+End Class
