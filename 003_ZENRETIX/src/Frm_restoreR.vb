@@ -138,7 +138,7 @@ er:
 
     Private Sub Frm_Backup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Adding = True
-        Dim aFile As FileStream = File.OpenRead(str_path & "\Backup_Register.BIN")
+        Dim aFile As FileStream = File.OpenRead(str_path & "\Restore_Register.BIN")
         Dim bf As New BinaryFormatter
         If aFile.Length > 0 Then
             'Get our ArrayList of Contacts

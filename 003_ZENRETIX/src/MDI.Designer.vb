@@ -31,6 +31,11 @@ Partial Class MDI
         Me.mnu_shade = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu_item = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu_party = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_company_config = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_settings = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_backup = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_restore = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_about = New System.Windows.Forms.ToolStripMenuItem
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.lbl_company = New System.Windows.Forms.ToolStripStatusLabel
         Me.lbl_currency = New System.Windows.Forms.ToolStripStatusLabel
@@ -48,7 +53,15 @@ Partial Class MDI
         '
         'mnu_company
         '
-        Me.mnu_company.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_select_company, Me.mnu_exit})
+        Me.mnu_company.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_select_company, Me.mnu_company_config, Me.mnu_settings, Me.mnu_backup, Me.mnu_restore, Me.mnu_exit})
+        Me.mnu_company_config.Name = "mnu_company_config"
+        Me.mnu_company_config.Text = "Company &Configuration"
+        Me.mnu_settings.Name = "mnu_settings"
+        Me.mnu_settings.Text = "Control Se&ttings"
+        Me.mnu_backup.Name = "mnu_backup"
+        Me.mnu_backup.Text = "&Backup"
+        Me.mnu_restore.Name = "mnu_restore"
+        Me.mnu_restore.Text = "&Restore"
         Me.mnu_company.Name = "mnu_company"
         Me.mnu_company.Text = "&Company"
         '
@@ -94,6 +107,9 @@ Partial Class MDI
         '
         'mnu_help
         '
+        Me.mnu_help.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_about})
+        Me.mnu_about.Name = "mnu_about"
+        Me.mnu_about.Text = "&About"
         Me.mnu_help.Name = "mnu_help"
         Me.mnu_help.Text = "&Help"
         '
@@ -152,4 +168,9 @@ Partial Class MDI
     Friend WithEvents mnu_shade As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu_item As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu_party As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_company_config As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_settings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_backup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_restore As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_about As System.Windows.Forms.ToolStripMenuItem
 End Class

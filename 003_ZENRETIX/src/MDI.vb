@@ -65,4 +65,24 @@ Public Class MDI
     Private Sub mnu_party_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_party.Click
         Open_Form(frm_part_create)
     End Sub
+
+    Private Sub mnu_company_config_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_company_config.Click
+        Open_Form(frm_company_config)
+    End Sub
+
+    Private Sub mnu_settings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_settings.Click
+        Open_Form(frm_option)
+    End Sub
+
+    Private Sub mnu_backup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_backup.Click
+        Open_Form(Frm_Backup)
+    End Sub
+
+    Private Sub mnu_restore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_restore.Click
+        Open_Form(Frm_restoreR)
+    End Sub
+
+    Private Sub mnu_about_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_about.Click
+        About_us.ShowDialog()
+    End Sub
 End Class

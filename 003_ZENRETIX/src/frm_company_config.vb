@@ -208,7 +208,7 @@ err_comp:
     End Sub
 
 
-    Private Sub msk_from_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub msk_from_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles msk_from.KeyDown
         If e.KeyCode = Keys.Enter Then SendKeys.Send("{TAB}")
 
     End Sub
@@ -217,7 +217,7 @@ err_comp:
 
     End Sub
 
-    Private Sub msk_to_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub msk_to_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles msk_to.KeyDown
         If e.KeyCode = Keys.Enter Then SendKeys.Send("{TAB}")
 
     End Sub
@@ -380,17 +380,7 @@ err_comp:
 
     End Sub
 
-    Private Sub msk_from_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyCode = Keys.Enter Then SendKeys.Send("{TAB}")
-
-    End Sub
-
     Private Sub msk_from_MaskInputRejected_1(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
-
-    End Sub
-
-    Private Sub msk_to_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyCode = Keys.Enter Then SendKeys.Send("{TAB}")
 
     End Sub
 

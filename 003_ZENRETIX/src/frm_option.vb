@@ -3,6 +3,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
 Imports System.Data.OleDb
 Public Class frm_option
     <Serializable()> Public Structure Contact_Setting
+        Implements System.Runtime.Serialization.ISerializable
         Public S_No As Integer
         Public Page_type As System.Drawing.Printing.PageSettings
         Public Company_Name As String
@@ -16,6 +17,43 @@ Public Class frm_option
         Public HeaderHeight As Integer
         Public FooterHeight As Integer
         Public Invoice_Notes As String
+
+        'Page_type is stored as its paper, orientation and margins: PageSettings itself can't be
+        'serialized under Mono. The other fields are stored under their own names.
+        Private Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
+            S_No = info.GetInt32("S_No")
+            Company_Name = info.GetString("Company_Name")
+            Sales_message = info.GetString("Sales_message")
+            User_Name = info.GetString("User_Name")
+            User_password = info.GetString("User_password")
+            Show_tax_value = info.GetBoolean("Show_tax_value")
+            Auto_Sr = info.GetBoolean("Auto_Sr")
+            Allow_Dec = info.GetBoolean("Allow_Dec")
+            Date_Format = info.GetString("Date_Format")
+            HeaderHeight = info.GetInt32("HeaderHeight")
+            FooterHeight = info.GetInt32("FooterHeight")
+            Invoice_Notes = info.GetString("Invoice_Notes")
+            Page_type = New System.Drawing.Printing.PageSettings
+            Page_type.Landscape = info.GetBoolean("Landscape")
+            Page_type.PaperSize = New System.Drawing.Printing.PaperSize(info.GetString("PaperName"), info.GetInt32("PaperWidth"), info.GetInt32("PaperHeight"))
+            Page_type.PaperSize.RawKind = info.GetInt32("PaperKind")
+            Page_type.Margins = New System.Drawing.Printing.Margins(info.GetInt32("MarginLeft"), info.GetInt32("MarginRight"), info.GetInt32("MarginTop"), info.GetInt32("MarginBottom"))
+        End Sub
+
+        Public Sub GetObjectData(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext) Implements System.Runtime.Serialization.ISerializable.GetObjectData
+            For Each field As Reflection.FieldInfo In GetType(Contact_Setting).GetFields()
+                If field.Name <> "Page_type" Then info.AddValue(field.Name, field.GetValue(Me))
+            Next
+            info.AddValue("Landscape", Page_type.Landscape)
+            info.AddValue("PaperName", Page_type.PaperSize.PaperName)
+            info.AddValue("PaperWidth", Page_type.PaperSize.Width)
+            info.AddValue("PaperHeight", Page_type.PaperSize.Height)
+            info.AddValue("PaperKind", Page_type.PaperSize.RawKind)
+            info.AddValue("MarginLeft", Page_type.Margins.Left)
+            info.AddValue("MarginRight", Page_type.Margins.Right)
+            info.AddValue("MarginTop", Page_type.Margins.Top)
+            info.AddValue("MarginBottom", Page_type.Margins.Bottom)
+        End Sub
     End Structure
     Dim i As Integer
     Private PrintPageSettings As New System.Drawing.Printing.PageSettings
