@@ -25,12 +25,12 @@ Partial Public Class Frm_Order_Register
         e.HasMorePages = False
     End Sub
 #Region "              :: Tax Master On This System ::                        "
-    Private Sub chk_tax_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chk_tax_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_tax.CheckedChanged
         If chk_tax.Checked = True Then TXT_tAX.Text = Val_Tax
         show_total_amount()
     End Sub
 
-    Private Sub TXT_tAX_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub TXT_tAX_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TXT_tAX.KeyDown
         If e.KeyCode = Keys.Escape Then Exit Sub
         nonNumberEntered = False
 
@@ -48,12 +48,12 @@ Partial Public Class Frm_Order_Register
 
     End Sub
 
-    Private Sub TXT_tAX_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub TXT_tAX_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TXT_tAX.KeyPress
         show_total_amount()
         If nonNumberEntered = True Then e.Handled = True
     End Sub
 
-    Private Sub TXT_tAX_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TXT_tAX_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles TXT_tAX.LostFocus
         If Val(TXT_tAX.Text) > 99.99 Then
             MsgBox("Please Enter Valid Tax Value.", MsgBoxStyle.Information, "Stockline Inventory Management")
             TXT_tAX.Focus() : Exit Sub
@@ -61,18 +61,18 @@ Partial Public Class Frm_Order_Register
         TXT_tAX.Text = Format(Val(TXT_tAX.Text), "#.00")
 
     End Sub
-    Private Sub TXT_tAX_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TXT_tAX_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TXT_tAX.TextChanged
         show_total_amount()
     End Sub
 #End Region
 
 
-    Private Sub txt_shipping_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub txt_shipping_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt_shipping.KeyDown
         If e.KeyCode = Keys.Enter Then SendKeys.Send("{TAB}")
         show_total_amount()
     End Sub
 
-    Private Sub txt_shipping_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub txt_shipping_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txt_shipping.KeyPress
         Dim tbx As TextBox, c As Char
         tbx = CType(sender, TextBox)
         c = e.KeyChar
@@ -90,18 +90,18 @@ Partial Public Class Frm_Order_Register
         End If
     End Sub
 
-    Private Sub txt_shipping_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txt_shipping_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt_shipping.LostFocus
         txt_shipping.Text = Format(Val(txt_shipping.Text), "#.00")
     End Sub
-    Private Sub txt_shipping_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txt_shipping_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txt_shipping.TextChanged
         show_total_amount()
     End Sub
 
-    Private Sub txt_deposit_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub txt_deposit_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt_deposit.KeyDown
         show_total_amount()
     End Sub
 
-    Private Sub txt_deposit_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub txt_deposit_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txt_deposit.KeyPress
         Dim tbx As TextBox, c As Char
         tbx = CType(sender, TextBox)
         c = e.KeyChar
@@ -119,10 +119,10 @@ Partial Public Class Frm_Order_Register
         End If
     End Sub
 
-    Private Sub txt_deposit_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txt_deposit_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt_deposit.LostFocus
         txt_deposit.Text = Format(Val(txt_deposit.Text), "#.00")
     End Sub
-    Private Sub txt_deposit_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txt_deposit_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txt_deposit.TextChanged
         show_total_amount()
     End Sub
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -191,11 +191,11 @@ Partial Public Class Frm_Order_Register
     Private Sub Group_Print_Enter(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
-    Private Sub Group_Print_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Group_Print_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles Group_Print.LostFocus
         Group_Print.Visible = False
     End Sub
 
-    Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
         Dim MyContacts As ArrayList
         Dim Invoice_No As Integer
 
@@ -297,7 +297,7 @@ Partial Public Class Frm_Order_Register
     End Sub
 
 
-    Private Sub cmd_close_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmd_close_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_close.Click
         Group_Print.Visible = False
         cmd_print.Focus()
     End Sub

@@ -2,7 +2,7 @@ Imports System.IO
 Partial Public Class Frm_Order_Register
     Inherits System.Windows.Forms.Form
 
-    Private Sub PrintTextControl_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintTextControl_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintTextControl.PrintPage
 
         'Support variables
         Dim table As New ArrayList

@@ -140,7 +140,6 @@ Public Partial Class Frm_Order_Register
     Dim itm As Integer
     Dim status As String
     Dim Print_partyname As String
-    Dim Print_address As String
     Dim str_title As String
     Dim show_tax As Boolean
     Dim invoice_note As String

@@ -36,6 +36,8 @@ Partial Class MDI
         Me.mnu_backup = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu_restore = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu_about = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_order_register = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_sale_order_summary = New System.Windows.Forms.ToolStripMenuItem
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.lbl_company = New System.Windows.Forms.ToolStripStatusLabel
         Me.lbl_currency = New System.Windows.Forms.ToolStripStatusLabel
@@ -97,11 +99,17 @@ Partial Class MDI
         '
         'mnu_transactions
         '
+        Me.mnu_transactions.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_order_register})
+        Me.mnu_order_register.Name = "mnu_order_register"
+        Me.mnu_order_register.Text = "&Order Register"
         Me.mnu_transactions.Name = "mnu_transactions"
         Me.mnu_transactions.Text = "&Transactions"
         '
         'mnu_reports
         '
+        Me.mnu_reports.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_sale_order_summary})
+        Me.mnu_sale_order_summary.Name = "mnu_sale_order_summary"
+        Me.mnu_sale_order_summary.Text = "&Sale Order Summary"
         Me.mnu_reports.Name = "mnu_reports"
         Me.mnu_reports.Text = "&Reports"
         '
@@ -173,4 +181,6 @@ Partial Class MDI
     Friend WithEvents mnu_backup As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu_restore As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu_about As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_order_register As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_sale_order_summary As System.Windows.Forms.ToolStripMenuItem
 End Class

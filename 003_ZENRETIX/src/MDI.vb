@@ -85,4 +85,12 @@ Public Class MDI
     Private Sub mnu_about_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_about.Click
         About_us.ShowDialog()
     End Sub
+
+    Private Sub mnu_order_register_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_order_register.Click
+        Open_Form(Frm_Order_Register)
+    End Sub
+
+    Private Sub mnu_sale_order_summary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_sale_order_summary.Click
+        Open_Form(Rpt_Invoice)
+    End Sub
 End Class

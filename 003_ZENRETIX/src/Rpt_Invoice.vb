@@ -40,7 +40,7 @@ Public Class Rpt_Invoice
     Private Sub txt_itemcode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_PONO.TextChanged
 
     End Sub
-    Private Sub msk_from_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub msk_from_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles msk_from.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If
@@ -48,7 +48,7 @@ Public Class Rpt_Invoice
     Private Sub msk_from_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
 
     End Sub
-    Private Sub msk_to_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub msk_to_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles msk_to.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If
@@ -145,7 +145,7 @@ Public Class Rpt_Invoice
                             .set_TextMatrix(.Rows - 1, 7, CStr(C_master.Qty))
                             .set_TextMatrix(.Rows - 1, 8, Format(C_master.Rate, "#.00"))
                             .set_TextMatrix(.Rows - 1, 9, Format(C_master.Amount, "#.00"))
-                            .set_TextMatrix(.Rows - 1, 10, "Not Deliverd")
+                            .set_TextMatrix(.Rows - 1, 10, IIf(C_master.Invoice <> 0, "Ok", "Not Delivered"))
 
                         End If
                     End If

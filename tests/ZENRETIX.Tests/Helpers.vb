@@ -35,7 +35,7 @@ Public Module Ui
                              finished.Set()
                          End Try
                      End Sub)
-            finished.Wait()
+            If Not finished.Wait(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("The forms did not finish within a minute (a dialog left open?)")
         End Using
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
@@ -56,6 +56,10 @@ Public Class Dialogs
 
     Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If TypeOf f Is PrintPreviewDialog AndAlso f.Visible Then
+                Texts.Add("preview")
+                f.Close()
+            End If
             If f.GetType().Name <> "MessageBoxForm" OrElse Not Seen.Add(f) Then Continue For
             Texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
             Dim reply As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
@@ -165,5 +169,45 @@ Public Module Files
             If fs.Length = 0 Then Return New ArrayList
             Return CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(fs), ArrayList)
         End Using
+    End Function
+End Module
+
+Public Module Printing
+    ' Prints a document to a PostScript file through the machine's printing (the printer stand-in
+    ' gives the page settings) and returns the text on its pages.
+    Public Function Printed_Text(ByVal document As System.Drawing.Printing.PrintDocument) As String
+        Dim file As String = Path.GetTempFileName()
+        Dim controller As System.Drawing.Printing.PrintController = document.PrintController
+        Try
+            document.PrinterSettings.PrintToFile = True
+            document.PrinterSettings.PrintFileName = file
+            document.PrintController = New System.Drawing.Printing.StandardPrintController
+            document.Print()
+            Dim reader As Process = Process.Start(New ProcessStartInfo("ps2ascii", file) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text As String = reader.StandardOutput.ReadToEnd()
+            reader.WaitForExit()
+            Return text
+        Finally
+            document.PrinterSettings.PrintToFile = False
+            document.PrintController = controller
+            IO.File.Delete(file)
+        End Try
+    End Function
+End Module
+
+Public Module Seeds
+    ' Writes a company file as the master forms write it: an ArrayList of their structures.
+    Public Sub Seed(ByVal name As String, ByVal ParamArray records() As Object)
+        Using fs As FileStream = File.Create(str_path & "\" & name)
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(fs, New ArrayList(records))
+        End Using
+    End Sub
+
+    Public Function Party(ByVal code As String, ByVal name As String, ByVal credit As Double) As frm_part_create.Contact
+        Return New frm_part_create.Contact With {.S_NO = 1, .Party_Code = code, .Party_Name = name, .Address = "5 Mill Road", .City = "Leeds", .Credit_limit = credit}
+    End Function
+
+    Public Function Item(ByVal serial As Integer, ByVal code As String, ByVal name As String, ByVal price As Double) As Frm_Item_Creation.Contact
+        Return New Frm_Item_Creation.Contact With {.Serial = serial, .Code = code, .Item_Name = name, .Price = price, .Currency = "USD"}
     End Function
 End Module
