@@ -38,6 +38,9 @@ Partial Class MDI
         Me.mnu_about = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu_order_register = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu_sale_order_summary = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_purchase = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_purchase_report = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_items_report = New System.Windows.Forms.ToolStripMenuItem
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.lbl_company = New System.Windows.Forms.ToolStripStatusLabel
         Me.lbl_currency = New System.Windows.Forms.ToolStripStatusLabel
@@ -99,17 +102,23 @@ Partial Class MDI
         '
         'mnu_transactions
         '
-        Me.mnu_transactions.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_order_register})
+        Me.mnu_transactions.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_order_register, Me.mnu_purchase})
         Me.mnu_order_register.Name = "mnu_order_register"
         Me.mnu_order_register.Text = "&Order Register"
+        Me.mnu_purchase.Name = "mnu_purchase"
+        Me.mnu_purchase.Text = "&Purchase Entry"
         Me.mnu_transactions.Name = "mnu_transactions"
         Me.mnu_transactions.Text = "&Transactions"
         '
         'mnu_reports
         '
-        Me.mnu_reports.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_sale_order_summary})
+        Me.mnu_reports.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_sale_order_summary, Me.mnu_purchase_report, Me.mnu_items_report})
         Me.mnu_sale_order_summary.Name = "mnu_sale_order_summary"
         Me.mnu_sale_order_summary.Text = "&Sale Order Summary"
+        Me.mnu_purchase_report.Name = "mnu_purchase_report"
+        Me.mnu_purchase_report.Text = "&Purchase Report"
+        Me.mnu_items_report.Name = "mnu_items_report"
+        Me.mnu_items_report.Text = "&Items Report"
         Me.mnu_reports.Name = "mnu_reports"
         Me.mnu_reports.Text = "&Reports"
         '
@@ -183,4 +192,7 @@ Partial Class MDI
     Friend WithEvents mnu_about As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu_order_register As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu_sale_order_summary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_purchase As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_purchase_report As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_items_report As System.Windows.Forms.ToolStripMenuItem
 End Class

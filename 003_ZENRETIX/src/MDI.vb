@@ -93,4 +93,16 @@ Public Class MDI
     Private Sub mnu_sale_order_summary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_sale_order_summary.Click
         Open_Form(Rpt_Invoice)
     End Sub
+
+    Private Sub mnu_purchase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_purchase.Click
+        Open_Form(Frm_Mat_IN)
+    End Sub
+
+    Private Sub mnu_purchase_report_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_purchase_report.Click
+        Open_Form(Purchase_Report)
+    End Sub
+
+    Private Sub mnu_items_report_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_items_report.Click
+        Open_Form(RPT_STOCK)
+    End Sub
 End Class

@@ -4,15 +4,20 @@ Imports System.Runtime.Serialization.Formatters.Binary
 Public Class MastersTests
 
     <Fact>
-    Public Sub Each_master_opens_from_the_main_windows_menu()
+    Public Sub Each_form_opens_from_the_main_windows_menu_inside_it()
         Ui.Run(Sub()
                    Using company As New TestCompany
                        Dim main As MDI = Program.Forms.MDI
-                       For Each item As ToolStripMenuItem In main.mnu_masters.DropDownItems
-                           item.PerformClick()
-                           Assert.Contains(main.ActiveMdiChild, main.MdiChildren)
+                       Dim opened As Integer = 0
+                       For Each menu As ToolStripMenuItem In {main.mnu_company, main.mnu_masters, main.mnu_transactions, main.mnu_reports}
+                           For Each item As ToolStripMenuItem In menu.DropDownItems
+                               If item Is main.mnu_select_company Or item Is main.mnu_exit Then Continue For
+                               item.PerformClick()
+                               opened += 1
+                               Assert.Equal(opened, main.MdiChildren.Length)
+                           Next
                        Next
-                       Assert.Equal(7, main.MdiChildren.Length)
+                       Assert.Equal(16, opened)
                    End Using
                End Sub)
     End Sub
