@@ -18,14 +18,6 @@ Public Class Frm_Mat_IN
         Dim Amount As Double
     End Structure
 
-    Private Function Read_File(ByVal File_Name As String) As ArrayList
-        Dim List As New ArrayList
-        Dim fs As FileStream = File.OpenRead(str_path & "\" & File_Name)
-        If fs.Length > 0 Then List = DirectCast(New BinaryFormatter().Deserialize(fs), ArrayList)
-        fs.Close()
-        Return List
-    End Function
-
     Private Sub Frm_Mat_IN_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         For Each Party As frm_part_create.Contact In Read_File("Party_Creation.BIN")
             cmb_party.Items.Add(Party.Party_Code)

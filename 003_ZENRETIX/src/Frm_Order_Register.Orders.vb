@@ -6,14 +6,6 @@ Imports System.Runtime.Serialization.Formatters.Binary
 Partial Public Class Frm_Order_Register
     Dim Party_Target As TextBox
 
-    Private Function Read_File(ByVal File_Name As String) As ArrayList
-        Dim List As New ArrayList
-        Dim fs As FileStream = File.OpenRead(str_path & "\" & File_Name)
-        If fs.Length > 0 Then List = DirectCast(New BinaryFormatter().Deserialize(fs), ArrayList)
-        fs.Close()
-        Return List
-    End Function
-
     Private Sub Write_Orders()
         Dim fs As FileStream = File.Create(str_path & "\Order_Master.BIN")
         Call New BinaryFormatter().Serialize(fs, MyContacts_New)

@@ -704,6 +704,14 @@ err_Handler:
     Public Str_Company_ID As String
     Public Objec
     Public BUTTON_COLOR As Integer
+    'The list a .BIN file of the company folder holds (empty for an empty file).
+    Public Function Read_File(ByVal File_Name As String) As ArrayList
+        Dim List As New ArrayList
+        Dim fs As FileStream = File.OpenRead(str_path & "\" & File_Name)
+        If fs.Length > 0 Then List = DirectCast(New BinaryFormatter().Deserialize(fs), ArrayList)
+        fs.Close()
+        Return List
+    End Function
     Public Sub Create_File(ByVal File_Name As String)
         If Not File.Exists(File_Name) Then File.Create(File_Name).Close()
     End Sub

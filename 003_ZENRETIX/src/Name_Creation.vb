@@ -30,11 +30,7 @@ Public MustInherit Class Name_Creation
     End Sub
 
     Private Sub Name_Creation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim reader As FileStream = File.OpenRead(str_path & "\" & File_Name)
-        If reader.Length > 0 Then
-            MyContacts = CType(New BinaryFormatter().Deserialize(reader), ArrayList)
-        End If
-        reader.Close()
+        MyContacts = Read_File(File_Name)
         LST_NAMES.Items.Clear()
         For Each entry As Object In MyContacts
             LST_NAMES.Items.Add(Name_Of(entry))

@@ -18,12 +18,7 @@ Public Class frm_part_create
     End Structure
 
     Sub Read_List()
-        MyContacts = New ArrayList
-        Dim reader As FileStream = File.OpenRead(str_path & "\Party_Creation.BIN")
-        If reader.Length > 0 Then
-            MyContacts = DirectCast(New BinaryFormatter().Deserialize(reader), ArrayList)
-        End If
-        reader.Close()
+        MyContacts = Read_File("Party_Creation.BIN")
     End Sub
 
     Sub button_setting(ByVal Editing As Boolean)

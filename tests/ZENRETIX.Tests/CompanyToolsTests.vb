@@ -68,7 +68,7 @@ Public Class CompanyToolsTests
                        Assert.True(f.chk_tax_val.Checked)
                        Assert.True(f.PrintTextControl.DefaultPageSettings.Landscape)
                        Assert.Equal(60, f.PrintTextControl.DefaultPageSettings.Margins.Top)
-                       Dim setting As frm_option.Contact_Setting = CType(Read_List("Company_Setting.BIN")(0), frm_option.Contact_Setting)
+                       Dim setting As frm_option.Contact_Setting = CType(Read_File("Company_Setting.BIN")(0), frm_option.Contact_Setting)
                        Assert.Equal(50, setting.Page_type.Margins.Right)
 
                        f.txt_current.Text = "secret"
@@ -108,7 +108,7 @@ Public Class CompanyToolsTests
                            Assert.Equal("2", backup.lbl_sno.Text)
                            Dim copy As String = Directory.GetDirectories(target).Single()
                            Assert.True(File.Exists(Path.Combine(copy, "Party_Creation.BIN")))
-                           Assert.Equal(1, Read_List("Backup_Register.BIN").Count)
+                           Assert.Equal(1, Read_File("Backup_Register.BIN").Count)
 
                            File.WriteAllText(Path.Combine(companyFolder, "Party_Creation.BIN"), "")
                            File.WriteAllText(Path.Combine(copy, "Party_Creation.BIN"), "restored")
@@ -120,7 +120,7 @@ Public Class CompanyToolsTests
                            restore.cmd_backup.PerformClick()
                            Assert.Contains("Restore", boxes.Last)
                            Assert.Equal("restored", File.ReadAllText(Path.Combine(companyFolder, "Party_Creation.BIN")))
-                           Assert.Equal(1, Read_List("Restore_Register.BIN").Count)
+                           Assert.Equal(1, Read_File("Restore_Register.BIN").Count)
                        End Using
                    Finally
                        Directory.Delete(target, True)

@@ -163,15 +163,6 @@ Public Module Gestures
     End Sub
 End Module
 
-Public Module Files
-    Public Function Read_List(ByVal name As String) As ArrayList
-        Using fs As FileStream = File.OpenRead(str_path & "\" & name)
-            If fs.Length = 0 Then Return New ArrayList
-            Return CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(fs), ArrayList)
-        End Using
-    End Function
-End Module
-
 Public Module Printing
     ' Prints a document to a PostScript file through the machine's printing (the printer stand-in
     ' gives the page settings) and returns the text on its pages.

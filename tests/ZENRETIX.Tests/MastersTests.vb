@@ -34,7 +34,7 @@ Public Class MastersTests
                            f.CMD_Save.PerformClick()
                        Next
                        Assert.Contains("already Exist", boxes.Last)
-                       Assert.Equal(2, Read_List("Category_Creation.BIN").Count)
+                       Assert.Equal(2, Read_File("Category_Creation.BIN").Count)
                        f.Cmd_Cancel.PerformClick()
 
                        f.cmd_update.PerformClick()
@@ -43,14 +43,14 @@ Public Class MastersTests
                        Assert.Equal("Toys", f.TXT_CATEGORY.Text)
                        f.TXT_CATEGORY.Text = "Games"
                        f.CMD_Save.PerformClick()
-                       Dim list As ArrayList = Read_List("Category_Creation.BIN")
+                       Dim list As ArrayList = Read_File("Category_Creation.BIN")
                        Assert.Equal("Games", CType(list(1), Frm_Category_creation.Contact).Category_Name)
 
                        f.cmd_update.PerformClick()
                        f.Grid1.Row = 1
                        Press(f.Grid1, Keys.Enter)
                        f.cmd_delete.PerformClick()
-                       list = Read_List("Category_Creation.BIN")
+                       list = Read_File("Category_Creation.BIN")
                        Assert.Equal(1, list.Count)
                        Assert.Equal("Games", CType(list(0), Frm_Category_creation.Contact).Category_Name)
                    End Using
@@ -70,7 +70,7 @@ Public Class MastersTests
                        Next
                        Assert.Contains("Required", boxes.Texts(0))
                        Assert.Contains("already Exist", boxes.Last)
-                       Assert.Equal(1, Read_List("Group_Creation.BIN").Count)
+                       Assert.Equal(1, Read_File("Group_Creation.BIN").Count)
                    End Using
                End Sub)
     End Sub
@@ -88,7 +88,7 @@ Public Class MastersTests
                            f.CMD_Save.PerformClick()
                            Assert.Equal(name, Module1.default_currency)
                        Next
-                       Dim list As ArrayList = Read_List("Currency_Creation.BIN")
+                       Dim list As ArrayList = Read_File("Currency_Creation.BIN")
                        Assert.Equal("0", CType(list(0), Frm_Currency_Creation.Contact).Default_currency)
                        Assert.Equal("1", CType(list(1), Frm_Currency_Creation.Contact).Default_currency)
                        Assert.Equal("Currency: EUR", Program.Forms.MDI.lbl_currency.Text)
@@ -125,7 +125,7 @@ Public Class MastersTests
                            f.CMD_Save.PerformClick()
                        Next
                        Assert.Contains("already Exist", boxes.Last)
-                       Dim items As ArrayList = Read_List("Item_Creation.BIN")
+                       Dim items As ArrayList = Read_File("Item_Creation.BIN")
                        Assert.Equal(1, items.Count)
                        Assert.Equal("Blue", CType(items(0), Frm_Item_Creation.Contact).Colour)
                        Assert.Equal(12.5, CType(items(0), Frm_Item_Creation.Contact).Price)
@@ -149,7 +149,7 @@ Public Class MastersTests
                        f.Tab1.SelectedIndex = 1
                        f.Button3.PerformClick()
                        f.CMD_Save.PerformClick()
-                       Assert.Equal("", CType(Read_List("Item_Creation.BIN")(0), Frm_Item_Creation.Contact).Pic_Path)
+                       Assert.Equal("", CType(Read_File("Item_Creation.BIN")(0), Frm_Item_Creation.Contact).Pic_Path)
                    End Using
                End Sub)
     End Sub
@@ -180,7 +180,7 @@ Public Class MastersTests
                        DoubleClick(f.Grid1)
                        f.txt_name.Text = "Acme Ltd"
                        f.CMD_Save.PerformClick()
-                       Dim list As ArrayList = Read_List("Party_Creation.BIN")
+                       Dim list As ArrayList = Read_File("Party_Creation.BIN")
                        Assert.Equal(1, list.Count)
                        Assert.Equal("Acme Ltd", CType(list(0), frm_part_create.Contact).Party_Name)
                        Assert.Equal(500.0, CType(list(0), frm_part_create.Contact).Credit_limit)
@@ -188,7 +188,7 @@ Public Class MastersTests
                        f.cmd_update.PerformClick()
                        DoubleClick(f.Grid1)
                        f.cmd_delete.PerformClick()
-                       Assert.Equal(0, Read_List("Party_Creation.BIN").Count)
+                       Assert.Equal(0, Read_File("Party_Creation.BIN").Count)
                    End Using
                End Sub)
     End Sub

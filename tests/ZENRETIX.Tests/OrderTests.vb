@@ -26,7 +26,7 @@ Public Class OrderTests
     End Sub
 
     Private Shared Function Lines_Of(ByVal order As Integer) As List(Of Frm_Order_Register.Contact_Master)
-        Return Read_List("Order_Master.BIN").Cast(Of Frm_Order_Register.Contact_Master)().Where(Function(l) l.s_no = order).ToList()
+        Return Read_File("Order_Master.BIN").Cast(Of Frm_Order_Register.Contact_Master)().Where(Function(l) l.s_no = order).ToList()
     End Function
 
     <Fact>
@@ -100,7 +100,7 @@ Public Class OrderTests
                        f.ok.PerformClick()
                        Assert.Contains("preview", boxes.Texts)
                        Assert.All(Lines_Of(1), Sub(l) Assert.Equal(1, l.Invoice))
-                       Dim posting As Contacter = CType(Read_List("Summery_Report.BIN").Cast(Of Contacter)().Single(), Contacter)
+                       Dim posting As Contacter = CType(Read_File("Summery_Report.BIN").Cast(Of Contacter)().Single(), Contacter)
                        Assert.Equal(40.0, posting.Debit)
                        Assert.Equal("Order Register", posting.Form_name)
                        Dim page As String = Printed_Text(f.PreviewPrint.Document)
@@ -113,11 +113,11 @@ Public Class OrderTests
                        f.cmd_print.PerformClick()
                        f.ok.PerformClick()
                        Assert.Contains("DUPLICATE INVOICE", Printed_Text(f.PreviewPrint.Document))
-                       Assert.Single(Read_List("Summery_Report.BIN"))
+                       Assert.Single(Read_File("Summery_Report.BIN"))
                        Assert.Equal(2, Lines_Of(1).Count)
 
                        f.cmd_delete.PerformClick()
-                       Assert.Empty(Read_List("Summery_Report.BIN"))
+                       Assert.Empty(Read_File("Summery_Report.BIN"))
                    End Using
                End Sub)
     End Sub
@@ -131,8 +131,8 @@ Public Class OrderTests
                        f.cmd_print.PerformClick()
                        f.ok.PerformClick()
                        Assert.Contains("Credit Limit Exceed", boxes.Last)
-                       Assert.Empty(Read_List("Order_Master.BIN"))
-                       Assert.Empty(Read_List("Summery_Report.BIN"))
+                       Assert.Empty(Read_File("Order_Master.BIN"))
+                       Assert.Empty(Read_File("Summery_Report.BIN"))
 
                        f = Enter_Order("P1", "")
                        f.cmd_print.PerformClick()

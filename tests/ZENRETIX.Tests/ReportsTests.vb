@@ -34,7 +34,7 @@ Public Class ReportsTests
                        Record_Purchase("S1", Today, "0", "3", "1", "4")
                        Record_Purchase("S2", Today, "0", "1")
                        Record_Purchase("S1", Today.AddDays(-10), "0", "7")
-                       Assert.Equal(4, Read_List("Material_Master.BIN").Count)
+                       Assert.Equal(4, Read_File("Material_Master.BIN").Count)
 
                        Dim r As Purchase_Report = Show_Purchases("S1", Today.AddDays(-1), Today)
                        Assert.True(r.frame_invoice.Visible)
