@@ -83,6 +83,7 @@ Namespace AxMSFlexGridLib
                     heights.Add(240)
                 End While
                 If currentRow >= value Then currentRow = Math.Max(value - 1, 0)
+                If currentRow = 0 AndAlso value > 1 Then currentRow = 1
                 Changed()
             End Set
         End Property
