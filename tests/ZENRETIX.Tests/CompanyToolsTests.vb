@@ -70,6 +70,12 @@ Public Class CompanyToolsTests
                        Assert.Equal(60, f.PrintTextControl.DefaultPageSettings.Margins.Top)
                        Dim setting As frm_option.Contact_Setting = CType(Read_File("Company_Setting.BIN")(0), frm_option.Contact_Setting)
                        Assert.Equal(50, setting.Page_type.Margins.Right)
+                       Seed("Item_Creation.BIN", Item(1, "I1", "Shirt", 10))
+                       Dim report As RPT_STOCK = Program.Forms.RPT_STOCK
+                       report.Show()
+                       report.cmd_show.PerformClick()
+                       report.cmd_print.PerformClick()
+                       Assert.True(report.PrintTextControl.DefaultPageSettings.Landscape)
 
                        f.txt_current.Text = "secret"
                        f.txt_new.Text = "changed"
