@@ -175,7 +175,9 @@ Public Class MastersTests
                        Assert.StartsWith("5 Mill Road,Leeds", print_address)
                        Assert.False(CHECK_PARTY("P2"))
 
+                       f.Cmd_Cancel.PerformClick()
                        f.cmd_update.PerformClick()
+                       Assert.True(f.GroupBox1.Visible)
                        f.Grid1.Row = 1
                        DoubleClick(f.Grid1)
                        f.txt_name.Text = "Acme Ltd"
