@@ -26,13 +26,7 @@ Public Class Frm_Mat_IN
         For Each Item As Frm_Item_Creation.Contact In Items
             cmb_item.Items.Add(Item.Code & " - " & Item.Item_Name)
         Next
-        Grid1.Cols = 6
-        Dim Titles() As String = {"S No", "Item Code", "Item Name", "Qty", "Rate", "Amount"}
-        Dim Widths() As Integer = {700, 1800, 4000, 1300, 1500, 1800}
-        For i As Integer = 0 To 5
-            Grid1.set_TextMatrix(0, i, Titles(i))
-            Grid1.set_ColWidth(i, Widths(i))
-        Next
+        Set_Columns(Grid1, New String() {"S No", "Item Code", "Item Name", "Qty", "Rate", "Amount"}, New Integer() {700, 1800, 4000, 1300, 1500, 1800})
         CMd_add_Click(CMd_add, New System.EventArgs())
     End Sub
 

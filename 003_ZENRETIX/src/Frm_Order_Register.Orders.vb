@@ -12,15 +12,6 @@ Partial Public Class Frm_Order_Register
         fs.Close()
     End Sub
 
-    Private Sub Set_Columns(ByVal Grid As AxMSFlexGridLib.AxMSFlexGrid, ByVal Titles() As String, ByVal Widths() As Integer)
-        Grid.Rows = 1
-        Grid.Cols = Titles.Length
-        For i As Integer = 0 To Titles.Length - 1
-            Grid.set_TextMatrix(0, i, Titles(i))
-            Grid.set_ColWidth(i, Widths(i))
-        Next
-    End Sub
-
     Private Sub Frm_Order_Register_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim CS As New Frm_company_creation.Struct_Company_Creation
         Dim fs As FileStream = File.OpenRead(str_path & "\Company_Config.BIN")

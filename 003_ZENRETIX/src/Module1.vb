@@ -712,6 +712,15 @@ err_Handler:
         fs.Close()
         Return List
     End Function
+    'A grid of header row alone, with these column titles and widths (twips).
+    Public Sub Set_Columns(ByVal Grid As AxMSFlexGridLib.AxMSFlexGrid, ByVal Titles() As String, ByVal Widths() As Integer)
+        Grid.Rows = 1
+        Grid.Cols = Titles.Length
+        For i As Integer = 0 To Titles.Length - 1
+            Grid.set_TextMatrix(0, i, Titles(i))
+            Grid.set_ColWidth(i, Widths(i))
+        Next
+    End Sub
     Public Sub Create_File(ByVal File_Name As String)
         If Not File.Exists(File_Name) Then File.Create(File_Name).Close()
     End Sub

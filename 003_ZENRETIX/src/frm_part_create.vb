@@ -31,15 +31,7 @@ Public Class frm_part_create
 
     Private Sub frm_part_create_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Cmd_Cancel_Click(Cmd_Cancel, New System.EventArgs())
-        Grid1.Cols = 4
-        Grid1.set_TextMatrix(0, 0, "S No")
-        Grid1.set_ColWidth(0, 700)
-        Grid1.set_TextMatrix(0, 1, "Party Code")
-        Grid1.set_ColWidth(1, 1800)
-        Grid1.set_TextMatrix(0, 2, "Party Name")
-        Grid1.set_ColWidth(2, 5000)
-        Grid1.set_TextMatrix(0, 3, "ID")
-        Grid1.set_ColWidth(3, 0)
+        Set_Columns(Grid1, New String() {"S No", "Party Code", "Party Name", "ID"}, New Integer() {700, 1800, 5000, 0})
     End Sub
 
     Private Sub Show_Contact(ByVal Entry As Contact)
