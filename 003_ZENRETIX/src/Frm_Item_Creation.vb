@@ -695,7 +695,7 @@ Err:
         cmb_warrenty.Value = 0
         Picture_Path = ""
 
-        PictureBox1.ImageLocation = ""
+        PictureBox1.Image = Nothing
 
     End Sub
 #End Region
@@ -1021,6 +1021,7 @@ Err:
 
         PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
         Picture_Path = grid1.TextMatrix(grid1.Row, 15)
+        PictureBox1.Image = Nothing
         PictureBox1.ImageLocation = Picture_Path
 
         frame2.Visible = False
@@ -1094,7 +1095,7 @@ Err:
     End Sub
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
-        PictureBox1.ImageLocation = ""
+        PictureBox1.Image = Nothing
         Picture_Path = ""
     End Sub
 

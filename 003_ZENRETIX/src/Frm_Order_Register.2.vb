@@ -249,7 +249,7 @@ Partial Public Class Frm_Order_Register
                 myNewContact.Qty = CDbl(Grid1.TextMatrix(itemCount, 3))
                 myNewContact.Rate = CDbl(Grid1.TextMatrix(itemCount, 4))
                 myNewContact.Amount = CDbl(Grid1.TextMatrix(itemCount, 5))
-                myNewContact.tax_value = Val(TXT_tAX.Text)
+                myNewContact.tax_value = IIf(chk_tax.Checked, Val(TXT_tAX.Text), 0)
                 myNewContact.Invoice = Inovice_No + 1
                 If Adding = True Then
                     currentContact = MyContacts_New.Add(myNewContact)

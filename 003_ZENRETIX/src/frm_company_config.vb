@@ -182,6 +182,8 @@ err_comp:
                 fs.Close()
                 MsgBox("Company Configuration is Successfully Modified.", MsgBoxStyle.Information, "Successfully Modified ")
                 MDI.Text = Me.txt_company_name.Text
+                Str_Company_Name = Me.txt_company_name.Text
+                MDI.lbl_company.Text = Str_Company_Name
 
             Catch
                 MsgBox(Err.Description, MsgBoxStyle.Information)

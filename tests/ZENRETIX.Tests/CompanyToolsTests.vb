@@ -21,6 +21,7 @@ Public Class CompanyToolsTests
                        f.Button1.PerformClick()
                        Assert.Contains("Successfully Modified", boxes.Last)
                        Assert.Equal("Renamed Co", Program.Forms.MDI.Text)
+                       Assert.Equal("Renamed Co", Program.Forms.MDI.lbl_company.Text)
                        f.Close()
 
                        f = Program.Forms.frm_company_config

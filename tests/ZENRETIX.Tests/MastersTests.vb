@@ -133,23 +133,42 @@ Public Class MastersTests
                End Sub)
     End Sub
 
+    ' Opens an item of the list through Update, as a user picks its row, and lets its picture load.
+    Private Shared Sub Show_Item(ByVal f As Frm_Item_Creation, ByVal row As Integer)
+        f.cmd_update.PerformClick()
+        f.grid1.Row = row
+        DoubleClick(f.grid1)
+        Dim waited As Date = Now.AddSeconds(5)
+        While f.PictureBox1.Image IsNot Nothing AndAlso f.PictureBox1.Image Is f.PictureBox1.InitialImage AndAlso Now < waited
+            Application.DoEvents()
+        End While
+    End Sub
+
     <Fact>
-    Public Sub Clearing_an_items_picture_stores_no_picture()
+    Public Sub An_items_picture_is_shown_cleared_and_not_carried_to_an_item_without_one()
         Ui.Run(Sub()
-                   Using company As New TestCompany
-                       Dim saved As New ArrayList From {New Frm_Item_Creation.Contact With {.Serial = 1, .Item_Name = "Cap", .Code = "C1", .Price = 3, .Currency = "USD", .Pic_Path = "/tmp/cap.png"}}
+                   Using company As New TestCompany, picture As New System.Drawing.Bitmap(8, 8)
+                       Dim cap As String = Path.Combine(Path.GetTempPath(), company.Id & ".png")
+                       picture.Save(cap, System.Drawing.Imaging.ImageFormat.Png)
+                       Dim saved As New ArrayList From {New Frm_Item_Creation.Contact With {.Serial = 1, .Item_Name = "Cap", .Code = "C1", .Price = 3, .Currency = "USD", .Pic_Path = cap},
+                                                        New Frm_Item_Creation.Contact With {.Serial = 2, .Item_Name = "Hat", .Code = "H1", .Price = 4, .Currency = "USD", .Pic_Path = ""}}
                        Using fs As FileStream = File.Create(str_path & "\Item_Creation.BIN")
                            Call New BinaryFormatter().Serialize(fs, saved)
                        End Using
                        Dim f As Frm_Item_Creation = Program.Forms.Frm_Item_Creation
                        f.Show()
-                       f.cmd_update.PerformClick()
-                       f.grid1.Row = 1
-                       DoubleClick(f.grid1)
+                       Show_Item(f, 1)
+                       Assert.Equal(8, f.PictureBox1.Image.Width)
+                       Show_Item(f, 2)
+                       Assert.Null(f.PictureBox1.Image)
+
+                       Show_Item(f, 1)
                        f.Tab1.SelectedIndex = 1
                        f.Button3.PerformClick()
+                       Assert.Null(f.PictureBox1.Image)
                        f.CMD_Save.PerformClick()
                        Assert.Equal("", CType(Read_File("Item_Creation.BIN")(0), Frm_Item_Creation.Contact).Pic_Path)
+                       File.Delete(cap)
                    End Using
                End Sub)
     End Sub

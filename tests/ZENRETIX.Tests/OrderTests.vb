@@ -123,6 +123,32 @@ Public Class OrderTests
     End Sub
 
     <Fact>
+    Public Sub An_invoiced_order_reopens_with_the_tax_it_was_charged()
+        Ui.Run(Sub()
+                   Using company As New TestCompany, boxes As New Dialogs
+                       Seed_Masters(1000)
+                       For Each charged As Boolean In {False, True}
+                           Dim entered As Frm_Order_Register = Enter_Order("P1", "", "I1", "3")
+                           entered.chk_tax.Checked = True
+                           entered.TXT_tAX.Text = "10"
+                           entered.chk_tax.Checked = charged
+                           entered.cmd_print.PerformClick()
+                           entered.ok.PerformClick()
+                       Next
+                       Dim f As Frm_Order_Register = Program.Forms.Frm_Order_Register
+                       For Each expected As String() In {New String() {"1", "False", "30.00"}, New String() {"2", "True", "33.00"}}
+                           f.cmd_update.PerformClick()
+                           f.Grid_Update.Row = CInt(expected(0))
+                           DoubleClick(f.Grid_Update)
+                           Assert.Equal(expected(0), f.lbl_sno.Text)
+                           Assert.Equal(CBool(expected(1)), f.chk_tax.Checked)
+                           Assert.Equal(expected(2), f.tot_amount.Text)
+                       Next
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub A_credit_limit_too_small_refuses_the_invoice_and_no_line_or_print_refuses_the_print()
         Ui.Run(Sub()
                    Using company As New TestCompany, boxes As New Dialogs
