@@ -4,14 +4,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
 'The colour and shade masters: a list of names kept in a .BIN file of the company folder, as an
 'ArrayList of the master form's Contact. Each master names its file and its Contact.
 Public MustInherit Class Name_Creation
-    Inherits System.Windows.Forms.Form
     Dim MyContacts As New ArrayList
-    Friend WithEvents Label1 As New Label With {.Location = New Point(12, 15), .Size = New Size(70, 20)}
-    Friend WithEvents TXT_NAME As New TextBox With {.Location = New Point(88, 12), .Size = New Size(220, 20), .TabIndex = 0}
-    Friend WithEvents LST_NAMES As New ListBox With {.Location = New Point(12, 44), .Size = New Size(296, 200), .TabIndex = 4}
-    Friend WithEvents CMD_Save As New Button With {.Location = New Point(12, 254), .Size = New Size(90, 28), .Text = "&Save", .TabIndex = 1}
-    Friend WithEvents cmd_delete As New Button With {.Location = New Point(115, 254), .Size = New Size(90, 28), .Text = "&Delete", .TabIndex = 2}
-    Friend WithEvents cmd_exit As New Button With {.Location = New Point(218, 254), .Size = New Size(90, 28), .Text = "E&xit", .TabIndex = 3}
 
     Protected MustOverride ReadOnly Property File_Name() As String
     Protected MustOverride Function New_Contact(ByVal S_NO As Integer, ByVal Name As String) As Object
@@ -19,14 +12,9 @@ Public MustInherit Class Name_Creation
     Protected MustOverride Function S_NO_Of(ByVal Contact As Object) As Integer
 
     Protected Sub New(ByVal Title As String, ByVal Field As String)
+        InitializeComponent()
         Me.Text = Title
         Label1.Text = Field
-        Me.ClientSize = New Size(320, 294)
-        Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
-        Me.MaximizeBox = False
-        Me.KeyPreview = True
-        Me.AcceptButton = CMD_Save
-        Me.Controls.AddRange(New Control() {Label1, TXT_NAME, LST_NAMES, CMD_Save, cmd_delete, cmd_exit})
     End Sub
 
     Private Sub Name_Creation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
