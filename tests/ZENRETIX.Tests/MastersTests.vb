@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
 
 Public Class MastersTests
 
@@ -150,11 +149,8 @@ Public Class MastersTests
                    Using company As New TestCompany, picture As New System.Drawing.Bitmap(8, 8)
                        Dim cap As String = Path.Combine(Path.GetTempPath(), company.Id & ".png")
                        picture.Save(cap, System.Drawing.Imaging.ImageFormat.Png)
-                       Dim saved As New ArrayList From {New Frm_Item_Creation.Contact With {.Serial = 1, .Item_Name = "Cap", .Code = "C1", .Price = 3, .Currency = "USD", .Pic_Path = cap},
-                                                        New Frm_Item_Creation.Contact With {.Serial = 2, .Item_Name = "Hat", .Code = "H1", .Price = 4, .Currency = "USD", .Pic_Path = ""}}
-                       Using fs As FileStream = File.Create(str_path & "\Item_Creation.BIN")
-                           Call New BinaryFormatter().Serialize(fs, saved)
-                       End Using
+                       Seed("Item_Creation.BIN", New Frm_Item_Creation.Contact With {.Serial = 1, .Item_Name = "Cap", .Code = "C1", .Price = 3, .Currency = "USD", .Pic_Path = cap},
+                                                 New Frm_Item_Creation.Contact With {.Serial = 2, .Item_Name = "Hat", .Code = "H1", .Price = 4, .Currency = "USD", .Pic_Path = ""})
                        Dim f As Frm_Item_Creation = Program.Forms.Frm_Item_Creation
                        f.Show()
                        Show_Item(f, 1)
