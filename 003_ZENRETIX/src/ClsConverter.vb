@@ -20,7 +20,7 @@ Friend Class ClsConverter
             Case 30
                 XL1 = "Thirty "
             Case 40
-                XL1 = "Fourty "
+                XL1 = "Forty "
             Case 50
                 XL1 = "Fifty "
             Case 60
@@ -30,7 +30,7 @@ Friend Class ClsConverter
             Case 80
                 XL1 = "Eighty "
             Case 90
-                XL1 = "Ninty "
+                XL1 = "Ninety "
         End Select
 
         TT = XL1
@@ -60,7 +60,7 @@ Friend Class ClsConverter
             Case 18
                 XL2 = "Eighteen"
             Case 19
-                XL2 = "Ninteen"
+                XL2 = "Nineteen"
 
         End Select
         Tt1 = XL2

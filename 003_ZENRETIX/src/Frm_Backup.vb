@@ -70,7 +70,7 @@ E_Handler:
 
         Dim bf As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim fs As IO.FileStream
-        p = Today.Day & Today.Month & TimeOfDay.Hour & TimeOfDay.Minute
+        p = Format(Now, "ddMMyyyyHHmmss")
 
         IO.Directory.CreateDirectory(dir2.Path & "\" & p)
         For i = 0 To File1.Items.Count - 1
@@ -123,13 +123,18 @@ Error_Handler:
         Adding = True
 
 
+        Call Create_File(str_path & "\Backup_Register.BIN")
         Dim fs As IO.FileStream = IO.File.OpenRead(str_path & "\Backup_Register.BIN")
         Dim bf As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-
-        If fs.Length > 0 Then
-            MyContacts = CType(bf.Deserialize(fs), ArrayList)
-        End If
-        fs.Close()
+        Try
+            If fs.Length > 0 Then
+                MyContacts = CType(bf.Deserialize(fs), ArrayList)
+            End If
+        Catch
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        Finally
+            fs.Close()
+        End Try
         bf = Nothing
         CurrentContact = 0
         Dim valuen As Integer

@@ -197,11 +197,11 @@ Errmsg:
             Grid1.set_TextMatrix(intx + 1, 2, entry.Description)
             Grid1.set_TextMatrix(intx + 1, 3, entry.S_NO)
         Next
-        button_setting(4)
+        button_setting(5)
         adding = False
         Me.GroupBox1.Visible = True
         Grid1.Focus()
-        button_setting(4)
+        button_setting(5)
         GroupBox1.Visible = True
     End Sub
     Private Sub cmd_delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_delete.Click
@@ -272,6 +272,7 @@ Errmsg:
         Me.GroupBox1.Visible = False
         currentContact = Grid1.Row - 1
         adding = False
+        button_setting(4)
         Panel1.Enabled = True
         TXT_CATEGORY.Focus()
     End Sub

@@ -254,7 +254,7 @@ err_line:
             Grid1.set_TextMatrix(scq + 1, 3, CStr(p.S_no))
             Grid1.set_TextMatrix(scq + 1, 2, p.Default_currency)
         Next
-        button_setting(4)
+        button_setting(5)
         adding = False
         GroupBox1.Visible = True
         Grid1.Focus()
@@ -362,6 +362,7 @@ err_line:
             adding = False
             txt_currency.Focus()
             currentContact = Grid1.Row - 1
+            button_setting(4)
         End With
     End Sub
 

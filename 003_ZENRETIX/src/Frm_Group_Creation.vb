@@ -244,7 +244,7 @@ Err_handle:
             Grid1.TextMatrix(indx + 1, 2) = MyContact.S_no
 
         Next
-        Call button_setting(4)
+        Call button_setting(5)
         adding = False
         frame2.Visible = True
 
@@ -280,7 +280,6 @@ Err_handle:
             Call button_setting(5)
             CMd_add.Focus()
         End If
-        Call button_setting(5)
     End Sub
 
     Private Sub cmd_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_print.Click
@@ -337,6 +336,7 @@ Err_handle:
 
     Public Sub Show_record()
         currentContact = Grid1.Row - 1
+        Call button_setting(4)
         TXT_Group_NAME.Text = Grid1.TextMatrix(Grid1.Row, 1)
         LBL_sNO.Text = Grid1.TextMatrix(Grid1.Row, 2)
         frame2.Visible = False

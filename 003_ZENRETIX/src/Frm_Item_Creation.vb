@@ -45,8 +45,8 @@ Public Class Frm_Item_Creation
     ''' </summary>
     Dim adding As Boolean
     ''' <summary>
-    ''' States: 1 adding, 2 just saved, 3 idle, 4 editing, 5 just deleted. Any other value leaves
-    ''' every button as it is.
+    ''' States: 1 adding, 2 just saved, 3 idle, 4 editing, 5 just deleted or listed with no record
+    ''' picked yet. Any other value leaves every button as it is.
     ''' </summary>
     Public Sub button_setting(ByVal button_n0 As Integer)
         On Error GoTo Err
@@ -382,7 +382,7 @@ Err:
 
 
             Next
-            button_setting(4)
+            button_setting(5)
             ' From here on, Save overwrites the record picked from the grid instead of appending.
             adding = False
             Lister.Visible = False
@@ -430,8 +430,6 @@ Err:
             CMd_add.Focus()
 
         End If
-
-        button_setting(5)
   
     End Sub
 
@@ -1082,7 +1080,7 @@ Err:
         OFD1.Filter = "BMP FILES(*.bmp)|*.bmp|JPG FILES(*.Jpg)|*.jpg|GIF FILES(*.gif)|*.gif|All Files(*.*)|*.*"
         OFD1.Title = "Select Image of ITEM."
 
-        OFD1.ShowDialog()
+        If OFD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
         PictureBox1.ImageLocation = OFD1.FileName

@@ -156,7 +156,8 @@ Partial Public Class Frm_Order_Register
         currentContact = 0
 
         fileStream = Nothing
-        MyContacts = Nothing
+        MyContacts = New ArrayList()
+        Credit_Lmt = 0
 
         fileStream = File.OpenRead(str_path + "\Party_Creation.BIN")
         formatter = New BinaryFormatter()

@@ -62,8 +62,12 @@ Partial Public Class Frm_Order_Register
         Dim fs As FileStream = Nothing
         fs = File.OpenRead(str_path & "\Company_Config.BIN")
         Dim bf As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        CS = bf.Deserialize(fs)
-        fs.Close()
+        bf.Binder = New Config_Binder
+        Try
+            CS = bf.Deserialize(fs)
+        Finally
+            fs.Close()
+        End Try
         fs = Nothing
 
 
@@ -131,7 +135,7 @@ Partial Public Class Frm_Order_Register
         ' Drawing Grid
 
         rectHeader.Y += f1.Height
-        e.Graphics.DrawLine(Pens.Silver, PrintTextControl.DefaultPageSettings.Margins.Left, rectHeader.Y, width + PrintTextControl.DefaultPageSettings.Margins.Right, rectHeader.Y)
+        e.Graphics.DrawLine(Pens.Silver, PrintTextControl.DefaultPageSettings.Margins.Left, rectHeader.Y, width + PrintTextControl.DefaultPageSettings.Margins.Left, rectHeader.Y)
         Dim Line_x_begin As Single
         Line_x_begin = rectHeader.X
 
@@ -156,7 +160,7 @@ Partial Public Class Frm_Order_Register
         e.Graphics.DrawString("Amount", FONT_Heading2, Brushes.Black, Rect_Amount, buffer)
 
         rectHeader.Y = rectHeader.Y + f1.Height * 1.5
-        e.Graphics.DrawLine(Pens.Silver, PrintTextControl.DefaultPageSettings.Margins.Left, rectHeader.Y, width + PrintTextControl.DefaultPageSettings.Margins.Right, rectHeader.Y)
+        e.Graphics.DrawLine(Pens.Silver, PrintTextControl.DefaultPageSettings.Margins.Left, rectHeader.Y, width + PrintTextControl.DefaultPageSettings.Margins.Left, rectHeader.Y)
 
         item = New ListViewItem
 
@@ -212,7 +216,11 @@ Partial Public Class Frm_Order_Register
 
             Dim count_x As Integer
             Dim count_y As Integer
+            Dim name_lines, code_lines As Integer
             e.Graphics.MeasureString(Format(Val(result), "#.00"), f1, New SizeF(W2, 50), New StringFormat, count_x, count_y)
+            e.Graphics.MeasureString(ListView1.Items(itm).SubItems(2).Text, f1, New SizeF(W3, 80), New StringFormat, count_x, name_lines)
+            e.Graphics.MeasureString(ListView1.Items(itm).SubItems(1).Text, f1, New SizeF(W2, 80), New StringFormat, count_x, code_lines)
+            count_y = Math.Max(count_y, Math.Max(name_lines, code_lines))
             Call DrawVerticalLines(e.Graphics, y_top, PrintTextControl.DefaultPageSettings.Margins.Top + height - 8 * f1.Height)
 
             Dim temp_y As Integer
@@ -230,7 +238,7 @@ Partial Public Class Frm_Order_Register
 
                 Call DrawVerticalLines(e.Graphics, y_top, PrintTextControl.DefaultPageSettings.Margins.Top + height - 7 * f1.Height)
                 Y = PrintTextControl.DefaultPageSettings.Margins.Top + height - 7 * f1.Height
-                e.Graphics.DrawLine(Pens.Silver, PrintTextControl.DefaultPageSettings.Margins.Left, Y, width + PrintTextControl.DefaultPageSettings.Margins.Right, Y)
+                e.Graphics.DrawLine(Pens.Silver, PrintTextControl.DefaultPageSettings.Margins.Left, Y, width + PrintTextControl.DefaultPageSettings.Margins.Left, Y)
                 itm += 1
                 Exit Sub
             End If
@@ -239,7 +247,7 @@ Partial Public Class Frm_Order_Register
 
         End While
         Y = PrintTextControl.DefaultPageSettings.Margins.Top + height - 8 * f1.Height
-        e.Graphics.DrawLine(Pens.Silver, PrintTextControl.DefaultPageSettings.Margins.Left, Y, width + PrintTextControl.DefaultPageSettings.Margins.Right, Y)
+        e.Graphics.DrawLine(Pens.Silver, PrintTextControl.DefaultPageSettings.Margins.Left, Y, width + PrintTextControl.DefaultPageSettings.Margins.Left, Y)
 
         buffer.Alignment = StringAlignment.Near
 

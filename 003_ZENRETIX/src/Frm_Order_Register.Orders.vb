@@ -15,7 +15,7 @@ Partial Public Class Frm_Order_Register
     Private Sub Frm_Order_Register_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim CS As New Frm_company_creation.Struct_Company_Creation
         Dim fs As FileStream = File.OpenRead(str_path & "\Company_Config.BIN")
-        If fs.Length > 0 Then CS = New BinaryFormatter().Deserialize(fs)
+        If fs.Length > 0 Then CS = New BinaryFormatter With {.Binder = New Config_Binder}.Deserialize(fs)
         fs.Close()
         Val_Tax = CS.Config_Valuetax
         Set_Columns(Grid1, New String() {"S No", "Item Code", "Item Name", "Qty", "Rate", "Amount"}, New Integer() {700, 2000, 4200, 1300, 1500, 1800})

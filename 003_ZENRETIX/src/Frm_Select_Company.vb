@@ -8,8 +8,8 @@ Public Class Frm_Select_Company
     Private Sub Frm_Select_Company_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then Exit Sub
         Companies = New ArrayList
-        If File.Exists("Test.JMD") Then
-            Dim fs As FileStream = File.OpenRead("Test.JMD")
+        If File.Exists(Application.StartupPath & "\Test.JMD") Then
+            Dim fs As FileStream = File.OpenRead(Application.StartupPath & "\Test.JMD")
             If fs.Length > 0 Then
                 Companies = CType(New BinaryFormatter().Deserialize(fs), ArrayList)
             End If
@@ -35,7 +35,7 @@ Public Class Frm_Select_Company
             Exit Sub
         End If
         Dim company As Company_Record = CType(Companies(cmb_company.SelectedIndex), Company_Record)
-        If company.User_Name <> txt_user.Text Or company.Password <> txt_password.Text Then
+        If company.User_Name <> txt_user.Text Or Not Check_Password(company.Password, txt_password.Text) Then
             MsgBox("Invalid user name or password.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Sample Inventory Management")
             txt_password.Focus()
             Exit Sub

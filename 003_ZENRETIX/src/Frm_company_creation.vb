@@ -180,8 +180,8 @@ Public Class Frm_company_creation
         colNumbers = New ArrayList()
         binFormatter = New BinaryFormatter()
         FileS = 0
-        Call Create_File("Test.JMD")
-        Dim str_file_name As String = "Test.JMD"
+        Call Create_File(Application.StartupPath & "\" & "Test.JMD")
+        Dim str_file_name As String = Application.StartupPath & "\" & "Test.JMD"
         Dim myStream_2 As FileStream = File.OpenRead(str_file_name)
 
         binFormatter = New BinaryFormatter()
@@ -216,9 +216,9 @@ Public Class Frm_company_creation
         company_record_check = New Company_Record()
         company_record_check.s_no = max_sno + 1
         company_record_check.User_Name = txt_user.Text
-        company_record_check.Password = txt_password.Text
+        company_record_check.Password = Hash_Password(txt_password.Text)
         company_record_check.Folder_Name = "PDSL99" & Val(max_sno)
-        company_record_check.Company_Id = txt_id.Text
+        company_record_check.Company_Id = Trim(txt_id.Text)
         company_record_check.Company_name = TXT_companyname.Text
         FileS = colNumbers.Add(company_record_check)
 
@@ -306,6 +306,7 @@ Public Class Frm_company_creation
         Exit Sub
 
 Err_Save:
+        If myStream_2 IsNot Nothing Then myStream_2.Close()
         MsgBox(Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Err.Description)
     End Sub
 

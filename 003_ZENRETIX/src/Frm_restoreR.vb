@@ -138,15 +138,21 @@ er:
 
     Private Sub Frm_Backup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Adding = True
+        Call Create_File(str_path & "\Restore_Register.BIN")
         Dim aFile As FileStream = File.OpenRead(str_path & "\Restore_Register.BIN")
         Dim bf As New BinaryFormatter
-        If aFile.Length > 0 Then
-            'Get our ArrayList of Contacts
-            MyContacts = bf.Deserialize(aFile)
+        Try
+            If aFile.Length > 0 Then
+                'Get our ArrayList of Contacts
+                MyContacts = bf.Deserialize(aFile)
 
-        End If
-        'Close our file
-        aFile.Close()
+            End If
+        Catch
+            MsgBox(Err.Description, MsgBoxStyle.OkOnly, Err.Description)
+        Finally
+            'Close our file
+            aFile.Close()
+        End Try
 
         'Release our formatter
         bf = Nothing

@@ -67,7 +67,7 @@ Module Module1
     Private var_store2 As Object
     Public Function File_Size(ByVal minSize As Integer, ByVal maxSize As Integer) As Integer
         Dim File_Si As Integer
-        Dim dirinfo() As String = Directory.GetFiles("File_Path")
+        Dim dirinfo() As String = Directory.GetFiles(str_path)
         Dim i As Integer
         For i = 0 To dirinfo.GetUpperBound(0)
             Dim finfo As New IO.FileInfo(dirinfo(i))
@@ -210,6 +210,7 @@ Module Module1
         Dim Fields_of_table As New Frm_company_creation.Struct_Company_Creation
         stream = File.OpenRead(str_path & "\Company_Config.BIN")
         Dim bin As New BinaryFormatter
+        bin.Binder = New Config_Binder
         Dim record_found As Boolean
         Dim ign As Object = bin.Deserialize(stream)
         If ign Is Nothing Then
@@ -218,6 +219,7 @@ Module Module1
             Fields_of_table = CType(ign, Frm_company_creation.Struct_Company_Creation)
             record_found = True
         End If
+        stream.Close()
         stream = Nothing
         Fiscal_year_from = Fields_of_table.config_year_from
         Fiscal_year_to = Fields_of_table.config_year_to
@@ -256,7 +258,7 @@ Module Module1
             End If
         Next
         PrintLine(1, Chr(18))
-        If IsNothing(Date_From) = False And IsNothing(Date_To) = False Then
+        If Date_From <> "" And Date_To <> "" Then
             PrintLine(1, "Date Range     : " & Date_From & " To " & Date_To)
         Else
             PrintLine(1, Chr(18))
@@ -313,7 +315,7 @@ Module Module1
                         Next
                         PrintLine(1, Space(20) & Chr(14) & Report_Heading & Chr(18))
                         PrintLine(1, "Financial Year : " & Fiscal_year_from & " - " & Fiscal_year_to)
-                        If IsNothing(Date_From) = False And IsNothing(Date_To) = False Then
+                        If Date_From <> "" And Date_To <> "" Then
                             PrintLine(1, "Date Range     : " & Date_From & " To " & Date_To)
 
                         Else
@@ -724,6 +726,31 @@ err_Handler:
     Public Sub Create_File(ByVal File_Name As String)
         If Not File.Exists(File_Name) Then File.Create(File_Name).Close()
     End Sub
+    'Lets Company_Config.BIN give back the company's configuration and no other type.
+    Public Class Config_Binder
+        Inherits Runtime.Serialization.SerializationBinder
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            If typeName <> GetType(Frm_company_creation.Struct_Company_Creation).FullName Then Throw New Runtime.Serialization.SerializationException("Company_Config.BIN holds " & typeName)
+            Return GetType(Frm_company_creation.Struct_Company_Creation)
+        End Function
+    End Class
+    'A password is kept as its salted PBKDF2 hash, "salt:hash" in Base64 (69 characters).
+    Public Function Hash_Password(ByVal Password As String, Optional ByVal Salt() As Byte = Nothing) As String
+        If Salt Is Nothing Then
+            ReDim Salt(15)
+            Using Random As New Security.Cryptography.RNGCryptoServiceProvider
+                Random.GetBytes(Salt)
+            End Using
+        End If
+        Using Kdf As New Security.Cryptography.Rfc2898DeriveBytes(Password, Salt, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(Salt) & ":" & Convert.ToBase64String(Kdf.GetBytes(32))
+        End Using
+    End Function
+    'True when Password is the one kept in Stored; a record saved before passwords were hashed keeps it as typed.
+    Public Function Check_Password(ByVal Stored As String, ByVal Password As String) As Boolean
+        If Len(Stored) <> 69 OrElse Mid(Stored, 25, 1) <> ":" Then Return Stored = Password
+        Return Hash_Password(Password, Convert.FromBase64String(Left(Stored, 24))) = Stored
+    End Function
     '************************************************************************************************************
 
 

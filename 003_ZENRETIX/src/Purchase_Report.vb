@@ -306,6 +306,7 @@ Ex:
         stream_grid = Nothing
         stream_grid = File.OpenRead(str_path & "\Company_Config.BIN")
         Dim formatter As New BinaryFormatter
+        formatter.Binder = New Config_Binder
         contact_grid = formatter.Deserialize(stream_grid)
         Dim comp_frm As Frm_company_creation.Struct_Company_Creation = contact_grid
         stream_grid.Close()
@@ -394,6 +395,9 @@ Ex:
             rectpono = New RectangleF(X3, Y, W3, 200)
             e.Graphics.DrawString(stringhead, foot, Brushes.Black, rectpono)
             e.Graphics.MeasureString(stringhead, foot, New SizeF(W3, 200), New StringFormat, a2, a1)
+            If a1 > maxheight Then
+                maxheight = a1
+            End If
             stringhead = ListView1.Items.Item(itm).SubItems(3).Text
 
 
@@ -488,7 +492,6 @@ Ex:
 
 
         End While
-        Y = Y + (maxheight * foot.Height)
         e.Graphics.DrawLine(Pens.Silver, PrintTextControl.DefaultPageSettings.Margins.Left, Y, PageWidth + PrintTextControl.DefaultPageSettings.Margins.Left, Y)
 
         rectfirst.Y = Y + foot.Height

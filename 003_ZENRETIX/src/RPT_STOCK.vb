@@ -250,7 +250,7 @@ ERRLINE:
         Dim Myfilestream As IO.FileStream = Nothing
         Myfilestream = System.IO.File.OpenRead(str_path + "\Company_Config.BIN")
         binaryIn = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-
+        binaryIn.Binder = New Config_Binder
         Company_Config = CType(binaryIn.Deserialize(Myfilestream), Frm_company_creation.Struct_Company_Creation)
         Myfilestream.Close()
         Myfilestream = Nothing
@@ -308,12 +308,19 @@ ERRLINE:
 
         Dim rowIndex As Integer
         For rowIndex = 0 To Grid1.Rows - 1
+            If rowIndex <> 0 And rowIndex <= itm Then Continue For
             Y = HeaderBoundaries.Y + FONT_NOMAL.Height
             x = Me.PrintTextControl.DefaultPageSettings.Margins.Left
             Y = HeaderBoundaries.Y + (rowLines * FONT_NOMAL.Height)
             HeaderBoundaries.Y = Y
+            If Y > 0.95 * (printableHeight + marginTop) Then
+                e.Graphics.DrawLine(Pens.Silver, marginLeft, Y, printableWidth + marginLeft, Y)
+                itm = rowIndex - 1
+                e.HasMorePages = True
+                Exit Sub
+            End If
             If rowIndex <> 0 Then
-                If rowIndex = 1 Then e.Graphics.DrawLine(Pens.Silver, CType(Me.PrintTextControl.DefaultPageSettings.Margins.Left, Single), HeaderBoundaries.Y, CType(printableWidth + Me.PrintTextControl.DefaultPageSettings.Margins.Left, Single), HeaderBoundaries.Y)
+                If rowIndex = itm + 1 Then e.Graphics.DrawLine(Pens.Silver, CType(Me.PrintTextControl.DefaultPageSettings.Margins.Left, Single), HeaderBoundaries.Y, CType(printableWidth + Me.PrintTextControl.DefaultPageSettings.Margins.Left, Single), HeaderBoundaries.Y)
                 NEWFONT = New Font("Arial", 10)
             Else
                 NEWFONT = New Font("Arial", 10, FontStyle.Bold)

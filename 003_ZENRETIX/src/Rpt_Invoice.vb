@@ -376,6 +376,7 @@ errpart:
 
 
         Dim m_datareader As New BinaryFormatter ' USED TO READ DATA AS BIG STREAM
+        m_datareader.Binder = New Config_Binder
         Struct_company = m_datareader.Deserialize(L_buffer)
         L_buffer.Close()  ' CLOSE THE FILE STREAM
         L_buffer = Nothing
@@ -468,6 +469,7 @@ errpart:
 
         While itm < ListView1.Items.Count
             printFont = New System.Drawing.Font("Arial", 10)
+            LN = 1
             Dim S As String
             Dim Bounds As RectangleF
             Dim WidthOfString As Integer
@@ -489,6 +491,9 @@ errpart:
             e.Graphics.DrawString(S, printFont, System.Drawing.Brushes.Black, Bounds)
 
             e.Graphics.MeasureString(S, printFont, New System.Drawing.SizeF(W3, 200), New StringFormat, WidthOfString, HeightOfString)
+            If HeightOfString > LN Then
+                LN = HeightOfString
+            End If
             S = ListView1.Items(itm).SubItems(3).Text
 
             Bounds = New RectangleF(X4, Y, w4, 150)

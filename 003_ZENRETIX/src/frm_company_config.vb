@@ -37,6 +37,7 @@ Public Class frm_company_config
         Dim fs As FileStream = Nothing
         fs = File.OpenRead(str_path & "\Company_Config.BIN")
         Dim bn As New BinaryFormatter
+        bn.Binder = New Config_Binder
         If fs.Length > 0 Then
             st = bn.Deserialize(fs)
         End If
@@ -78,6 +79,7 @@ Public Class frm_company_config
 
         Exit Sub
 err_comp:
+        If fs IsNot Nothing Then fs.Close()
         MsgBox(Err.Description)
     End Sub
 

@@ -77,7 +77,7 @@ Public Class frm_option
         Dim Test As FileStream
         Dim MyContacts As New ArrayList
         'Customer Registration Record 
-        Test = File.OpenRead("Test.JMD")
+        Test = File.OpenRead(Application.StartupPath & "\Test.JMD")
         BinaryFormater = New BinaryFormatter
         If Test.Length > 0 Then
             MyContacts = DirectCast(BinaryFormater.Deserialize(Test), ArrayList)
@@ -230,11 +230,14 @@ Public Class frm_option
             txt_confirm.Text = currrent_pass
             txt_new.Text = currrent_pass
         Else
-            If txt_current.Text <> currrent_pass Then
+            If Not Check_Password(currrent_pass, txt_current.Text) Then
                 MsgBox("Current Password Not match.", MsgBoxStyle.Information, "Data Doctor Inventory Management")
                 Exit Sub
             ElseIf txt_confirm.Text <> txt_new.Text Then
                 MsgBox("The Password field do not match.", MsgBoxStyle.Information, "Data Doctor Inventory Management")
+                Exit Sub
+            ElseIf Trim(txt_new.Text) = "" Then
+                MsgBox("Please enter new password.", MsgBoxStyle.Information, "Data Doctor Inventory Management")
                 Exit Sub
 
             End If
@@ -243,7 +246,7 @@ Public Class frm_option
         Dim Test As FileStream
 
         'Company Setting Record 
-        Test = File.OpenRead("Test.JMD")
+        Test = File.OpenRead(Application.StartupPath & "\Test.JMD")
         BinaryFormater = New BinaryFormatter
         If Test.Length > 0 Then
             MyContacts = DirectCast(BinaryFormater.Deserialize(Test), ArrayList)
@@ -268,7 +271,7 @@ Public Class frm_option
         Cust_Info = New Company_Record
         Cust_Info.s_no = current_com + 1
         Cust_Info.User_Name = txt_user.Text
-        Cust_Info.Password = txt_new.Text
+        Cust_Info.Password = IIf(txt_new.Text = currrent_pass, currrent_pass, Hash_Password(txt_new.Text))
         Cust_Info.Folder_Name = String_Folder
         Cust_Info.Company_Id = txt_company.Text
         Cust_Info.Company_name = txt_sales_message.Text
@@ -297,8 +300,8 @@ Public Class frm_option
         New_Contact.Date_Format = msk_date.Text
         New_Contact.Show_tax_value = chk_tax_val.Checked
 
-        New_Contact.User_Name = txt_current.Text
-        New_Contact.User_password = txt_confirm.Text
+        New_Contact.User_Name = txt_user.Text
+        New_Contact.User_password = Cust_Info.Password
         New_Contact.FooterHeight = NumericUpDown_FooterHeightPercent.Value
         New_Contact.HeaderHeight = NumericUpDown_HeaderHeightPercentage.Value
         New_Contact.Invoice_Notes = txt_invoice_Notes.Text

@@ -44,9 +44,13 @@ Public Class CompanyToolsTests
     Public Sub Settings_are_applied_and_read_back_with_their_page_settings_and_a_wrong_password_is_refused()
         Ui.Run(Sub()
                    Using company As New TestCompany, boxes As New Dialogs
+                       Environment.CurrentDirectory = Path.GetTempPath()
                        Dim f As frm_option = Program.Forms.frm_option
                        f.Show()
                        Assert.Equal(company.Id, f.txt_company.Text)
+                       f.txt_current.Text = "secret"
+                       f.cmd_apply.PerformClick()
+                       Assert.Contains("new password", boxes.Last)
                        f.txt_current.Text = "wrong"
                        f.txt_new.Text = "next"
                        f.txt_confirm.Text = "next"
@@ -92,6 +96,7 @@ Public Class CompanyToolsTests
                        login.txt_password.Text = "changed"
                        login.cmd_ok.PerformClick()
                        Assert.False(login.Visible)
+                       Assert.DoesNotContain("changed", File.ReadAllText(TestCompany.JmdPath) & File.ReadAllText(str_path & "\Company_Setting.BIN"))
                    End Using
                End Sub)
     End Sub
@@ -104,6 +109,8 @@ Public Class CompanyToolsTests
                    Try
                        Using company As New TestCompany, boxes As New Dialogs
                            Dim companyFolder As String = Path.GetFullPath(str_path.Replace("\", "/"))
+                           File.Delete(Path.Combine(companyFolder, "Backup_Register.BIN"))
+                           File.WriteAllText(Path.Combine(companyFolder, "Restore_Register.BIN"), "damaged")
                            Dim backup As Frm_Backup = Program.Forms.Frm_Backup
                            backup.Show()
                            backup.Dir1.Path = companyFolder
@@ -116,6 +123,9 @@ Public Class CompanyToolsTests
                            Dim copy As String = Directory.GetDirectories(target).Single()
                            Assert.True(File.Exists(Path.Combine(copy, "Party_Creation.BIN")))
                            Assert.Equal(1, Read_File("Backup_Register.BIN").Count)
+                           Threading.Thread.Sleep(1000)
+                           backup.cmd_backup.PerformClick()
+                           Assert.Equal(2, Directory.GetDirectories(target).Length)
 
                            File.WriteAllText(Path.Combine(companyFolder, "Party_Creation.BIN"), "")
                            File.WriteAllText(Path.Combine(copy, "Party_Creation.BIN"), "restored")

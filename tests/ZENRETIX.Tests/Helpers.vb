@@ -60,6 +60,10 @@ Public Class Dialogs
                 Texts.Add("preview")
                 f.Close()
             End If
+            If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                Texts.Add(f.Text)
+                f.Close()
+            End If
             If f.GetType().Name <> "MessageBoxForm" OrElse Not Seen.Add(f) Then Continue For
             Texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
             Dim reply As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
@@ -183,6 +187,47 @@ Public Module Printing
             document.PrintController = controller
             IO.File.Delete(file)
         End Try
+    End Function
+End Module
+
+Public Module Pages
+    ' The pages that a document's print preview draws.
+    Public Function Preview_Pages(ByVal document As System.Drawing.Printing.PrintDocument) As System.Drawing.Printing.PreviewPageInfo()
+        Dim controller As System.Drawing.Printing.PrintController = document.PrintController
+        Dim preview As New System.Drawing.Printing.PreviewPrintController
+        Try
+            document.PrintController = preview
+            document.Print()
+            Return preview.GetPreviewPageInfo()
+        Finally
+            document.PrintController = controller
+        End Try
+    End Function
+
+    ' The tops of the text lines between a page's second and third silver rules (the rows of its
+    ' table), in the pixel columns from left to right.
+    Public Function Row_Tops(ByVal page As System.Drawing.Image, ByVal left As Integer, ByVal right As Integer) As List(Of Integer)
+        Dim picture As New System.Drawing.Bitmap(page)
+        Dim box As New System.Drawing.Rectangle(0, 0, picture.Width, picture.Height)
+        Dim data As System.Drawing.Imaging.BitmapData = picture.LockBits(box, System.Drawing.Imaging.ImageLockMode.ReadOnly, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
+        Dim pixels(picture.Width * picture.Height - 1) As Integer
+        Runtime.InteropServices.Marshal.Copy(data.Scan0, pixels, 0, pixels.Length)
+        picture.UnlockBits(data)
+        Dim rules As New List(Of Integer), tops As New List(Of Integer)
+        Dim inText As Boolean, lastRule As Integer = -2
+        For y As Integer = 0 To picture.Height - 1
+            Dim line As Integer = y * picture.Width
+            If Enumerable.Range(line, picture.Width).Count(Function(i) pixels(i) = System.Drawing.Color.Silver.ToArgb()) > picture.Width \ 2 Then
+                If y <> lastRule + 1 Then rules.Add(y)
+                lastRule = y
+                Continue For
+            End If
+            If rules.Count <> 2 Then Continue For
+            Dim dark As Boolean = Enumerable.Range(line + left, right - left).Any(Function(i) (pixels(i) >> 16 And &HFF) < 128)
+            If dark And Not inText Then tops.Add(y)
+            inText = dark
+        Next
+        Return tops
     End Function
 End Module
 

@@ -21,6 +21,19 @@ Public Class MastersTests
                End Sub)
     End Sub
 
+    ' Lists a master's records through Update and presses Delete, before and after picking the
+    ' first row: only the picked record goes.
+    Private Shared Sub Delete_First_Listed(ByVal update As Button, ByVal delete As Button, ByVal grid As AxMSFlexGridLib.AxMSFlexGrid, ByVal file As String)
+        Dim count As Integer = Read_File(file).Count
+        update.PerformClick()
+        delete.PerformClick()
+        Assert.Equal(count, Read_File(file).Count)
+        grid.Row = 1
+        DoubleClick(grid)
+        delete.PerformClick()
+        Assert.Equal(count - 1, Read_File(file).Count)
+    End Sub
+
     <Fact>
     Public Sub Category_is_added_refused_twice_in_any_case_updated_and_deleted()
         Ui.Run(Sub()
@@ -46,6 +59,8 @@ Public Class MastersTests
                        Assert.Equal("Games", CType(list(1), Frm_Category_creation.Contact).Category_Name)
 
                        f.cmd_update.PerformClick()
+                       f.cmd_delete.PerformClick()
+                       Assert.Equal(2, Read_File("Category_Creation.BIN").Count)
                        f.Grid1.Row = 1
                        Press(f.Grid1, Keys.Enter)
                        f.cmd_delete.PerformClick()
@@ -57,7 +72,7 @@ Public Class MastersTests
     End Sub
 
     <Fact>
-    Public Sub Group_is_saved_and_an_empty_or_repeated_name_refused()
+    Public Sub Group_is_saved_an_empty_or_repeated_name_refused_and_deleted_once_picked()
         Ui.Run(Sub()
                    Using company As New TestCompany, boxes As New Dialogs
                        Dim f As Frm_Group_Creation = Program.Forms.Frm_Group_Creation
@@ -70,27 +85,37 @@ Public Class MastersTests
                        Assert.Contains("Required", boxes.Texts(0))
                        Assert.Contains("already Exist", boxes.Last)
                        Assert.Equal(1, Read_File("Group_Creation.BIN").Count)
+
+                       f.Cmd_Cancel.PerformClick()
+                       Delete_First_Listed(f.cmd_update, f.cmd_delete, f.Grid1, "Group_Creation.BIN")
                    End Using
                End Sub)
     End Sub
 
     <Fact>
-    Public Sub The_default_currency_reaches_Module1_and_moves_to_a_new_default()
+    Public Sub The_default_currency_reaches_Module1_moves_to_a_new_default_and_a_picked_currency_is_deleted()
         Ui.Run(Sub()
-                   Using company As New TestCompany, boxes As New Dialogs("OK")
+                   Using company As New TestCompany
                        Dim f As Frm_Currency_Creation = Program.Forms.Frm_Currency_Creation
-                       f.Show()
-                       For Each name As String In {"USD", "EUR"}
-                           f.CMd_add.PerformClick()
-                           f.txt_currency.Text = name
-                           f.CheckBox1.Checked = True
-                           f.CMD_Save.PerformClick()
-                           Assert.Equal(name, Module1.default_currency)
-                       Next
+                       Using boxes As New Dialogs("OK")
+                           f.Show()
+                           For Each name As String In {"USD", "EUR"}
+                               f.CMd_add.PerformClick()
+                               f.txt_currency.Text = name
+                               f.CheckBox1.Checked = True
+                               f.CMD_Save.PerformClick()
+                               Assert.Equal(name, Module1.default_currency)
+                           Next
+                       End Using
                        Dim list As ArrayList = Read_File("Currency_Creation.BIN")
                        Assert.Equal("0", CType(list(0), Frm_Currency_Creation.Contact).Default_currency)
                        Assert.Equal("1", CType(list(1), Frm_Currency_Creation.Contact).Default_currency)
                        Assert.Equal("Currency: EUR", Program.Forms.MDI.lbl_currency.Text)
+
+                       Using boxes As New Dialogs
+                           Delete_First_Listed(f.cmd_update, f.cmd_delete, f.Grid1, "Currency_Creation.BIN")
+                       End Using
+                       Assert.Equal("EUR", CType(Read_File("Currency_Creation.BIN")(0), Frm_Currency_Creation.Contact).Currency_name)
                    End Using
                End Sub)
     End Sub
@@ -124,6 +149,9 @@ Public Class MastersTests
                            f.CMD_Save.PerformClick()
                        Next
                        Assert.Contains("already Exist", boxes.Last)
+                       f.Cmd_Cancel.PerformClick()
+                       f.cmd_update.PerformClick()
+                       f.cmd_delete.PerformClick()
                        Dim items As ArrayList = Read_File("Item_Creation.BIN")
                        Assert.Equal(1, items.Count)
                        Assert.Equal("Blue", CType(items(0), Frm_Item_Creation.Contact).Colour)
@@ -157,6 +185,19 @@ Public Class MastersTests
                        Assert.Equal(8, f.PictureBox1.Image.Width)
                        Show_Item(f, 2)
                        Assert.Null(f.PictureBox1.Image)
+
+                       Show_Item(f, 1)
+                       f.Tab1.SelectedIndex = 1
+                       Using boxes As New Dialogs("No")
+                           f.Button2.PerformClick()
+                           Assert.Equal("Select Image of ITEM.", boxes.Texts(0))
+                           f.cmd_delete.PerformClick()
+                       End Using
+                       f.TXT_ITEM_NAME.Text = "Cap2"
+                       f.CMD_Save.PerformClick()
+                       Dim kept As Frm_Item_Creation.Contact = CType(Read_File("Item_Creation.BIN")(0), Frm_Item_Creation.Contact)
+                       Assert.Equal("Cap2", kept.Item_Name)
+                       Assert.Equal(cap, kept.Pic_Path)
 
                        Show_Item(f, 1)
                        f.Tab1.SelectedIndex = 1

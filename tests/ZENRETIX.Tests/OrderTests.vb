@@ -25,6 +25,28 @@ Public Class OrderTests
         Seed("Item_Creation.BIN", Item(1, "I1", "Shirt", 10), Item(2, "I2", "Cap", 2.5))
     End Sub
 
+    Private Shared Sub Seed_Config(ByVal record As Object)
+        Using fs As IO.FileStream = IO.File.Create(str_path & "\Company_Config.BIN")
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(fs, record)
+        End Using
+    End Sub
+
+    ' A type that has no place in Company_Config.BIN; Made tells whether a reader built one.
+    <Serializable()> Public Class Foreign_Record
+        Implements Runtime.Serialization.ISerializable
+        Public Shared Made As Boolean
+
+        Public Sub New()
+        End Sub
+
+        Protected Sub New(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext)
+            Made = True
+        End Sub
+
+        Public Sub GetObjectData(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext) Implements Runtime.Serialization.ISerializable.GetObjectData
+        End Sub
+    End Class
+
     Private Shared Function Lines_Of(ByVal order As Integer) As List(Of Frm_Order_Register.Contact_Master)
         Return Read_File("Order_Master.BIN").Cast(Of Frm_Order_Register.Contact_Master)().Where(Function(l) l.s_no = order).ToList()
     End Function
@@ -118,6 +140,10 @@ Public Class OrderTests
 
                        f.cmd_delete.PerformClick()
                        Assert.Empty(Read_File("Summery_Report.BIN"))
+
+                       Seed_Config(New Foreign_Record)
+                       Assert.ThrowsAny(Of Exception)(Sub() Preview_Pages(f.PreviewPrint.Document))
+                       Assert.False(Foreign_Record.Made)
                    End Using
                End Sub)
     End Sub
@@ -149,6 +175,29 @@ Public Class OrderTests
     End Sub
 
     <Fact>
+    Public Sub A_wrapping_item_name_gives_its_row_its_lines_on_the_invoice_and_the_sale_order_summary()
+        Ui.Run(Sub()
+                   Using company As New TestCompany, boxes As New Dialogs
+                       Seed_Masters(1000)
+                       Seed("Item_Creation.BIN", Item(1, "I1", "Shirt", 10), Item(2, "I2", "Cap", 2.5), Item(3, "I3", "Extra long woollen winter scarf with tassels and a pair of matching gloves", 5))
+                       Dim f As Frm_Order_Register = Enter_Order("P1", "PO-1", "I3", "1", "I1", "1", "I2", "1")
+                       f.cmd_print.PerformClick()
+                       f.ok.PerformClick()
+                       Dim rows As List(Of Integer) = Row_Tops(Preview_Pages(f.PreviewPrint.Document)(0).Image, 102, 143)
+                       Assert.Equal(3, rows.Count)
+                       Assert.True(rows(1) - rows(0) > rows(2) - rows(1))
+
+                       Dim r As Rpt_Invoice = Program.Forms.Rpt_Invoice
+                       r.Show()
+                       r.cmd_show.PerformClick()
+                       rows = Row_Tops(Preview_Pages(r.PrintTextControl)(0).Image, 102, 138)
+                       Assert.Equal(3, rows.Count)
+                       Assert.True(rows(1) - rows(0) > rows(2) - rows(1))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub A_credit_limit_too_small_refuses_the_invoice_and_no_line_or_print_refuses_the_print()
         Ui.Run(Sub()
                    Using company As New TestCompany, boxes As New Dialogs
@@ -164,6 +213,21 @@ Public Class OrderTests
                        f.cmd_print.PerformClick()
                        Assert.Contains("at least one item", boxes.Last)
                        Assert.False(f.Group_Print.Visible)
+
+                       ' P1's limit is not lent to P9, which the party list lacks, nor is an emptied
+                       ' party list taken for a failure.
+                       For Each party As String In {"P1", "P9"}
+                           f = Enter_Order(party, "", "I2", "1")
+                           f.cmd_print.PerformClick()
+                           f.ok.PerformClick()
+                       Next
+                       Assert.Single(Read_File("Summery_Report.BIN"))
+                       Assert.Contains("Credit Limit Exceed", boxes.Last)
+                       IO.File.WriteAllText(str_path & "\Party_Creation.BIN", "")
+                       f = Enter_Order("P1", "", "I2", "1")
+                       f.cmd_print.PerformClick()
+                       f.ok.PerformClick()
+                       Assert.Contains("Credit Limit Exceed", boxes.Last)
                    End Using
                End Sub)
     End Sub

@@ -86,6 +86,16 @@ Public Class ReportsTests
                        Dim page As String = Printed_Text(r.PrintTextControl)
                        Assert.Contains("Test Company " & company.Id, page)
                        Assert.Contains("Shirt", page)
+                       r.Close()
+
+                       Seed("Item_Creation.BIN", Enumerable.Range(1, 80).Select(Function(i) CObj(Item(i, "C" & i, "Item" & i, i))).ToArray())
+                       r = Program.Forms.RPT_STOCK
+                       r.Show()
+                       r.cmd_show.PerformClick()
+                       r.cmd_print.PerformClick()
+                       Dim pages As System.Drawing.Printing.PreviewPageInfo() = Preview_Pages(r.PrintTextControl)
+                       Assert.Equal(2, pages.Length)
+                       Assert.Equal(80, pages.Sum(Function(p) Row_Tops(p.Image, 102, 138).Count))
                    End Using
                End Sub)
     End Sub

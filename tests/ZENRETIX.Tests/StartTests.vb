@@ -62,8 +62,16 @@ Public Class StartTests
                        Dim folder As String = Path.Combine(TestCompany.Folder, record.Folder_Name)
                        Assert.True(File.Exists(Path.Combine(folder, "Order_Master.BIN")))
                        Assert.True(New FileInfo(Path.Combine(folder, "Company_Config.BIN")).Length > 0)
+                       Assert.DoesNotContain("secret", File.ReadAllText(TestCompany.JmdPath))
 
-                       Assert.Contains("already exist", TestCompany.Create(company.Id, "Again").Last())
+                       Dim elsewhere As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), company.Id)).FullName
+                       Environment.CurrentDirectory = elsewhere
+                       Try
+                           Assert.Contains("already exist", TestCompany.Create(company.Id, "Again").Last())
+                       Finally
+                           Environment.CurrentDirectory = TestCompany.Folder
+                           Directory.Delete(elsewhere, True)
+                       End Try
                        Assert.Contains("successfully Created", TestCompany.Create(company.Id & "B", "Second Co").Last())
                        Using fs As FileStream = File.OpenRead(TestCompany.JmdPath)
                            list = CType(New BinaryFormatter().Deserialize(fs), ArrayList)
