@@ -271,7 +271,7 @@ Public Class frm_option
         Cust_Info = New Company_Record
         Cust_Info.s_no = current_com + 1
         Cust_Info.User_Name = txt_user.Text
-        Cust_Info.Password = IIf(txt_new.Text = currrent_pass, currrent_pass, Hash_Password(txt_new.Text))
+        Cust_Info.Password = If(txt_new.Text = currrent_pass, currrent_pass, Hash_Password(txt_new.Text))
         Cust_Info.Folder_Name = String_Folder
         Cust_Info.Company_Id = txt_company.Text
         Cust_Info.Company_name = txt_sales_message.Text

@@ -215,9 +215,10 @@ Public Module Pages
         picture.UnlockBits(data)
         Dim rules As New List(Of Integer), tops As New List(Of Integer)
         Dim inText As Boolean, lastRule As Integer = -2
+        Dim silver As Integer = System.Drawing.Color.Silver.ToArgb()
         For y As Integer = 0 To picture.Height - 1
             Dim line As Integer = y * picture.Width
-            If Enumerable.Range(line, picture.Width).Count(Function(i) pixels(i) = System.Drawing.Color.Silver.ToArgb()) > picture.Width \ 2 Then
+            If Enumerable.Range(line, picture.Width).Count(Function(i) pixels(i) = silver) > picture.Width \ 2 Then
                 If y <> lastRule + 1 Then rules.Add(y)
                 lastRule = y
                 Continue For
