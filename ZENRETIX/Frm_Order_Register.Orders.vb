@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Runtime.Serialization.Formatters.Binary
 
 'The order register's jobs: a new order, its parties and lines, totals, save, open, delete and
-'the print choices (the printing itself is in Frm_Order_Register.2.vb and .3.vb).
+'the print choices (the printing itself is in Frm_Order_Register.ChargesAndInvoice.vb and .PrintPage.vb).
 Partial Public Class Frm_Order_Register
     Dim Party_Target As TextBox
 
