@@ -1052,9 +1052,9 @@ namespace AxCTGRIDLib
         public event System.EventHandler ClickEvent
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.a += value; }
+            add { this.clickEvent += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.a -= value; }
+            remove { this.clickEvent -= value; }
         }
 
         /// <summary>
@@ -1063,9 +1063,9 @@ namespace AxCTGRIDLib
         public event System.EventHandler DblClick
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.b += value; }
+            add { this.dblClick += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.b -= value; }
+            remove { this.dblClick -= value; }
         }
 
         /// <summary>
@@ -1074,9 +1074,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_KeyDownEventHandler KeyDownEvent
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.c += value; }
+            add { this.keyDownEvent += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.c -= value; }
+            remove { this.keyDownEvent -= value; }
         }
 
         /// <summary>
@@ -1085,9 +1085,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_KeyPressEventHandler KeyPressEvent
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.d += value; }
+            add { this.keyPressEvent += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.d -= value; }
+            remove { this.keyPressEvent -= value; }
         }
 
         /// <summary>
@@ -1096,9 +1096,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_KeyUpEventHandler KeyUpEvent
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.f += value; }
+            add { this.keyUpEvent += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.f -= value; }
+            remove { this.keyUpEvent -= value; }
         }
 
         /// <summary>
@@ -1107,9 +1107,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_MouseDownEventHandler MouseDownEvent
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.g += value; }
+            add { this.mouseDownEvent += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.g -= value; }
+            remove { this.mouseDownEvent -= value; }
         }
 
         /// <summary>
@@ -1118,9 +1118,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_MouseMoveEventHandler MouseMoveEvent
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.h += value; }
+            add { this.mouseMoveEvent += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.h -= value; }
+            remove { this.mouseMoveEvent -= value; }
         }
 
         /// <summary>
@@ -1129,9 +1129,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_MouseUpEventHandler MouseUpEvent
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.i += value; }
+            add { this.mouseUpEvent += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.i -= value; }
+            remove { this.mouseUpEvent -= value; }
         }
 
         /// <summary>
@@ -1140,9 +1140,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_AfterCellEditEventHandler AfterCellEdit
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.j += value; }
+            add { this.afterCellEdit += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.j -= value; }
+            remove { this.afterCellEdit -= value; }
         }
 
         /// <summary>
@@ -1151,9 +1151,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_AfterCellExitEventHandler AfterCellExit
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.k += value; }
+            add { this.afterCellExit += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.k -= value; }
+            remove { this.afterCellExit -= value; }
         }
 
         /// <summary>
@@ -1162,9 +1162,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_AfterCellWriteEventHandler AfterCellWrite
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.l += value; }
+            add { this.afterCellWrite += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.l -= value; }
+            remove { this.afterCellWrite -= value; }
         }
 
         /// <summary>
@@ -1173,9 +1173,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_BeforeCellEditEventHandler BeforeCellEdit
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.m += value; }
+            add { this.beforeCellEdit += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.m -= value; }
+            remove { this.beforeCellEdit -= value; }
         }
 
         /// <summary>
@@ -1184,9 +1184,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_CellClickEventHandler CellClick
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.n += value; }
+            add { this.cellClick += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.n -= value; }
+            remove { this.cellClick -= value; }
         }
 
         /// <summary>
@@ -1195,9 +1195,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_CellDblClickEventHandler CellDblClick
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.o += value; }
+            add { this.cellDblClick += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.o -= value; }
+            remove { this.cellDblClick -= value; }
         }
 
         /// <summary>
@@ -1206,9 +1206,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_ChangeEventHandler Change
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.p += value; }
+            add { this.change += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.p -= value; }
+            remove { this.change -= value; }
         }
 
         /// <summary>
@@ -1217,9 +1217,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_CheckClickEventHandler CheckClick
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.q += value; }
+            add { this.checkClick += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.q -= value; }
+            remove { this.checkClick -= value; }
         }
 
         /// <summary>
@@ -1228,9 +1228,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_ColumnResizeEventHandler ColumnResize
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.r += value; }
+            add { this.columnResize += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.r -= value; }
+            remove { this.columnResize -= value; }
         }
 
         /// <summary>
@@ -1239,9 +1239,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_CtrlErrorEventHandler CtrlError
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.s += value; }
+            add { this.ctrlError += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.s -= value; }
+            remove { this.ctrlError -= value; }
         }
 
         /// <summary>
@@ -1250,9 +1250,9 @@ namespace AxCTGRIDLib
         public event System.EventHandler FirstDraw
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.t += value; }
+            add { this.firstDraw += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.t -= value; }
+            remove { this.firstDraw -= value; }
         }
 
         /// <summary>
@@ -1261,9 +1261,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_HeaderClickEventHandler HeaderClick
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.u += value; }
+            add { this.headerClick += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.u -= value; }
+            remove { this.headerClick -= value; }
         }
 
         /// <summary>
@@ -1272,9 +1272,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_HeaderDblClickEventHandler HeaderDblClick
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.v += value; }
+            add { this.headerDblClick += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.v -= value; }
+            remove { this.headerDblClick -= value; }
         }
 
         /// <summary>
@@ -1287,11 +1287,11 @@ namespace AxCTGRIDLib
             // therefore runs one call at a time. These calls also wait on any other code that
             // locks the same instance.
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.w += value; }
+            add { this.rightClick += value; }
             // Uses the same lock as the add accessor, so an add and a remove on this control can
             // never interleave.
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.w -= value; }
+            remove { this.rightClick -= value; }
         }
 
         /// <summary>
@@ -1300,9 +1300,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_EditCompleteEventHandler EditComplete
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.z += value; }
+            add { this.editComplete += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.z -= value; }
+            remove { this.editComplete -= value; }
         }
 
         /// <summary>
@@ -1311,9 +1311,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_PreSortEventHandler PreSort
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.aa += value; }
+            add { this.preSort += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.aa -= value; }
+            remove { this.preSort -= value; }
         }
 
         /// <summary>
@@ -1322,9 +1322,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_ColumnSortedEventHandler ColumnSorted
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.ab += value; }
+            add { this.columnSorted += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.ab -= value; }
+            remove { this.columnSorted -= value; }
         }
 
         /// <summary>
@@ -1333,9 +1333,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_NullEntryEventHandler NullEntry
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.ac += value; }
+            add { this.nullEntry += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.ac -= value; }
+            remove { this.nullEntry -= value; }
         }
 
         /// <summary>
@@ -1344,9 +1344,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_SetTipsEventHandler SetTips
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.ad += value; }
+            add { this.setTips += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.ad -= value; }
+            remove { this.setTips -= value; }
         }
 
         /// <summary>
@@ -1355,9 +1355,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_CellOverEventHandler CellOver
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.ae += value; }
+            add { this.cellOver += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.ae -= value; }
+            remove { this.cellOver -= value; }
         }
 
         /// <summary>
@@ -1366,9 +1366,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_PrePrintEventHandler PrePrint
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.af += value; }
+            add { this.prePrint += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.af -= value; }
+            remove { this.prePrint -= value; }
         }
 
         /// <summary>
@@ -1377,9 +1377,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_VirtAddItemEventHandler VirtAddItem
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.ag += value; }
+            add { this.virtAddItem += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.ag -= value; }
+            remove { this.virtAddItem -= value; }
         }
 
         /// <summary>
@@ -1388,9 +1388,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_AppendedEventHandler Appended
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.ah += value; }
+            add { this.appended += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.ah -= value; }
+            remove { this.appended -= value; }
         }
 
         /// <summary>
@@ -1399,9 +1399,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_DeletedEventHandler Deleted
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.ai += value; }
+            add { this.deleted += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.ai -= value; }
+            remove { this.deleted -= value; }
         }
 
         /// <summary>
@@ -1410,9 +1410,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_CellKeyDownEventHandler CellKeyDown
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.aj += value; }
+            add { this.cellKeyDown += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.aj -= value; }
+            remove { this.cellKeyDown -= value; }
         }
 
         /// <summary>
@@ -1421,9 +1421,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_CellKeyUpEventHandler CellKeyUp
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.ak += value; }
+            add { this.cellKeyUp += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.ak -= value; }
+            remove { this.cellKeyUp -= value; }
         }
 
         /// <summary>
@@ -1432,9 +1432,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_CellKeyPressEventHandler CellKeyPress
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.al += value; }
+            add { this.cellKeyPress += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.al -= value; }
+            remove { this.cellKeyPress -= value; }
         }
 
         /// <summary>
@@ -1443,9 +1443,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_DBErrorEventHandler DBError
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.am += value; }
+            add { this.dbError += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.am -= value; }
+            remove { this.dbError -= value; }
         }
 
         /// <summary>
@@ -1454,9 +1454,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_ComboItemSelectedEventHandler ComboItemSelected
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.an += value; }
+            add { this.comboItemSelected += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.an -= value; }
+            remove { this.comboItemSelected -= value; }
         }
 
         /// <summary>
@@ -1465,9 +1465,9 @@ namespace AxCTGRIDLib
         public event _DctGridEvents_BeforeChangeEventHandler BeforeChange
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            add { this.ao += value; }
+            add { this.beforeChange += value; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            remove { this.ao -= value; }
+            remove { this.beforeChange -= value; }
         }
         #endregion
     }

@@ -181,348 +181,348 @@ namespace AxCTGRIDLib
     {
       // Checking for null skips the call when no handler is subscribed. Each Raise method below
       // follows the same pattern with its own delegate field.
-      if ((this.a != null))
+      if ((this.clickEvent != null))
       {
-        this.a(sender, e);
+        this.clickEvent(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnDblClick
     internal void RaiseOnDblClick(object sender, System.EventArgs e)
     {
-      if ((this.b != null))
+      if ((this.dblClick != null))
       {
-        this.b(sender, e);
+        this.dblClick(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnKeyDownEvent
     internal void RaiseOnKeyDownEvent(object sender, _DctGridEvents_KeyDownEvent e)
     {
-      if ((this.c != null))
+      if ((this.keyDownEvent != null))
       {
-        this.c(sender, e);
+        this.keyDownEvent(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnKeyPressEvent
     internal void RaiseOnKeyPressEvent(object sender, _DctGridEvents_KeyPressEvent e)
     {
-      if ((this.d != null))
+      if ((this.keyPressEvent != null))
       {
-        this.d(sender, e);
+        this.keyPressEvent(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnKeyUpEvent
     internal void RaiseOnKeyUpEvent(object sender, _DctGridEvents_KeyUpEvent e)
     {
-      if ((this.f != null))
+      if ((this.keyUpEvent != null))
       {
-        this.f(sender, e);
+        this.keyUpEvent(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnMouseDownEvent
     internal void RaiseOnMouseDownEvent(object sender, _DctGridEvents_MouseDownEvent e)
     {
-      if ((this.g != null))
+      if ((this.mouseDownEvent != null))
       {
-        this.g(sender, e);
+        this.mouseDownEvent(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnMouseMoveEvent
     internal void RaiseOnMouseMoveEvent(object sender, _DctGridEvents_MouseMoveEvent e)
     {
-      if ((this.h != null))
+      if ((this.mouseMoveEvent != null))
       {
         // Mouse move fires often, so a handler subscribed here runs on every pointer movement over
         // the grid.
-        this.h(sender, e);
+        this.mouseMoveEvent(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnMouseUpEvent
     internal void RaiseOnMouseUpEvent(object sender, _DctGridEvents_MouseUpEvent e)
     {
-      if ((this.i != null))
+      if ((this.mouseUpEvent != null))
       {
-        this.i(sender, e);
+        this.mouseUpEvent(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnAfterCellEdit
     internal void RaiseOnAfterCellEdit(object sender, _DctGridEvents_AfterCellEditEvent e)
     {
-      if ((this.j != null))
+      if ((this.afterCellEdit != null))
       {
-        this.j(sender, e);
+        this.afterCellEdit(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnAfterCellExit
     internal void RaiseOnAfterCellExit(object sender, _DctGridEvents_AfterCellExitEvent e)
     {
-      if ((this.k != null))
+      if ((this.afterCellExit != null))
       {
-        this.k(sender, e);
+        this.afterCellExit(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnAfterCellWrite
     internal void RaiseOnAfterCellWrite(object sender, _DctGridEvents_AfterCellWriteEvent e)
     {
-      if ((this.l != null))
+      if ((this.afterCellWrite != null))
       {
-        this.l(sender, e);
+        this.afterCellWrite(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnBeforeCellEdit
     internal void RaiseOnBeforeCellEdit(object sender, _DctGridEvents_BeforeCellEditEvent e)
     {
-      if ((this.m != null))
+      if ((this.beforeCellEdit != null))
       {
-        this.m(sender, e);
+        this.beforeCellEdit(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnCellClick
     internal void RaiseOnCellClick(object sender, _DctGridEvents_CellClickEvent e)
     {
-      if ((this.n != null))
+      if ((this.cellClick != null))
       {
-        this.n(sender, e);
+        this.cellClick(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnCellDblClick
     internal void RaiseOnCellDblClick(object sender, _DctGridEvents_CellDblClickEvent e)
     {
-      if ((this.o != null))
+      if ((this.cellDblClick != null))
       {
-        this.o(sender, e);
+        this.cellDblClick(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnChange
     internal void RaiseOnChange(object sender, _DctGridEvents_ChangeEvent e)
     {
-      if ((this.p != null))
+      if ((this.change != null))
       {
-        this.p(sender, e);
+        this.change(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnCheckClick
     internal void RaiseOnCheckClick(object sender, _DctGridEvents_CheckClickEvent e)
     {
-      if ((this.q != null))
+      if ((this.checkClick != null))
       {
-        this.q(sender, e);
+        this.checkClick(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnColumnResize
     internal void RaiseOnColumnResize(object sender, _DctGridEvents_ColumnResizeEvent e)
     {
-      if ((this.r != null))
+      if ((this.columnResize != null))
       {
-        this.r(sender, e);
+        this.columnResize(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnCtrlError
     internal void RaiseOnCtrlError(object sender, _DctGridEvents_CtrlErrorEvent e)
     {
-      if ((this.s != null))
+      if ((this.ctrlError != null))
       {
         // The handler receives the control's raw error number and the affected row, and this
         // wrapper does not translate either one.
-        this.s(sender, e);
+        this.ctrlError(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnFirstDraw
     internal void RaiseOnFirstDraw(object sender, System.EventArgs e)
     {
-      if ((this.t != null))
+      if ((this.firstDraw != null))
       {
-        this.t(sender, e);
+        this.firstDraw(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnHeaderClick
     internal void RaiseOnHeaderClick(object sender, _DctGridEvents_HeaderClickEvent e)
     {
-      if ((this.u != null))
+      if ((this.headerClick != null))
       {
-        this.u(sender, e);
+        this.headerClick(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnHeaderDblClick
     internal void RaiseOnHeaderDblClick(object sender, _DctGridEvents_HeaderDblClickEvent e)
     {
-      if ((this.v != null))
+      if ((this.headerDblClick != null))
       {
-        this.v(sender, e);
+        this.headerDblClick(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnRightClick
     internal void RaiseOnRightClick(object sender, _DctGridEvents_RightClickEvent e)
     {
-      if ((this.w != null))
+      if ((this.rightClick != null))
       {
-        this.w(sender, e);
+        this.rightClick(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnEditComplete
     internal void RaiseOnEditComplete(object sender, _DctGridEvents_EditCompleteEvent e)
     {
-      if ((this.z != null))
+      if ((this.editComplete != null))
       {
-        this.z(sender, e);
+        this.editComplete(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnPreSort
     internal void RaiseOnPreSort(object sender, _DctGridEvents_PreSortEvent e)
     {
-      if ((this.aa != null))
+      if ((this.preSort != null))
       {
-        this.aa(sender, e);
+        this.preSort(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnColumnSorted
     internal void RaiseOnColumnSorted(object sender, _DctGridEvents_ColumnSortedEvent e)
     {
-      if ((this.ab != null))
+      if ((this.columnSorted != null))
       {
-        this.ab(sender, e);
+        this.columnSorted(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnNullEntry
     internal void RaiseOnNullEntry(object sender, _DctGridEvents_NullEntryEvent e)
     {
-      if ((this.ac != null))
+      if ((this.nullEntry != null))
       {
-        this.ac(sender, e);
+        this.nullEntry(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnSetTips
     internal void RaiseOnSetTips(object sender, _DctGridEvents_SetTipsEvent e)
     {
-      if ((this.ad != null))
+      if ((this.setTips != null))
       {
-        this.ad(sender, e);
+        this.setTips(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnCellOver
     internal void RaiseOnCellOver(object sender, _DctGridEvents_CellOverEvent e)
     {
-      if ((this.ae != null))
+      if ((this.cellOver != null))
       {
-        this.ae(sender, e);
+        this.cellOver(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnPrePrint
     internal void RaiseOnPrePrint(object sender, _DctGridEvents_PrePrintEvent e)
     {
-      if ((this.af != null))
+      if ((this.prePrint != null))
       {
-        this.af(sender, e);
+        this.prePrint(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnVirtAddItem
     internal void RaiseOnVirtAddItem(object sender, _DctGridEvents_VirtAddItemEvent e)
     {
-      if ((this.ag != null))
+      if ((this.virtAddItem != null))
       {
-        this.ag(sender, e);
+        this.virtAddItem(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnAppended
     internal void RaiseOnAppended(object sender, _DctGridEvents_AppendedEvent e)
     {
-      if ((this.ah != null))
+      if ((this.appended != null))
       {
-        this.ah(sender, e);
+        this.appended(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnDeleted
     internal void RaiseOnDeleted(object sender, _DctGridEvents_DeletedEvent e)
     {
-      if ((this.ai != null))
+      if ((this.deleted != null))
       {
-        this.ai(sender, e);
+        this.deleted(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnCellKeyDown
     internal void RaiseOnCellKeyDown(object sender, _DctGridEvents_CellKeyDownEvent e)
     {
-      if ((this.aj != null))
+      if ((this.cellKeyDown != null))
       {
-        this.aj(sender, e);
+        this.cellKeyDown(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnCellKeyUp
     internal void RaiseOnCellKeyUp(object sender, _DctGridEvents_CellKeyUpEvent e)
     {
-      if ((this.ak != null))
+      if ((this.cellKeyUp != null))
       {
-        this.ak(sender, e);
+        this.cellKeyUp(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnCellKeyPress
     internal void RaiseOnCellKeyPress(object sender, _DctGridEvents_CellKeyPressEvent e)
     {
-      if ((this.al != null))
+      if ((this.cellKeyPress != null))
       {
-        this.al(sender, e);
+        this.cellKeyPress(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnDBError
     internal void RaiseOnDBError(object sender, _DctGridEvents_DBErrorEvent e)
     {
-      if ((this.am != null))
+      if ((this.dbError != null))
       {
         // The ADODB error collection is passed on as the live COM object. Handlers read it during
         // the call.
-        this.am(sender, e);
+        this.dbError(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnComboItemSelected
     internal void RaiseOnComboItemSelected(object sender, _DctGridEvents_ComboItemSelectedEvent e)
     {
-      if ((this.an != null))
+      if ((this.comboItemSelected != null))
       {
-        this.an(sender, e);
+        this.comboItemSelected(sender, e);
       }
     }
 
     // Code added to expose event RaiseOnBeforeChange
     internal void RaiseOnBeforeChange(object sender, _DctGridEvents_BeforeChangeEvent e)
     {
-      if ((this.ao != null))
+      if ((this.beforeChange != null))
       {
-        this.ao(sender, e);
+        this.beforeChange(sender, e);
       }
     }
   }

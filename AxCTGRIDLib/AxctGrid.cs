@@ -21,81 +21,81 @@ namespace AxCTGRIDLib
         
         private System.Windows.Forms.AxHost.ConnectionPointCookie cookie;
         
-        private System.EventHandler a;
+        private System.EventHandler clickEvent;
         
-        private System.EventHandler b;
+        private System.EventHandler dblClick;
         
-        private _DctGridEvents_KeyDownEventHandler c;
+        private _DctGridEvents_KeyDownEventHandler keyDownEvent;
         
-        private _DctGridEvents_KeyPressEventHandler d;
+        private _DctGridEvents_KeyPressEventHandler keyPressEvent;
 
-        private _DctGridEvents_KeyUpEventHandler f;
+        private _DctGridEvents_KeyUpEventHandler keyUpEvent;
 
-        private _DctGridEvents_MouseDownEventHandler g;
+        private _DctGridEvents_MouseDownEventHandler mouseDownEvent;
 
-        private _DctGridEvents_MouseMoveEventHandler h;
+        private _DctGridEvents_MouseMoveEventHandler mouseMoveEvent;
 
-        private _DctGridEvents_MouseUpEventHandler i;
+        private _DctGridEvents_MouseUpEventHandler mouseUpEvent;
 
-        private _DctGridEvents_AfterCellEditEventHandler j;
+        private _DctGridEvents_AfterCellEditEventHandler afterCellEdit;
 
-        private _DctGridEvents_AfterCellExitEventHandler k;
+        private _DctGridEvents_AfterCellExitEventHandler afterCellExit;
 
-        private _DctGridEvents_AfterCellWriteEventHandler l;
+        private _DctGridEvents_AfterCellWriteEventHandler afterCellWrite;
 
-        private _DctGridEvents_BeforeCellEditEventHandler m;
+        private _DctGridEvents_BeforeCellEditEventHandler beforeCellEdit;
 
-        private _DctGridEvents_CellClickEventHandler n;
+        private _DctGridEvents_CellClickEventHandler cellClick;
 
-        private _DctGridEvents_CellDblClickEventHandler o;
+        private _DctGridEvents_CellDblClickEventHandler cellDblClick;
 
-        private _DctGridEvents_ChangeEventHandler p;
+        private _DctGridEvents_ChangeEventHandler change;
 
-        private _DctGridEvents_CheckClickEventHandler q;
+        private _DctGridEvents_CheckClickEventHandler checkClick;
 
-        private _DctGridEvents_ColumnResizeEventHandler r;
+        private _DctGridEvents_ColumnResizeEventHandler columnResize;
 
-        private _DctGridEvents_CtrlErrorEventHandler s;
+        private _DctGridEvents_CtrlErrorEventHandler ctrlError;
 
-        private System.EventHandler t;
+        private System.EventHandler firstDraw;
 
-        private _DctGridEvents_HeaderClickEventHandler u;
+        private _DctGridEvents_HeaderClickEventHandler headerClick;
 
-        private _DctGridEvents_HeaderDblClickEventHandler v;
+        private _DctGridEvents_HeaderDblClickEventHandler headerDblClick;
 
-        private _DctGridEvents_RightClickEventHandler w;
+        private _DctGridEvents_RightClickEventHandler rightClick;
 
-        private _DctGridEvents_EditCompleteEventHandler z;
+        private _DctGridEvents_EditCompleteEventHandler editComplete;
 
-        private _DctGridEvents_PreSortEventHandler aa;
+        private _DctGridEvents_PreSortEventHandler preSort;
 
-        private _DctGridEvents_ColumnSortedEventHandler ab;
+        private _DctGridEvents_ColumnSortedEventHandler columnSorted;
 
-        private _DctGridEvents_NullEntryEventHandler ac;
+        private _DctGridEvents_NullEntryEventHandler nullEntry;
 
-        private _DctGridEvents_SetTipsEventHandler ad;
+        private _DctGridEvents_SetTipsEventHandler setTips;
 
-        private _DctGridEvents_CellOverEventHandler ae;
+        private _DctGridEvents_CellOverEventHandler cellOver;
 
-        private _DctGridEvents_PrePrintEventHandler af;
+        private _DctGridEvents_PrePrintEventHandler prePrint;
 
-        private _DctGridEvents_VirtAddItemEventHandler ag;
+        private _DctGridEvents_VirtAddItemEventHandler virtAddItem;
 
-        private _DctGridEvents_AppendedEventHandler ah;
+        private _DctGridEvents_AppendedEventHandler appended;
 
-        private _DctGridEvents_DeletedEventHandler ai;
+        private _DctGridEvents_DeletedEventHandler deleted;
         
-        private _DctGridEvents_CellKeyDownEventHandler aj;
+        private _DctGridEvents_CellKeyDownEventHandler cellKeyDown;
 
-        private _DctGridEvents_CellKeyUpEventHandler ak;
+        private _DctGridEvents_CellKeyUpEventHandler cellKeyUp;
 
-        private _DctGridEvents_CellKeyPressEventHandler al;
+        private _DctGridEvents_CellKeyPressEventHandler cellKeyPress;
 
-        private _DctGridEvents_DBErrorEventHandler am;
+        private _DctGridEvents_DBErrorEventHandler dbError;
 
-        private _DctGridEvents_ComboItemSelectedEventHandler an;
+        private _DctGridEvents_ComboItemSelectedEventHandler comboItemSelected;
 
-        private _DctGridEvents_BeforeChangeEventHandler ao;
+        private _DctGridEvents_BeforeChangeEventHandler beforeChange;
 
         /// <summary>
         /// The CLSID string here must match the ClsidAttribute on the class. AxHost uses it to
