@@ -24,8 +24,7 @@ namespace AxCTGRIDLib {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ColumnCheckType", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // The returned short is handed back untouched, with no range check on this side.
-            short retVal =  this.ocx.get_ColumnCheckType(nColumn);
-            return retVal;
+            return this.ocx.get_ColumnCheckType(nColumn);
         }
         
         public virtual void set_ColumnCheckType(short nColumn, short param0) {
@@ -46,8 +45,7 @@ namespace AxCTGRIDLib {
             }
             // The date comes back already marshalled to System.DateTime and is returned as is. No
             // time zone or kind adjustment is made here.
-            System.DateTime retVal =  this.ocx.get_CellDate(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellDate(nIndex, nColumn);
         }
         
         public virtual void set_CellDate(int nIndex, short nColumn, System.DateTime param0) {
@@ -65,8 +63,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellTime", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal =  this.ocx.get_CellTime(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellTime(nIndex, nColumn);
         }
         
         public virtual void set_CellTime(int nIndex, short nColumn, int param0) {
@@ -80,8 +77,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ComboSort", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal =  this.ocx.get_ComboSort(nIndex);
-            return retVal;
+            return this.ocx.get_ComboSort(nIndex);
         }
         
         /// <summary>
@@ -98,8 +94,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ComboAutoSwap", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal =  this.ocx.get_ComboAutoSwap(nIndex);
-            return retVal;
+            return this.ocx.get_ComboAutoSwap(nIndex);
         }
         
         public virtual void set_ComboAutoSwap(short nIndex, bool param0) {
@@ -117,8 +112,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ItemAppended", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal =  this.ocx.get_ItemAppended(nIndex);
-            return retVal;
+            return this.ocx.get_ItemAppended(nIndex);
         }
         
         public virtual void set_ItemAppended(int nIndex, bool param0) {
@@ -132,13 +126,10 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ListImage", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The control hands back an OLE picture, which is cast to StdPicture before
-            // conversion. That cast is a COM interface query, and it throws InvalidCastException
-            // if the returned object does not support it.
-            stdole.StdPicture retVal =  ((stdole.StdPicture)(this.ocx.get_ListImage(nIndex)));
-            // This converts the OLE picture into a managed Image. The returned Image is a separate
-            // managed object from the picture the control holds.
-            return (System.Drawing.Image)(System.Windows.Forms.AxHost.GetPictureFromIPicture(retVal));
+            // The control hands back an OLE picture (StdPicture), converted here into a managed
+            // Image. The returned Image is a separate managed object from the picture the control
+            // holds.
+            return System.Windows.Forms.AxHost.GetPictureFromIPicture(this.ocx.get_ListImage(nIndex));
         }
         
         public virtual void set_ListImage(short nIndex, System.Drawing.Image param0) {
@@ -147,8 +138,7 @@ namespace AxCTGRIDLib {
             }
             // The managed Image is turned into an OLE picture before the call, so the control
             // receives a COM picture object and never the Image itself.
-            stdole.StdPicture paramTemp0 = ((stdole.StdPicture)(System.Windows.Forms.AxHost.GetIPictureFromPicture(param0)));
-            this.ocx.set_ListImage(nIndex, paramTemp0);
+            this.ocx.set_ListImage(nIndex, ((stdole.StdPicture)(System.Windows.Forms.AxHost.GetIPictureFromPicture(param0))));
         }
         
         /// <summary>
@@ -158,8 +148,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ComboDataMask", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal =  this.ocx.get_ComboDataMask(nIndex);
-            return retVal;
+            return this.ocx.get_ComboDataMask(nIndex);
         }
         
         public virtual void set_ComboDataMask(short nIndex, string param0) {
@@ -177,8 +166,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ColumnDateType", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_ColumnDateType(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnDateType(nIndex);
         }
         
         public virtual void set_ColumnDateType(short nIndex, short param0) {
@@ -192,8 +180,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ColumnTimeType", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_ColumnTimeType(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnTimeType(nIndex);
         }
         
         public virtual void set_ColumnTimeType(short nIndex, short param0) {
@@ -207,8 +194,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ColumnNumericType", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_ColumnNumericType(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnNumericType(nIndex);
         }
         
         public virtual void set_ColumnNumericType(short nIndex, short param0) {
@@ -222,16 +208,14 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ColumnCurrencyType", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_ColumnCurrencyType(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnCurrencyType(nIndex);
         }
         
         public virtual short get_StyleAlignment(short nIndex) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleAlignment", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_StyleAlignment(nIndex);
-            return retVal;
+            return this.ocx.get_StyleAlignment(nIndex);
         }
         
         public virtual void set_StyleAlignment(short nIndex, short param0) {
@@ -249,8 +233,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleReadOnly", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_StyleReadOnly(nIndex);
-            return retVal;
+            return this.ocx.get_StyleReadOnly(nIndex);
         }
         
         public virtual void set_StyleReadOnly(short nIndex, short param0) {
@@ -267,12 +250,11 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleBackColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_StyleBackColor(nIndex);
             // The control reports colours as OLE_COLOR values laid out as 0x00BBGGRR. So
             // 0x000000FF converts to pure red and 0x00FF0000 to pure blue. A value whose high byte
             // is 0x80 names a system colour, and the conversion yields the matching system Color
             // rather than fixed RGB.
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_StyleBackColor(nIndex));
         }
         
         /// <summary>
@@ -296,8 +278,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleLineTop", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_StyleLineTop(nIndex);
-            return retVal;
+            return this.ocx.get_StyleLineTop(nIndex);
         }
         
         public virtual void set_StyleLineTop(short nIndex, short param0) {
@@ -311,8 +292,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleLineBottom", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_StyleLineBottom(nIndex);
-            return retVal;
+            return this.ocx.get_StyleLineBottom(nIndex);
         }
         
         public virtual void set_StyleLineBottom(short nIndex, short param0) {
@@ -326,8 +306,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleLineLeft", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_StyleLineLeft(nIndex);
-            return retVal;
+            return this.ocx.get_StyleLineLeft(nIndex);
         }
         
         public virtual void set_StyleLineLeft(short nIndex, short param0) {
@@ -341,8 +320,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleLineRight", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_StyleLineRight(nIndex);
-            return retVal;
+            return this.ocx.get_StyleLineRight(nIndex);
         }
         
         public virtual void set_StyleLineRight(short nIndex, short param0) {
@@ -356,8 +334,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleColorTop", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_StyleColorTop(nIndex);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_StyleColorTop(nIndex));
         }
         
         /// <summary>
@@ -376,8 +353,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleColorBottom", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_StyleColorBottom(nIndex);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_StyleColorBottom(nIndex));
         }
         
         /// <summary>
@@ -395,8 +371,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleColorLeft", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_StyleColorLeft(nIndex);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_StyleColorLeft(nIndex));
         }
         
         /// <summary>
@@ -414,8 +389,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleColorRight", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_StyleColorRight(nIndex);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_StyleColorRight(nIndex));
         }
         
         /// <summary>
@@ -433,8 +407,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleForeColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_StyleForeColor(nIndex);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_StyleForeColor(nIndex));
         }
         
         /// <summary>
@@ -452,8 +425,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleFontIndex", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_StyleFontIndex(nIndex);
-            return retVal;
+            return this.ocx.get_StyleFontIndex(nIndex);
         }
         
         public virtual void set_StyleFontIndex(short nIndex, short param0) {
@@ -467,8 +439,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleDescription", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal =  this.ocx.get_StyleDescription(nIndex);
-            return retVal;
+            return this.ocx.get_StyleDescription(nIndex);
         }
         
         /// <summary>
@@ -488,8 +459,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ColumnAllowNulls", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal =  this.ocx.get_ColumnAllowNulls(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnAllowNulls(nIndex);
         }
         
         public virtual void set_ColumnAllowNulls(short nIndex, bool param0) {
@@ -507,8 +477,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ColumnStyle", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_ColumnStyle(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnStyle(nIndex);
         }
         
         public virtual void set_ColumnStyle(short nIndex, short param0) {
@@ -526,32 +495,28 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellLineTop", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_CellLineTop(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellLineTop(nIndex, nColumn);
         }
         
         public virtual short get_CellLineBottom(int nIndex, short nColumn) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellLineBottom", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_CellLineBottom(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellLineBottom(nIndex, nColumn);
         }
         
         public virtual short get_CellLineLeft(int nIndex, short nColumn) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellLineLeft", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_CellLineLeft(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellLineLeft(nIndex, nColumn);
         }
         
         public virtual short get_CellLineRight(int nIndex, short nColumn) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellLineRight", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_CellLineRight(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellLineRight(nIndex, nColumn);
         }
         
         /// <summary>
@@ -561,64 +526,56 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellColorTop", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_CellColorTop(nIndex, nColumn);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_CellColorTop(nIndex, nColumn));
         }
         
         public virtual System.Drawing.Color get_CellColorBottom(int nIndex, short nColumn) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellColorBottom", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_CellColorBottom(nIndex, nColumn);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_CellColorBottom(nIndex, nColumn));
         }
         
         public virtual System.Drawing.Color get_CellColorLeft(int nIndex, short nColumn) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellColorLeft", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_CellColorLeft(nIndex, nColumn);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_CellColorLeft(nIndex, nColumn));
         }
         
         public virtual System.Drawing.Color get_CellColorRight(int nIndex, short nColumn) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellColorRight", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_CellColorRight(nIndex, nColumn);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_CellColorRight(nIndex, nColumn));
         }
         
         public virtual System.Drawing.Color get_CellBackColor(int nIndex, short nColumn) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellBackColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_CellBackColor(nIndex, nColumn);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_CellBackColor(nIndex, nColumn));
         }
         
         public virtual System.Drawing.Color get_CellForeColor(int nIndex, short nColumn) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellForeColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint retVal =  this.ocx.get_CellForeColor(nIndex, nColumn);
-            return (System.Drawing.Color)(System.Windows.Forms.AxHost.GetColorFromOleColor(retVal));
+            return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.get_CellForeColor(nIndex, nColumn));
         }
         
         public virtual short get_CellAlignment(int nIndex, short nColumn) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellAlignment", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_CellAlignment(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellAlignment(nIndex, nColumn);
         }
         
         public virtual bool get_CellReadOnly(int nIndex, short nColumn) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellReadOnly", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal =  this.ocx.get_CellReadOnly(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellReadOnly(nIndex, nColumn);
         }
         
         /// <summary>
@@ -628,8 +585,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_StyleBorderPriority", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal =  this.ocx.get_StyleBorderPriority(nIndex);
-            return retVal;
+            return this.ocx.get_StyleBorderPriority(nIndex);
         }
         
         public virtual void set_StyleBorderPriority(short nIndex, bool param0) {
@@ -646,8 +602,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellStyle", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_CellStyle(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellStyle(nIndex, nColumn);
         }
         
         /// <summary>
@@ -665,10 +620,9 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellValue", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The cast pins the wrapper's return type to double. set_CellValue likewise passes a
+            // The double comes back as the control gives it. set_CellValue likewise passes a
             // double straight through, so no rounding or scaling happens on this side.
-            double retVal =  ((double)(this.ocx.get_CellValue(nIndex, nColumn)));
-            return retVal;
+            return this.ocx.get_CellValue(nIndex, nColumn);
         }
         
         public virtual void set_CellValue(int nIndex, short nColumn, double param0) {
@@ -686,8 +640,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ItemCargo", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal =  this.ocx.get_ItemCargo(nIndex);
-            return retVal;
+            return this.ocx.get_ItemCargo(nIndex);
         }
         
         public virtual void set_ItemCargo(int nIndex, string param0) {
@@ -704,8 +657,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ItemData", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal =  this.ocx.get_ItemData(nIndex);
-            return retVal;
+            return this.ocx.get_ItemData(nIndex);
         }
         
         public virtual void set_ItemData(int nIndex, int param0) {
@@ -722,8 +674,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ItemSelect", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal =  this.ocx.get_ItemSelect(nIndex);
-            return retVal;
+            return this.ocx.get_ItemSelect(nIndex);
         }
         
         /// <summary>
@@ -744,8 +695,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_CellDisplayText", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal =  this.ocx.get_CellDisplayText(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellDisplayText(nIndex, nColumn);
         }
         
         /// <summary>
@@ -755,8 +705,7 @@ namespace AxCTGRIDLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_ComboMaxItems", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal =  this.ocx.get_ComboMaxItems(nIndex);
-            return retVal;
+            return this.ocx.get_ComboMaxItems(nIndex);
         }
         
         public virtual void set_ComboMaxItems(short nIndex, short param0) {

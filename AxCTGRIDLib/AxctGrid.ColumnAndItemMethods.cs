@@ -25,8 +25,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboSaveItems", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ComboSaveItems(nIndex);
-            return retVal;
+            return this.ocx.get_ComboSaveItems(nIndex);
         }
         
         /// <summary>
@@ -47,8 +46,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboColumns", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ComboColumns(nIndex);
-            return retVal;
+            return this.ocx.get_ComboColumns(nIndex);
         }
         
         /// <summary>
@@ -74,8 +72,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ColumnAvgRange", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            double retVal = ((double)(this.ocx.ColumnAvgRange(nColumn, nStart, nEnd)));
-            return retVal;
+            return this.ocx.ColumnAvgRange(nColumn, nStart, nEnd);
         }
         
         /// <summary>
@@ -100,8 +97,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("PrintGrid", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.PrintGrid();
-            return retVal;
+            return this.ocx.PrintGrid();
         }
         
         public virtual bool Append()
@@ -110,8 +106,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("Append", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Append();
-            return retVal;
+            return this.ocx.Append();
         }
         
         public virtual bool Edit()
@@ -120,8 +115,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("Edit", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.Edit();
-            return retVal;
+            return this.ocx.Edit();
         }
         
         public virtual bool SortNewColumn(Int16 nColumn)
@@ -130,8 +124,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("SortNewColumn", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.SortNewColumn(nColumn);
-            return retVal;
+            return this.ocx.SortNewColumn(nColumn);
         }
         
         /// <summary>
@@ -143,8 +136,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("RemoveSelected", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int32 retVal = this.ocx.RemoveSelected();
-            return retVal;
+            return this.ocx.RemoveSelected();
         }
         
         public virtual bool RemoveStyle(Int16 nIndex)
@@ -153,8 +145,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("RemoveStyle", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.RemoveStyle(nIndex);
-            return retVal;
+            return this.ocx.RemoveStyle(nIndex);
         }
         
         public virtual bool RemoveImage(Int16 nIndex)
@@ -163,8 +154,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("RemoveImage", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.RemoveImage(nIndex);
-            return retVal;
+            return this.ocx.RemoveImage(nIndex);
         }
         
         public virtual void RemoveAppended()
@@ -182,8 +172,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("RemoveCombo", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.RemoveCombo(nIndex);
-            return retVal;
+            return this.ocx.RemoveCombo(nIndex);
         }
         
         /// <summary>
@@ -195,8 +184,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("RemoveComboItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.RemoveComboItem(nCombo, nIndex);
-            return retVal;
+            return this.ocx.RemoveComboItem(nCombo, nIndex);
         }
         
         /// <summary>
@@ -209,8 +197,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ComboCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.ComboCount();
-            return retVal;
+            return this.ocx.ComboCount();
         }
         
         /// <summary>
@@ -222,8 +209,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("StyleCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.StyleCount();
-            return retVal;
+            return this.ocx.StyleCount();
         }
         
         public virtual bool ClearComboItems(Int16 nCombo)
@@ -232,8 +218,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ClearComboItems", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.ClearComboItems(nCombo);
-            return retVal;
+            return this.ocx.ClearComboItems(nCombo);
         }
         
         /// <summary>
@@ -247,8 +232,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ErrorCode", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.ErrorCode();
-            return retVal;
+            return this.ocx.ErrorCode();
         }
         
         /// <summary>
@@ -272,9 +256,7 @@ namespace AxCTGRIDLib
             // The ocx check runs before the Image is turned into an OLE picture, so no COM picture
             // is built for a call that would throw. The Int16 returned by the control comes back
             // unchanged.
-            stdole.StdPicture param0IPict = ((stdole.StdPicture)(GetIPictureFromPicture(picPicture)));
-            Int16 retVal = this.ocx.AddImage(param0IPict);
-            return retVal;
+            return this.ocx.AddImage(((stdole.StdPicture)(GetIPictureFromPicture(picPicture))));
         }
         
         public virtual Int32 TopRow()
@@ -283,8 +265,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("TopRow", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int32 retVal = this.ocx.TopRow();
-            return retVal;
+            return this.ocx.TopRow();
         }
         
         public virtual Int16 get_ColumnWidth(Int16 nIndex)
@@ -293,8 +274,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnWidth", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ColumnWidth(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnWidth(nIndex);
         }
         
         /// <summary>
@@ -316,8 +296,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnPictureAlign", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ColumnPictureAlign(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnPictureAlign(nIndex);
         }
         
         public virtual void set_ColumnPictureAlign(Int16 nIndex, Int16 param0)
@@ -335,8 +314,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnTextAlign", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ColumnTextAlign(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnTextAlign(nIndex);
         }
         
         public virtual void set_ColumnTextAlign(Int16 nIndex, Int16 param0)
@@ -354,8 +332,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnText", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.get_ColumnText(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnText(nIndex);
         }
         
         /// <summary>
@@ -376,8 +353,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnPicture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ColumnPicture(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnPicture(nIndex);
         }
         
         public virtual void set_ColumnPicture(Int16 nIndex, Int16 param0)
@@ -395,8 +371,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnDataType", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ColumnDataType(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnDataType(nIndex);
         }
         
         public virtual void set_ColumnDataType(Int16 nIndex, Int16 param0)
@@ -414,8 +389,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnLock", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.get_ColumnLock(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnLock(nIndex);
         }
         
         /// <summary>
@@ -436,8 +410,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnSortable", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.get_ColumnSortable(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnSortable(nIndex);
         }
         
         public virtual void set_ColumnSortable(Int16 nIndex, bool param0)
@@ -461,9 +434,7 @@ namespace AxCTGRIDLib
             // byte, and reading that back through this getter yields a Color again. A system
             // colour such as SystemColors.Window converts to 0x80000000 plus an index rather than
             // an RGB value.
-            uint pRetVal = this.ocx.get_ColumnBackColor(nIndex);
-            System.Drawing.Color retVal = GetColorFromOleColor(pRetVal);
-            return retVal;
+            return GetColorFromOleColor(this.ocx.get_ColumnBackColor(nIndex));
         }
         
         /// <summary>
@@ -485,9 +456,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnForeColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint pRetVal = this.ocx.get_ColumnForeColor(nIndex);
-            System.Drawing.Color retVal = GetColorFromOleColor(pRetVal);
-            return retVal;
+            return GetColorFromOleColor(this.ocx.get_ColumnForeColor(nIndex));
         }
         
         public virtual void set_ColumnForeColor(Int16 nIndex, uint param0)
@@ -505,8 +474,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnDisplayFormat", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ColumnDisplayFormat(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnDisplayFormat(nIndex);
         }
         
         public virtual void set_ColumnDisplayFormat(Int16 nIndex, Int16 param0)
@@ -524,8 +492,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnDisplayString", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.get_ColumnDisplayString(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnDisplayString(nIndex);
         }
         
         /// <summary>
@@ -546,8 +513,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnDisplayNumber", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ColumnDisplayNumber(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnDisplayNumber(nIndex);
         }
         
         public virtual void set_ColumnDisplayNumber(Int16 nIndex, Int16 param0)
@@ -569,9 +535,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ItemBackColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint pRetVal = this.ocx.get_ItemBackColor(nIndex);
-            System.Drawing.Color retVal = GetColorFromOleColor(pRetVal);
-            return retVal;
+            return GetColorFromOleColor(this.ocx.get_ItemBackColor(nIndex));
         }
         
         /// <summary>
@@ -592,9 +556,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ItemForeColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint pRetVal = this.ocx.get_ItemForeColor(nIndex);
-            System.Drawing.Color retVal = GetColorFromOleColor(pRetVal);
-            return retVal;
+            return GetColorFromOleColor(this.ocx.get_ItemForeColor(nIndex));
         }
         
         public virtual void set_ItemForeColor(Int32 nIndex, uint param0)
@@ -616,8 +578,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ItemFontBold", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ItemFontBold(nIndex);
-            return retVal;
+            return this.ocx.get_ItemFontBold(nIndex);
         }
         
         /// <summary>
@@ -642,8 +603,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_CellText", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.get_CellText(nIndex, nColumn);
-            return retVal;
+            return this.ocx.get_CellText(nIndex, nColumn);
         }
         
         /// <summary>
@@ -665,8 +625,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnDisplayNumber2", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ColumnDisplayNumber2(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnDisplayNumber2(nIndex);
         }
         
         public virtual void set_ColumnDisplayNumber2(Int16 nIndex, Int16 param0)
@@ -684,8 +643,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnNumWidth", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ColumnNumWidth(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnNumWidth(nIndex);
         }
         
         /// <summary>
@@ -706,8 +664,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnNumDecimals", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.get_ColumnNumDecimals(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnNumDecimals(nIndex);
         }
         
         /// <summary>
@@ -728,8 +685,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnColorNegatives", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.get_ColumnColorNegatives(nIndex);
-            return retVal;
+            return this.ocx.get_ColumnColorNegatives(nIndex);
         }
         
         public virtual void set_ColumnColorNegatives(Int16 nIndex, bool param0)
@@ -747,8 +703,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ItemText", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.get_ItemText(nIndex);
-            return retVal;
+            return this.ocx.get_ItemText(nIndex);
         }
         
         /// <summary>
@@ -773,8 +728,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("AddColumn", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.AddColumn(strCaption, nWidth);
-            return retVal;
+            return this.ocx.AddColumn(strCaption, nWidth);
         }
         
         public virtual bool ClearColumns()
@@ -783,8 +737,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ClearColumns", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.ClearColumns();
-            return retVal;
+            return this.ocx.ClearColumns();
         }
         
         /// <summary>
@@ -796,8 +749,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ColumnCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.ColumnCount();
-            return retVal;
+            return this.ocx.ColumnCount();
         }
         
         /// <summary>
@@ -810,8 +762,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("InsertColumn", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.InsertColumn(strCaption, nWidth, nIndex);
-            return retVal;
+            return this.ocx.InsertColumn(strCaption, nWidth, nIndex);
         }
         
         public virtual bool RemoveColumn(Int16 nIndex)
@@ -820,8 +771,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("RemoveColumn", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.RemoveColumn(nIndex);
-            return retVal;
+            return this.ocx.RemoveColumn(nIndex);
         }
         
         /// <summary>
@@ -833,8 +783,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("AddItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int32 retVal = this.ocx.AddItem(strText);
-            return retVal;
+            return this.ocx.AddItem(strText);
         }
         
         /// <summary>
@@ -846,8 +795,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ItemCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int32 retVal = this.ocx.ItemCount();
-            return retVal;
+            return this.ocx.ItemCount();
         }
         
         public virtual bool ClearItems()
@@ -856,8 +804,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ClearItems", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.ClearItems();
-            return retVal;
+            return this.ocx.ClearItems();
         }
         
         /// <summary>
@@ -870,8 +817,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("InsertItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int32 retVal = this.ocx.InsertItem(strCaption, nIndex);
-            return retVal;
+            return this.ocx.InsertItem(strCaption, nIndex);
         }
         
         public virtual bool RemoveItem(Int32 nIndex)
@@ -880,8 +826,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("RemoveItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.RemoveItem(nIndex);
-            return retVal;
+            return this.ocx.RemoveItem(nIndex);
         }
         
         public virtual void CancelEdit()
@@ -901,8 +846,7 @@ namespace AxCTGRIDLib
             }
             // The index is Int16 like every other column index, and the result is returned as a
             // double without rounding here.
-            double retVal = ((double)(this.ocx.ColumnSum(nIndex)));
-            return retVal;
+            return this.ocx.ColumnSum(nIndex);
         }
         
         /// <summary>
@@ -926,8 +870,7 @@ namespace AxCTGRIDLib
             // The Font is converted to an OLE font only after the ocx check. The arguments go font
             // first and row second, the reverse of the row-first order used by the cell and item
             // members.
-            stdole.StdFont param0IFont = ((stdole.StdFont)(GetIFontFromFont(fntFont)));
-            this.ocx.ItemFont(param0IFont, nIndex);
+            this.ocx.ItemFont(((stdole.StdFont)(GetIFontFromFont(fntFont))), nIndex);
         }
         
         /// <summary>
@@ -948,8 +891,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("EditCell", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.EditCell();
-            return retVal;
+            return this.ocx.EditCell();
         }
         
         public virtual Int16 AddStyle()
@@ -958,8 +900,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("AddStyle", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.AddStyle();
-            return retVal;
+            return this.ocx.AddStyle();
         }
         
         public virtual bool ClearStyles()
@@ -968,8 +909,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ClearStyles", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.ClearStyles();
-            return retVal;
+            return this.ocx.ClearStyles();
         }
         
         /// <summary>
@@ -981,8 +921,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ColumnAutoSize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.ColumnAutoSize(nColumn, bShrink);
-            return retVal;
+            return this.ocx.ColumnAutoSize(nColumn, bShrink);
         }
         
         public virtual Int16 AddCombo()
@@ -991,8 +930,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("AddCombo", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Int16 retVal = this.ocx.AddCombo();
-            return retVal;
+            return this.ocx.AddCombo();
         }
         
         public virtual bool ClearCombos()
@@ -1001,8 +939,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ClearCombos", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.ClearCombos();
-            return retVal;
+            return this.ocx.ClearCombos();
         }
     }
 }

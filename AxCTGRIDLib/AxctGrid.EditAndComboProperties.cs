@@ -245,7 +245,7 @@ namespace AxCTGRIDLib {
                 }
                 // Every read converts the control's picture again. Two reads need not return the
                 // same Image instance, so keep the reference you got if identity matters.
-                return ((System.Drawing.Image)(System.Windows.Forms.AxHost.GetPictureFromIPicture(this.ocx.PreColumnPicture)));
+                return System.Windows.Forms.AxHost.GetPictureFromIPicture(this.ocx.PreColumnPicture);
             }
             set {
                 if ((this.ocx == null)) {
@@ -358,7 +358,7 @@ namespace AxCTGRIDLib {
                 // System.Drawing.Font is immutable. To change the size or style, assign a new
                 // Font; nothing on a returned instance can be edited back into the control. Each
                 // read converts the control's font afresh.
-                return ((System.Drawing.Font)(System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.FontIndex1)));
+                return System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.FontIndex1);
             }
             set {
                 if ((this.ocx == null)) {
@@ -378,7 +378,7 @@ namespace AxCTGRIDLib {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FontIndex2", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Font)(System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.FontIndex2)));
+                return System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.FontIndex2);
             }
             set {
                 if ((this.ocx == null)) {
@@ -396,7 +396,7 @@ namespace AxCTGRIDLib {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FontIndex3", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Font)(System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.FontIndex3)));
+                return System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.FontIndex3);
             }
             set {
                 if ((this.ocx == null)) {
@@ -414,7 +414,7 @@ namespace AxCTGRIDLib {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FontIndex4", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Font)(System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.FontIndex4)));
+                return System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.FontIndex4);
             }
             set {
                 if ((this.ocx == null)) {
@@ -514,7 +514,7 @@ namespace AxCTGRIDLib {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ComboFont", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Font)(System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.ComboFont)));
+                return System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.ComboFont);
             }
             set {
                 if ((this.ocx == null)) {
@@ -532,7 +532,7 @@ namespace AxCTGRIDLib {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ComboHeaderFont", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Font)(System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.ComboHeaderFont)));
+                return System.Windows.Forms.AxHost.GetFontFromIFont(this.ocx.ComboHeaderFont);
             }
             set {
                 if ((this.ocx == null)) {

@@ -44,8 +44,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ItemDeleted", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool value = this.ocx.get_ItemDeleted(nIndex);
-            return value;
+            return this.ocx.get_ItemDeleted(nIndex);
         }
 
         /// <summary>
@@ -109,8 +108,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("FindText", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int result = this.ocx.FindText(strText, nIndex, nColumn, bSoftSeek, bMatchCase);
-            return result;
+            return this.ocx.FindText(strText, nIndex, nColumn, bSoftSeek, bMatchCase);
         }
 
         /// <summary>
@@ -124,8 +122,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnHeaderAlign", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short value = this.ocx.get_ColumnHeaderAlign(nIndex);
-            return value;
+            return this.ocx.get_ColumnHeaderAlign(nIndex);
         }
 
         /// <summary>
@@ -155,8 +152,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnKeyID", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int value = this.ocx.get_ColumnKeyID(nIndex);
-            return value;
+            return this.ocx.get_ColumnKeyID(nIndex);
         }
 
         /// <summary>
@@ -188,8 +184,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("FindColumnKeyID", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short value = this.ocx.FindColumnKeyID(nKeyID);
-            return value;
+            return this.ocx.FindColumnKeyID(nKeyID);
         }
 
         /// <summary>
@@ -286,8 +281,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboItemDataText", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string value = this.ocx.get_ComboItemDataText(nCombo, nIndex);
-            return value;
+            return this.ocx.get_ComboItemDataText(nCombo, nIndex);
         }
 
         /// <summary>
@@ -319,8 +313,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("DBUpdateBatch", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool value = this.ocx.DBUpdateBatch();
-            return value;
+            return this.ocx.DBUpdateBatch();
         }
 
         /// <summary>
@@ -335,8 +328,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("DBUpdate", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool value = this.ocx.DBUpdate();
-            return value;
+            return this.ocx.DBUpdate();
         }
 
         /// <summary>
@@ -351,8 +343,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("ItemModified", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool value = this.ocx.ItemModified();
-            return value;
+            return this.ocx.ItemModified();
         }
 
         /// <summary>
@@ -382,8 +373,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("DBFilter", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool value = this.ocx.DBFilter(strText);
-            return value;
+            return this.ocx.DBFilter(strText);
         }
 
         /// <summary>
@@ -423,8 +413,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboHeaderBorder", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short value = this.ocx.get_ComboHeaderBorder(nIndex);
-            return value;
+            return this.ocx.get_ComboHeaderBorder(nIndex);
         }
 
         /// <summary>
@@ -452,8 +441,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboAutoComplete", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool value = this.ocx.get_ComboAutoComplete(nIndex);
-            return value;
+            return this.ocx.get_ComboAutoComplete(nIndex);
         }
 
         /// <summary>
@@ -481,8 +469,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboDisplayHeader", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool value = this.ocx.get_ComboDisplayHeader(nIndex);
-            return value;
+            return this.ocx.get_ComboDisplayHeader(nIndex);
         }
 
         /// <summary>
@@ -513,8 +500,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboBackColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint color = this.ocx.get_ComboBackColor(nIndex);
-            return GetColorFromOleColor(color);
+            return GetColorFromOleColor(this.ocx.get_ComboBackColor(nIndex));
         }
 
         /// <summary>
@@ -547,8 +533,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboForeColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint color = this.ocx.get_ComboForeColor(nIndex);
-            return GetColorFromOleColor(color);
+            return GetColorFromOleColor(this.ocx.get_ComboForeColor(nIndex));
         }
 
         /// <summary>
@@ -580,8 +565,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboHeaderBackColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint color = this.ocx.get_ComboHeaderBackColor(nIndex);
-            return GetColorFromOleColor(color);
+            return GetColorFromOleColor(this.ocx.get_ComboHeaderBackColor(nIndex));
         }
 
         /// <summary>
@@ -612,8 +596,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboHeaderForeColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            uint color = this.ocx.get_ComboHeaderForeColor(nIndex);
-            return GetColorFromOleColor(color);
+            return GetColorFromOleColor(this.ocx.get_ComboHeaderForeColor(nIndex));
         }
 
         /// <summary>
@@ -644,8 +627,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboDataColumn", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short value = this.ocx.get_ComboDataColumn(nIndex);
-            return value;
+            return this.ocx.get_ComboDataColumn(nIndex);
         }
 
         /// <summary>
@@ -676,8 +658,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboHeaderCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string value = this.ocx.get_ComboHeaderCaption(nIndex, nColumn);
-            return value;
+            return this.ocx.get_ComboHeaderCaption(nIndex, nColumn);
         }
 
         /// <summary>
@@ -710,8 +691,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboHeaderWidth", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short value = this.ocx.get_ComboHeaderWidth(nIndex, nColumn);
-            return value;
+            return this.ocx.get_ComboHeaderWidth(nIndex, nColumn);
         }
 
         /// <summary>
@@ -744,8 +724,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnComboType", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short value = this.ocx.get_ColumnComboType(nIndex);
-            return value;
+            return this.ocx.get_ColumnComboType(nIndex);
         }
 
         /// <summary>
@@ -775,8 +754,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnComboList", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short value = this.ocx.get_ColumnComboList(nIndex);
-            return value;
+            return this.ocx.get_ColumnComboList(nIndex);
         }
 
         /// <summary>
@@ -806,8 +784,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboAltColors", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool value = this.ocx.get_ComboAltColors(nIndex);
-            return value;
+            return this.ocx.get_ComboAltColors(nIndex);
         }
 
         /// <summary>
@@ -835,8 +812,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboVertLines", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool value = this.ocx.get_ComboVertLines(nIndex);
-            return value;
+            return this.ocx.get_ComboVertLines(nIndex);
         }
 
         /// <summary>
@@ -864,8 +840,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboHorzLines", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool value = this.ocx.get_ComboHorzLines(nIndex);
-            return value;
+            return this.ocx.get_ComboHorzLines(nIndex);
         }
 
         /// <summary>
@@ -896,8 +871,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboItemText", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string value = this.ocx.get_ComboItemText(nCombo, nIndex);
-            return value;
+            return this.ocx.get_ComboItemText(nCombo, nIndex);
         }
 
         /// <summary>
@@ -929,8 +903,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ComboItemPicture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short value = this.ocx.get_ComboItemPicture(nCombo, nIndex);
-            return value;
+            return this.ocx.get_ComboItemPicture(nCombo, nIndex);
         }
 
         /// <summary>
@@ -962,8 +935,7 @@ namespace AxCTGRIDLib
                 throw new AxHost.InvalidActiveXStateException("get_ColumnDropCalendar", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // nColumn is short, like the other column indexes in this class.
-            bool value = this.ocx.get_ColumnDropCalendar(nColumn);
-            return value;
+            return this.ocx.get_ColumnDropCalendar(nColumn);
         }
 
         /// <summary>
@@ -993,8 +965,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnDataMask", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string value = this.ocx.get_ColumnDataMask(nColumn);
-            return value;
+            return this.ocx.get_ColumnDataMask(nColumn);
         }
 
         /// <summary>
@@ -1024,8 +995,7 @@ namespace AxCTGRIDLib
             {
                 throw new AxHost.InvalidActiveXStateException("get_ColumnMaxChars", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short value = this.ocx.get_ColumnMaxChars(nColumn);
-            return value;
+            return this.ocx.get_ColumnMaxChars(nColumn);
         }
 
         /// <summary>

@@ -15,8 +15,7 @@ namespace AxCTGRIDLib
       }
       // Index and return values stay as short so they pass unchanged to the COM method's 16-bit
       // parameters; larger index values cannot be expressed here.
-      short _ret = this.ocx.AddComboItem(nIndex, strText);
-      return _ret;
+      return this.ocx.AddComboItem(nIndex, strText);
     }
 
     /// <summary>
@@ -29,8 +28,7 @@ namespace AxCTGRIDLib
       {
         throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ComboItemCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
       }
-      short _ret = this.ocx.ComboItemCount(nIndex);
-      return _ret;
+      return this.ocx.ComboItemCount(nIndex);
     }
 
     public virtual void CancelSort()
@@ -52,8 +50,7 @@ namespace AxCTGRIDLib
       {
         throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SortGrid", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
       }
-      bool _ret = this.ocx.SortGrid();
-      return _ret;
+      return this.ocx.SortGrid();
     }
 
     /// <summary>
@@ -66,10 +63,7 @@ namespace AxCTGRIDLib
       {
         throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ColumnSumRange", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
       }
-      // The explicit cast keeps the wrapper's double return type fixed even if the interop
-      // signature returns a wider or boxed numeric type.
-      double _ret = ((double)(this.ocx.ColumnSumRange(nColumn, nStart, nEnd)));
-      return _ret;
+      return this.ocx.ColumnSumRange(nColumn, nStart, nEnd);
     }
 
     public virtual double ColumnMax(short nColumn)
@@ -78,8 +72,7 @@ namespace AxCTGRIDLib
       {
         throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ColumnMax", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
       }
-      double _ret = ((double)(this.ocx.ColumnMax(nColumn)));
-      return _ret;
+      return this.ocx.ColumnMax(nColumn);
     }
 
     public virtual double ColumnMaxRange(short nColumn, int nStart, int nEnd)
@@ -88,8 +81,7 @@ namespace AxCTGRIDLib
       {
         throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ColumnMaxRange", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
       }
-      double _ret = ((double)(this.ocx.ColumnMaxRange(nColumn, nStart, nEnd)));
-      return _ret;
+      return this.ocx.ColumnMaxRange(nColumn, nStart, nEnd);
     }
 
     public virtual double ColumnMin(short nColumn)
@@ -98,8 +90,7 @@ namespace AxCTGRIDLib
       {
         throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ColumnMin", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
       }
-      double _ret = ((double)(this.ocx.ColumnMin(nColumn)));
-      return _ret;
+      return this.ocx.ColumnMin(nColumn);
     }
 
     public virtual double ColumnMinRange(short nColumn, int nStart, int nEnd)
@@ -108,8 +99,7 @@ namespace AxCTGRIDLib
       {
         throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ColumnMinRange", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
       }
-      double _ret = ((double)(this.ocx.ColumnMinRange(nColumn, nStart, nEnd)));
-      return _ret;
+      return this.ocx.ColumnMinRange(nColumn, nStart, nEnd);
     }
 
     /// <summary>
@@ -122,8 +112,7 @@ namespace AxCTGRIDLib
       {
         throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ColumnAvg", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
       }
-      double _ret = ((double)(this.ocx.ColumnAvg(nColumn)));
-      return _ret;
+      return this.ocx.ColumnAvg(nColumn);
     }
 
     // Code added to expose the sink 

@@ -5,15 +5,14 @@ namespace CTGRIDLib
     #region _DCTGrid
 
     /// <summary>
-    /// Binds to the grid control's dispatch interface. InterfaceType 2 is
-    /// ComInterfaceType.InterfaceIsIDispatch, so every call here goes through IDispatch::Invoke by
-    /// DispId. That makes the order of members in this file irrelevant; what has to match the
-    /// control is each DispId and the Guid. Casting the control object to this interface queries it
-    /// for this Guid, so a changed Guid makes the cast fail at run time, not at compile time.
-    /// TypeLibType 4112 is FDispatchable (0x1000) plus FHidden (0x10): object browsers leave the
-    /// interface out, but calls are not limited by it.
+    /// Binds to the grid control's dispatch interface. InterfaceIsIDispatch makes every call here
+    /// go through IDispatch::Invoke by DispId. That makes the order of members in this file
+    /// irrelevant; what has to match the control is each DispId and the Guid. Casting the control
+    /// object to this interface queries it for this Guid, so a changed Guid makes the cast fail at
+    /// run time, not at compile time. With FHidden among its type-library flags, object browsers
+    /// leave the interface out, but calls are not limited by it.
     /// </summary>
-    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("ABE627A1-EB82-499B-A686-377FF6AAA909"), System.Runtime.InteropServices.InterfaceType((short)2), System.Runtime.InteropServices.TypeLibType((short)4112)]
+    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("ABE627A1-EB82-499B-A686-377FF6AAA909"), System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch), System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public partial interface _DctGrid
     {
         /// <summary>
@@ -392,20 +391,20 @@ namespace CTGRIDLib
         void set_ColumnDisplayFormat(short nIndex, short p1);
 
         /// <summary>
-        /// TypeLibFunc 64 is FHidden: type-library browsers do not list this member, but calls to
+        /// FHidden: type-library browsers do not list this member, but calls to
         /// it work normally. The same flag is set on ColumnDisplayNumber and ColumnDisplayNumber2.
         /// </summary>
-        [System.Runtime.InteropServices.DispId(281), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc((short)64)]
+        [System.Runtime.InteropServices.DispId(281), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
         string get_ColumnDisplayString(short nIndex);
 
-        [System.Runtime.InteropServices.DispId(281), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc((short)64)]
+        [System.Runtime.InteropServices.DispId(281), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         void set_ColumnDisplayString(short nIndex, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string p1);
 
-        [System.Runtime.InteropServices.DispId(282), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc((short)64)]
+        [System.Runtime.InteropServices.DispId(282), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         short get_ColumnDisplayNumber(short nIndex);
 
-        [System.Runtime.InteropServices.DispId(282), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc((short)64)]
+        [System.Runtime.InteropServices.DispId(282), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         void set_ColumnDisplayNumber(short nIndex, short p1);
 
         /// <summary>
@@ -448,12 +447,12 @@ namespace CTGRIDLib
         void set_CellText(int nIndex, short nColumn, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string p2);
 
         /// <summary>
-        /// Also FHidden (TypeLibFunc 64); it still works when called.
+        /// Also FHidden; it still works when called.
         /// </summary>
-        [System.Runtime.InteropServices.DispId(287), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc((short)64)]
+        [System.Runtime.InteropServices.DispId(287), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         short get_ColumnDisplayNumber2(short nIndex);
 
-        [System.Runtime.InteropServices.DispId(287), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc((short)64)]
+        [System.Runtime.InteropServices.DispId(287), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime), System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         void set_ColumnDisplayNumber2(short nIndex, short p1);
 
         [System.Runtime.InteropServices.DispId(288), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime)]
