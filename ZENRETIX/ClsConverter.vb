@@ -1,95 +1,96 @@
 ''' <summary>
 ''' Builds Indian-system wording (Crore, Lac, Thousand, Hundred). The helpers write to the shared
-''' fields XL1, XL2 and XL3, so read a field right after the call that sets it.
+''' fields Tens_Word, Teens_Word and Units_Word, so read a field right after the call that sets
+''' it.
 ''' </summary>
 Friend Class ClsConverter
-    Dim XL2, XL1, XL3 As Object
+    Dim Teens_Word, Tens_Word, Units_Word As Object
     Dim Word As String
     Dim NUM1, NUM As Object
 
     Dim NUM2 As Object
 
     Dim NUM3 As String
-    Function TT(ByRef L1 As Short)
+    Function Tens(ByRef L1 As Short)
 
         Select Case L1
             Case 10
-                XL1 = "Ten"
+                Tens_Word = "Ten"
             Case 20
-                XL1 = "Twenty "
+                Tens_Word = "Twenty "
             Case 30
-                XL1 = "Thirty "
+                Tens_Word = "Thirty "
             Case 40
-                XL1 = "Forty "
+                Tens_Word = "Forty "
             Case 50
-                XL1 = "Fifty "
+                Tens_Word = "Fifty "
             Case 60
-                XL1 = "Sixty "
+                Tens_Word = "Sixty "
             Case 70
-                XL1 = "Seventy "
+                Tens_Word = "Seventy "
             Case 80
-                XL1 = "Eighty "
+                Tens_Word = "Eighty "
             Case 90
-                XL1 = "Ninety "
+                Tens_Word = "Ninety "
         End Select
 
-        TT = XL1
+        Tens = Tens_Word
 
     End Function
 
-    Function Tt1(ByRef L1 As Short)
+    Function Teens(ByRef L1 As Short)
 
         Select Case L1
 
             Case 10
-                XL2 = "Ten"
+                Teens_Word = "Ten"
             Case 11
-                XL2 = "Eleven"
+                Teens_Word = "Eleven"
             Case 12
-                XL2 = "Twelve"
+                Teens_Word = "Twelve"
             Case 13
-                XL2 = "Thirteen"
+                Teens_Word = "Thirteen"
             Case 14
-                XL2 = "Fourteen"
+                Teens_Word = "Fourteen"
             Case 15
-                XL2 = "Fifteen"
+                Teens_Word = "Fifteen"
             Case 16
-                XL2 = "Sixteen"
+                Teens_Word = "Sixteen"
             Case 17
-                XL2 = "Seventeen"
+                Teens_Word = "Seventeen"
             Case 18
-                XL2 = "Eighteen"
+                Teens_Word = "Eighteen"
             Case 19
-                XL2 = "Nineteen"
+                Teens_Word = "Nineteen"
 
         End Select
-        Tt1 = XL2
+        Teens = Teens_Word
 
     End Function
 
-    Function xyx(ByRef tik As Short)
+    Function Units(ByRef Digit As Short)
 
-        Select Case tik
+        Select Case Digit
             Case 1
-                XL3 = "One"
+                Units_Word = "One"
             Case 2
-                XL3 = "Two"
+                Units_Word = "Two"
             Case 3
-                XL3 = "Three"
+                Units_Word = "Three"
             Case 4
-                XL3 = "Four"
+                Units_Word = "Four"
             Case 5
-                XL3 = "Five"
+                Units_Word = "Five"
             Case 6
-                XL3 = "Six"
+                Units_Word = "Six"
             Case 7
-                XL3 = "Seven"
+                Units_Word = "Seven"
             Case 8
-                XL3 = "Eight"
+                Units_Word = "Eight"
             Case 9
-                XL3 = "Nine"
+                Units_Word = "Nine"
         End Select
-        xyx = XL3
+        Units = Units_Word
 
     End Function
 
@@ -97,105 +98,105 @@ Friend Class ClsConverter
     ''' Splits the integer by its digit count and recurses on each part. A part that becomes 0 gives
     ''' "", so 100000 reads "One Lac". Eight digits is the largest case; more digits return "".
     ''' </summary>
-    Function Convert(ByRef NXCC As Double) As Object
+    Function Convert(ByRef Number As Double) As Object
 
         Dim T1 As Short
         Word = ""
-        XL1 = ""
-        XL2 = ""
-        XL3 = ""
-        Dim temp As Short, temp1 As Short, temp2 As Short, temp3 As Object = ""
-        Dim z, ZZ As Object
-        temp1 = Len(Trim(CStr(NXCC)))
-        Dim tik1 As Short = 0
-        temp = 0
-        temp2 = 0
+        Tens_Word = ""
+        Teens_Word = ""
+        Units_Word = ""
+        Dim Two_Digits As Short, Digits As Short, Tens_Value As Short, temp3 As Object = ""
+        Dim Head, Rest As Object
+        Digits = Len(Trim(CStr(Number)))
+        Dim Units_Digit As Short = 0
+        Two_Digits = 0
+        Tens_Value = 0
         Dim p As Short = 0
 
         Dim q As Short = 0
-        NUM1 = InStr(Trim(CStr(NXCC)), ".")
+        NUM1 = InStr(Trim(CStr(Number)), ".")
 
         If NUM1 > 0 Then
-            NUM = Mid(CStr(NXCC), 1, NUM1 - 1)
+            NUM = Mid(CStr(Number), 1, NUM1 - 1)
             temp3 = NUM
-            temp1 = Len(Trim(CStr(NXCC)))
+            Digits = Len(Trim(CStr(Number)))
         End If
 
 
-        Select Case temp1
+        Select Case Digits
 
             ' 12345678 becomes "One Crore" plus the words for 2345678.
             Case 8
 
 
-                z = Mid(Val(CStr(NXCC)), 1, 1)
+                Head = Mid(Val(CStr(Number)), 1, 1)
 
-                ZZ = Mid(Val(CStr(NXCC)), 2, 7)
-                xyx(Val(z))
+                Rest = Mid(Val(CStr(Number)), 2, 7)
+                Units(Val(Head))
 
-                Word = (Convert(Val(z)) & " Crore " & Convert(Val(ZZ)))
+                Word = (Convert(Val(Head)) & " Crore " & Convert(Val(Rest)))
             ' 2345678 splits into 23 for the Lac part and 45678 for the rest. Val drops leading
             ' zeros from the rest, so "05" is handled as 5.
             Case 7
-                z = Mid(Val(CStr(NXCC)), 1, 2)
+                Head = Mid(Val(CStr(Number)), 1, 2)
 
-                ZZ = Mid(Val(CStr(NXCC)), 3, 5)
-                Word = (Convert(Val(z)) & " Lac " & Convert(Val(ZZ)))
+                Rest = Mid(Val(CStr(Number)), 3, 5)
+                Word = (Convert(Val(Head)) & " Lac " & Convert(Val(Rest)))
 
             Case 6
 
 
-                z = Mid(Val(CStr(NXCC)), 1, 1)
+                Head = Mid(Val(CStr(Number)), 1, 1)
 
-                ZZ = Mid(Val(CStr(NXCC)), 2, 5)
-                xyx(Val(z))
+                Rest = Mid(Val(CStr(Number)), 2, 5)
+                Units(Val(Head))
 
-                Word = (Convert(Val(z)) & " Lac " & Convert(Val(ZZ)))
+                Word = (Convert(Val(Head)) & " Lac " & Convert(Val(Rest)))
             ' 45678 splits into 45 for the Thousand part and 678 for the rest.
             Case 5
-                z = Mid(Val(CStr(NXCC)), 1, 2)
+                Head = Mid(Val(CStr(Number)), 1, 2)
 
-                ZZ = Mid(Val(CStr(NXCC)), 3, 3)
+                Rest = Mid(Val(CStr(Number)), 3, 3)
 
-                Word = (Convert(Val(z)) & " Thousand " & Convert(Val(ZZ)))
+                Word = (Convert(Val(Head)) & " Thousand " & Convert(Val(Rest)))
 
             Case 4
-                z = Mid(Val(CStr(NXCC)), 1, 1)
+                Head = Mid(Val(CStr(Number)), 1, 1)
 
-                ZZ = Mid(Val(CStr(NXCC)), 2, 3)
-                xyx(Val(z))
+                Rest = Mid(Val(CStr(Number)), 2, 3)
+                Units(Val(Head))
 
-                Word = (Convert(Val(z)) & " Thousand " & Convert(Val(ZZ)))
+                Word = (Convert(Val(Head)) & " Thousand " & Convert(Val(Rest)))
             Case 3
-                z = Mid(Val(CStr(NXCC)), 1, 1)
+                Head = Mid(Val(CStr(Number)), 1, 1)
 
-                ZZ = Mid(Val(CStr(NXCC)), 2, 2)
-                xyx(Val(z))
+                Rest = Mid(Val(CStr(Number)), 2, 2)
+                Units(Val(Head))
 
-                Word = (Convert(Val(z)) & " Hundred " & Convert(Val(ZZ)))
+                Word = (Convert(Val(Head)) & " Hundred " & Convert(Val(Rest)))
             Case 2
-                temp = Val(Microsoft.VisualBasic.Right(Trim(CStr(NXCC)), 2))
-                ' 34 becomes TT(30) = "Thirty " plus xyx(4) = "Four". Values from 10 to 19 come
-                ' from Tt1 instead.
-                If temp > 19 Then
-                    tik1 = temp Mod 10
-                    temp2 = temp - tik1
-                    If tik1 > 0 Then
-                        TT(temp2)
-                        xyx(tik1)
+                Two_Digits = Val(Microsoft.VisualBasic.Right(Trim(CStr(Number)), 2))
+                ' 34 becomes Tens(30) = "Thirty " plus Units(4) = "Four". Values from 10 to 19 come
+                ' from Teens instead.
+                If Two_Digits > 19 Then
+                    Units_Digit = Two_Digits Mod 10
+                    Tens_Value = Two_Digits - Units_Digit
+                    If Units_Digit > 0 Then
+                        Tens(Tens_Value)
+                        Units(Units_Digit)
                     Else
-                        TT(temp)
+                        Tens(Two_Digits)
                     End If
-                    Word = Word + XL1 + XL3
+                    Word = Word + Tens_Word + Units_Word
                 Else
-                    Tt1(temp)
-                    Word = (Word + XL2)
+                    Teens(Two_Digits)
+                    Word = (Word + Teens_Word)
                 End If
 
             Case 1
-                z = Mid(Val(CStr(NXCC)), 1, 1)
-                xyx(Val(z))
-                Word = XL3
+                Head = Mid(Val(CStr(Number)), 1, 1)
+                Units(Val(Head))
+                Word = Units_Word
 
         End Select
         Convert = Trim(Word)
@@ -204,12 +205,12 @@ Friend Class ClsConverter
     Function Convert_WITHPAISA(ByRef Number As Double) As Object
         ' "#.00" always gives two decimals. 1234.5 gives "1234.50", which reads "One Thousand Two
         ' Hundred Thirty Four And Fifty Paise Only".
-        Dim TEST = Format(Number, "#.00")
-        NUM1 = InStr(Trim(TEST), ".")
+        Dim Amount_Text = Format(Number, "#.00")
+        NUM1 = InStr(Trim(Amount_Text), ".")
 
         If NUM1 > 0 Then
-            NUM3 = Mid(TEST, 1, NUM1 - 1)
-            NUM = Mid(Trim(TEST), NUM1 + 1, 3)
+            NUM3 = Mid(Amount_Text, 1, NUM1 - 1)
+            NUM = Mid(Trim(Amount_Text), NUM1 + 1, 3)
             ' A zero paise part leaves out the "And ... Paise" clause.
             If Val(NUM) > 0 Then
                 Convert_WITHPAISA = Convert(Val(NUM3)) & " And " & Convert(Val(NUM)) & " Paise Only"
@@ -217,7 +218,7 @@ Friend Class ClsConverter
                 Convert_WITHPAISA = Convert(Val(NUM3)) & " Only"
             End If
         Else
-            NUM3 = TEST
+            NUM3 = Amount_Text
             Convert_WITHPAISA = Convert(Val(NUM3)) & " Only"
         End If
     End Function

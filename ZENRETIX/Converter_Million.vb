@@ -1,186 +1,186 @@
 Class Converter_Million
     Dim Word As String
-    Dim XL1, XL2, XL3
+    Dim Tens_Word, Teens_Word, Units_Word
     Dim NUM, NUM1
     Dim NUM2
     Dim NUM3 As String
 
 
     ''' <summary>
-    ''' Returns the tens word for multiples of ten only. Any other value returns whatever XL1 last
-    ''' held. The trailing space separates it from a following unit word.
+    ''' Returns the tens word for multiples of ten only. Any other value returns whatever Tens_Word
+    ''' last held. The trailing space separates it from a following unit word.
     ''' </summary>
-    Function TT(ByRef L1 As Short) As Object
+    Function Tens(ByRef L1 As Short) As Object
         Select Case L1
             Case 10
-                XL1 = "Ten"
+                Tens_Word = "Ten"
             Case 20
-                XL1 = "Twenty "
+                Tens_Word = "Twenty "
             Case 30
-                XL1 = "Thirty "
+                Tens_Word = "Thirty "
             Case 40
-                XL1 = "Forty "
+                Tens_Word = "Forty "
             Case 50
-                XL1 = "Fifty "
+                Tens_Word = "Fifty "
             Case 60
-                XL1 = "Sixty "
+                Tens_Word = "Sixty "
             Case 70
-                XL1 = "Seventy "
+                Tens_Word = "Seventy "
             Case 80
-                XL1 = "Eighty "
+                Tens_Word = "Eighty "
             Case 90
-                XL1 = "Ninety "
+                Tens_Word = "Ninety "
 
             End Select
-        TT = XL1
+        Tens = Tens_Word
     End Function
 
-    Function Tt1(ByRef L1 As Short) As Object
+    Function Teens(ByRef L1 As Short) As Object
         Select Case L1
             Case 10
-                XL2 = "Ten"
+                Teens_Word = "Ten"
             Case 11
-                XL2 = "Eleven"
+                Teens_Word = "Eleven"
             Case 12
-                XL2 = "Twelve"
+                Teens_Word = "Twelve"
             Case 13
-                XL2 = "Thirteen"
+                Teens_Word = "Thirteen"
             Case 14
-                XL2 = "Fourteen"
+                Teens_Word = "Fourteen"
             Case 15
-                XL2 = "Fifteen"
+                Teens_Word = "Fifteen"
             Case 16
-                XL2 = "Sixteen"
+                Teens_Word = "Sixteen"
             Case 17
-                XL2 = "Seventeen"
+                Teens_Word = "Seventeen"
             Case 18
-                XL2 = "Eighteen"
+                Teens_Word = "Eighteen"
             Case 19
-                XL2 = "Nineteen"
+                Teens_Word = "Nineteen"
 
         End Select
-        Tt1 = XL2
+        Teens = Teens_Word
     End Function
 
-    Function xyx(ByRef tik As Short) As Object
-        Select Case tik
+    Function Units(ByRef Digit As Short) As Object
+        Select Case Digit
             Case 1
-                XL3 = "One"
+                Units_Word = "One"
             Case 2
-                XL3 = "Two"
+                Units_Word = "Two"
             Case 3
-                XL3 = "Three"
+                Units_Word = "Three"
             Case 4
-                XL3 = "Four"
+                Units_Word = "Four"
             Case 5
-                XL3 = "Five"
+                Units_Word = "Five"
             Case 6
-                XL3 = "Six"
+                Units_Word = "Six"
             Case 7
-                XL3 = "Seven"
+                Units_Word = "Seven"
             Case 8
-                XL3 = "Eight"
+                Units_Word = "Eight"
             Case 9
-                XL3 = "Nine"
+                Units_Word = "Nine"
 
         End Select
-        xyx = XL3
+        Units = Units_Word
     End Function
 
-    Function Convert(ByRef NXCC As Double) As Object
-        ' These fields are shared across calls and recursion. Case 2 appends XL1 and XL3 together,
-        ' so it relies on XL3 being empty for round tens such as 40.
+    Function Convert(ByRef Number As Double) As Object
+        ' These fields are shared across calls and recursion. Case 2 appends Tens_Word and Units_Word
+        ' together, so it relies on Units_Word being empty for round tens such as 40.
         Word = ""
-        XL1 = ""
-        XL2 = ""
-        XL3 = ""
-        Dim L5, L4
+        Tens_Word = ""
+        Teens_Word = ""
+        Units_Word = ""
+        Dim Head, Rest
         Dim dblSaveNumber
         dblSaveNumber = ""
-        Dim tmpNo As Short
-        tmpNo = Len(Trim(NXCC))
+        Dim Digits As Short
+        Digits = Len(Trim(Number))
         Dim L1 As Short
         L1 = 0
         Dim L2 As Short
         L2 = 0
-        Dim xcc, xcc1 As Short
-        Dim xcc2 As Short
-        NUM1 = InStr(Trim(NXCC), ".")
+        Dim Two_Digits, Units_Digit As Short
+        Dim Tens_Value As Short
+        NUM1 = InStr(Trim(Number), ".")
         If NUM1 > 0 Then
-            NUM = Mid(NXCC, 1, (NUM1 - 1))
+            NUM = Mid(Number, 1, (NUM1 - 1))
             dblSaveNumber = NUM
-            tmpNo = Len(Trim(NXCC))
+            Digits = Len(Trim(Number))
         End If
         ' Dispatches on the digit count. Each case splits off the leading group and recurses on
         ' the rest: 45678 becomes 45 " Thousand " 678. A count above 10 matches no case and gives
         ' an empty result.
-        Select Case tmpNo
+        Select Case Digits
             Case 10
 
                 ' Only one digit sits before "Billion", so the top value is 9,999,999,999.
-                L5 = Mid(Val(CStr(NXCC)), 1, 1)
-                L4 = Mid(Val(CStr(NXCC)), 2, 9)
-                Word = Convert(Val(L5)) & " Billion " & Convert(Val(L4))
+                Head = Mid(Val(CStr(Number)), 1, 1)
+                Rest = Mid(Val(CStr(Number)), 2, 9)
+                Word = Convert(Val(Head)) & " Billion " & Convert(Val(Rest))
             Case 9
-                L5 = Mid(Val(CStr(NXCC)), 1, 3)
-                L4 = Mid(Val(CStr(NXCC)), 4, 7)
-                xyx(Val(L5))
-                Word = Convert(Val(L5)) & " Million " & Convert(Val(L4))
+                Head = Mid(Val(CStr(Number)), 1, 3)
+                Rest = Mid(Val(CStr(Number)), 4, 7)
+                Units(Val(Head))
+                Word = Convert(Val(Head)) & " Million " & Convert(Val(Rest))
             Case 8
-                L5 = Mid(Val(CStr(NXCC)), 1, 2)
-                L4 = Mid(Val(CStr(NXCC)), 3, 7)
-                xyx(Val(L5))
-                Word = Convert(Val(L5)) & " Million " & Convert(Val(L4))
+                Head = Mid(Val(CStr(Number)), 1, 2)
+                Rest = Mid(Val(CStr(Number)), 3, 7)
+                Units(Val(Head))
+                Word = Convert(Val(Head)) & " Million " & Convert(Val(Rest))
             Case 7
-                L5 = Mid(Val(CStr(NXCC)), 1, 1)
-                L4 = Mid(Val(CStr(NXCC)), 2, 6)
-                Word = Convert(Val(L5)) & " Million " & Convert(Val(L4))
+                Head = Mid(Val(CStr(Number)), 1, 1)
+                Rest = Mid(Val(CStr(Number)), 2, 6)
+                Word = Convert(Val(Head)) & " Million " & Convert(Val(Rest))
             Case 6
-                L5 = Mid(Val(CStr(NXCC)), 1, 3)
-                L4 = Mid(Val(CStr(NXCC)), 4, 3)
-                xyx(Val(L5))
-                Word = Convert(Val(L5)) & " Thousand " & Convert(Val(L4))
+                Head = Mid(Val(CStr(Number)), 1, 3)
+                Rest = Mid(Val(CStr(Number)), 4, 3)
+                Units(Val(Head))
+                Word = Convert(Val(Head)) & " Thousand " & Convert(Val(Rest))
             Case 5
-                L5 = Mid(Val(CStr(NXCC)), 1, 2)
-                L4 = Mid(Val(CStr(NXCC)), 3, 3)
-                Word = Convert(Val(L5)) & " Thousand " & Convert(Val(L4))
+                Head = Mid(Val(CStr(Number)), 1, 2)
+                Rest = Mid(Val(CStr(Number)), 3, 3)
+                Word = Convert(Val(Head)) & " Thousand " & Convert(Val(Rest))
             Case 4
-                L5 = Mid(Val(CStr(NXCC)), 1, 1)
-                L4 = Mid(Val(CStr(NXCC)), 2, 3)
-                xyx(Val(L5))
-                Word = Convert(Val(L5)) & " Thousand " & Convert(Val(L4))
+                Head = Mid(Val(CStr(Number)), 1, 1)
+                Rest = Mid(Val(CStr(Number)), 2, 3)
+                Units(Val(Head))
+                Word = Convert(Val(Head)) & " Thousand " & Convert(Val(Rest))
             Case 3
-                L5 = Mid(Val(CStr(NXCC)), 1, 1)
-                L4 = Mid(Val(CStr(NXCC)), 2, 2)
-                xyx(Val(L5))
-                Word = Convert(Val(L5)) & " Hundred " & Convert(Val(L4))
+                Head = Mid(Val(CStr(Number)), 1, 1)
+                Rest = Mid(Val(CStr(Number)), 2, 2)
+                Units(Val(Head))
+                Word = Convert(Val(Head)) & " Hundred " & Convert(Val(Rest))
             Case 2
-                ' Handles 10 to 99. Tt1 covers 10 to 19. Larger values split into tens and units:
+                ' Handles 10 to 99. Teens covers 10 to 19. Larger values split into tens and units:
                 ' 47 gives "Forty " and "Seven".
-                xcc = Val(Right(Trim(NXCC), 2))
+                Two_Digits = Val(Right(Trim(Number), 2))
 
-                If xcc > 19 Then
-                    xcc1 = xcc Mod 10
-                    xcc2 = xcc - xcc1
+                If Two_Digits > 19 Then
+                    Units_Digit = Two_Digits Mod 10
+                    Tens_Value = Two_Digits - Units_Digit
 
-                    If xcc1 > 0 Then
-                        TT(xcc2)
-                        xyx(xcc1)
+                    If Units_Digit > 0 Then
+                        Tens(Tens_Value)
+                        Units(Units_Digit)
                     Else
-                        TT(xcc)
+                        Tens(Two_Digits)
                     End If
-                    Word = Word + XL1 + XL3
+                    Word = Word + Tens_Word + Units_Word
 
 
                 Else
 
-                    Tt1(xcc)
-                    Word = Word + XL2
+                    Teens(Two_Digits)
+                    Word = Word + Teens_Word
                 End If
             Case 1
-                L5 = Mid(Val(CStr(NXCC)), 1, 1)
-                xyx(Val(L5))
-                Word = XL3
+                Head = Mid(Val(CStr(Number)), 1, 1)
+                Units(Val(Head))
+                Word = Units_Word
         End Select
         ' Trim drops the space left when a remainder converts to empty, e.g. 300 gives "Three
         ' Hundred ".
@@ -190,11 +190,11 @@ Class Converter_Million
     Public Function Convert_WITHPAISA(ByRef Number As Double) As Object
         ' "#.00" rounds to exactly two fraction digits, so NUM holds hundredths. 1234.5 gives
         ' "1234.50", read as 1234 and 50.
-        Dim NumberA As Object = Format(Number, "#.00")
-        NUM1 = InStr(Trim(NumberA), ".")
+        Dim Amount_Text As Object = Format(Number, "#.00")
+        NUM1 = InStr(Trim(Amount_Text), ".")
         If NUM1 > 0 Then
-            NUM3 = Mid(NumberA, 1, (NUM1 - 1))
-            NUM = Mid(Trim(NumberA), NUM1 + 1, 3)
+            NUM3 = Mid(Amount_Text, 1, (NUM1 - 1))
+            NUM = Mid(Trim(Amount_Text), NUM1 + 1, 3)
             ' With zero hundredths, the "And" clause is left out. 12.00 gives "Twelve", then the
             ' currency, then "Only".
             If Val(NUM) > 0 Then
@@ -203,7 +203,7 @@ Class Converter_Million
                 Return Convert(Val(NUM3)) & " " & Module1.default_currency & " Only"
             End If
         Else
-            NUM3 = NumberA
+            NUM3 = Amount_Text
             Return Convert(Val(NUM3)) & " " & Module1.default_currency & " Only"
         End If
     End Function

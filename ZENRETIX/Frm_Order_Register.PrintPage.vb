@@ -288,9 +288,9 @@ Partial Public Class Frm_Order_Register
             Y = Y + (3 * f1.Height)
             rectHeader.Y = Y
 
-            Dim MIlion As New Converter_Million
+            Dim Amount_Converter As New Converter_Million
             Dim amount_in_words As String
-            amount_in_words = MIlion.Convert_WITHPAISA(Val(tot_amount.Text))
+            amount_in_words = Amount_Converter.Convert_WITHPAISA(Val(tot_amount.Text))
 
             buffer.Alignment = StringAlignment.Near
             Rect_Amount = New RectangleF(X1, Y, width / 2, 100)
