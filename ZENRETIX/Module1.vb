@@ -54,7 +54,7 @@ Module Module1
     '************************************
     Const CCDEVICENAME As Int16 = 32
     <StructLayout(LayoutKind.Sequential)> _
-    Private Structure Fields_of_table
+    Private Structure DEVMODE
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=32)> <VBFixedString(32)> Public dmDeviceName() As Char
         Public Const DM_PELSWIDTH As Integer = 4
     End Structure
@@ -83,7 +83,7 @@ Module Module1
         End If
     End Function
     Function Keypress_Enter(ByRef Key As Int16)
-        If Key = &HD Then
+        If Key = Keys.Enter Then
             SendKeys.Send("{Tab}")
         End If
         Return 0
@@ -96,7 +96,7 @@ Module Module1
             e.Row = e.Row + 1
         End If
     End Function
-    Public Function Numeric_Only(ByVal ISBN As String) As String
+    Public Function ISBN_Check_Digit(ByVal ISBN As String) As String
         Dim index As Integer
         Dim tot As Integer
         Dim Check As Integer
@@ -152,8 +152,7 @@ Module Module1
         Contact.Narration = Narration
         Contact.Form_name = Form_Name
         i = list1.Add(Contact)
-        Dim FS1 As FileStream = Nothing
-        FS1 = File.Create(str_path & "\Summery_Report.BIN")
+        Dim FS1 As FileStream = File.Create(str_path & "\Summery_Report.BIN")
         FS1.Seek(0, SeekOrigin.End)
         BF = New BinaryFormatter
         BF.Serialize(FS1, list1)
@@ -207,22 +206,22 @@ Module Module1
         Dim mask As String
 
         Dim stream As FileStream = Nothing
-        Dim Fields_of_table As New Frm_company_creation.Struct_Company_Creation
+        Dim Company_Config As New Frm_company_creation.Struct_Company_Creation
         stream = File.OpenRead(str_path & "\Company_Config.BIN")
         Dim bin As New BinaryFormatter
         bin.Binder = New Config_Binder
         Dim record_found As Boolean
-        Dim ign As Object = bin.Deserialize(stream)
-        If ign Is Nothing Then
-            Fields_of_table = Nothing
+        Dim Deserialized As Object = bin.Deserialize(stream)
+        If Deserialized Is Nothing Then
+            Company_Config = Nothing
         Else
-            Fields_of_table = CType(ign, Frm_company_creation.Struct_Company_Creation)
+            Company_Config = CType(Deserialized, Frm_company_creation.Struct_Company_Creation)
             record_found = True
         End If
         stream.Close()
         stream = Nothing
-        Fiscal_year_from = Fields_of_table.config_year_from
-        Fiscal_year_to = Fields_of_table.config_year_to
+        Fiscal_year_from = Company_Config.config_year_from
+        Fiscal_year_to = Company_Config.config_year_to
         Dim counting_cols As Double
         For counting_cols = 0 To Grid.Cols - 1
             ColWidth = Grid.ColWidth(counting_cols)
@@ -242,9 +241,9 @@ Module Module1
 
         FileOpen(1, Filename, OpenMode.Output)
         PrintLine(1, Chr(18))
-        PrintLine(1, Chr(14) & Fields_of_table.Config_companyname & Chr(15))
-        PrintLine(1, Fields_of_table.config_billingaddress)
-        PrintLine(1, Fields_of_table.Config_Destination & Chr(18))
+        PrintLine(1, Chr(14) & Company_Config.Config_companyname & Chr(15))
+        PrintLine(1, Company_Config.config_billingaddress)
+        PrintLine(1, Company_Config.Config_Destination & Chr(18))
         PrintLine(1, Space(20) & Chr(14) & Report_Heading & Chr(18))
         Header = "|"
         Header1 = "|"
@@ -276,7 +275,7 @@ Module Module1
         rowCounter = 1
         colcounter = 1
         For Cntline = 1 To Grid.Rows - 2
-            Dim strh As Double = 1
+            Dim Line_No As Double = 1
             If Grid.RowHeight(Cntline) <> 0 Then
                 Lines_got = "|"
                 check_string = 1
@@ -286,7 +285,7 @@ Module Module1
                     For Col = 0 To Grid.Cols - 1
                         If Grid.ColWidth(Col) <> 0 Then
                             If IsNumeric(Grid.TextMatrix(Cntline, Col)) = True Then
-                                If strh = 1 Then
+                                If Line_No = 1 Then
                                     j = str_record_print(Col)
                                     Lines_got = Lines_got & Space(CInt(j) - Len(Mid(Trim(Grid.TextMatrix(Cntline, Col)), 1, j))) & Mid(Trim(Grid.TextMatrix(Cntline, Col)), 1, j) & " |"
                                 Else
@@ -306,7 +305,7 @@ Module Module1
                         End If
                     Next
                     PrintLine(1, Lines_got)
-                    strh = strh + 1
+                    Line_No = Line_No + 1
                     If colcounter >= 54 Then
                         Counter = Counter + 1
                         colcounter = 0
@@ -408,12 +407,12 @@ err_Handler:
         Next
     End Sub
     Public Sub Printer_To_File(ByVal Filename As String)
-        Dim h_nd As Object
-        h_nd = FreeFile()
-        FileOpen(h_nd, "C:\PRNJOB.BAT", OpenMode.Output)
-        PrintLine(h_nd, "TYPE """ & Replace(Filename, "%", "%%") & """> PRN")
-        PrintLine(h_nd, "DEL C:\PRNJOB.BAT")
-        FileClose(h_nd)
+        Dim File_No As Object
+        File_No = FreeFile()
+        FileOpen(File_No, "C:\PRNJOB.BAT", OpenMode.Output)
+        PrintLine(File_No, "TYPE """ & Replace(Filename, "%", "%%") & """> PRN")
+        PrintLine(File_No, "DEL C:\PRNJOB.BAT")
+        FileClose(File_No)
         Shell("C:\PRNJOB.BAT", AppWinStyle.Hide, False)
 
     End Sub
@@ -441,8 +440,7 @@ err_Handler:
         Contact.Balance = Balance
         Contact.Narration = Narration
         i = list1.Add(Contact)
-        Dim FS1 As FileStream = Nothing
-        FS1 = File.Create(str_path & "\Item_Summery_Report.BIN")
+        Dim FS1 As FileStream = File.Create(str_path & "\Item_Summery_Report.BIN")
         FS1.Seek(0, SeekOrigin.End)
         BF = New BinaryFormatter
         BF.Serialize(FS1, list1)
@@ -470,11 +468,8 @@ err_Handler:
             End If
             S_No = S_No - 1
         Next
-        Dim FS1 As FileStream = Nothing
-
-        FS1 = File.Create(str_path & "\Summery_Report.BIN")
+        Dim FS1 As FileStream = File.Create(str_path & "\Summery_Report.BIN")
         FS1.Seek(0, SeekOrigin.End)
-        BF1 = Nothing
         BF1 = New BinaryFormatter
         BF1.Serialize(FS1, s)
         FS1.Close()
@@ -581,8 +576,7 @@ err_Handler:
         Dim Contact As New frm_part_create.Contact
         Dim L As New ArrayList
         Dim i As Integer
-        Dim FS As FileStream = Nothing
-        FS = File.OpenRead(str_path & "\Party_Creation.BIN")
+        Dim FS As FileStream = File.OpenRead(str_path & "\Party_Creation.BIN")
         Dim B As New BinaryFormatter
         If FS.Length > 0 Then
             L = CType(B.Deserialize(FS), ArrayList)
@@ -594,7 +588,6 @@ err_Handler:
             If i <> 0 And S_NO < L.Count - 1 Then
                 S_NO = S_NO + 1
             End If
-            Contact = New frm_part_create.Contact
             Contact = L.Item(S_NO)
             If Contact.Party_Code = PARTY_CODE Then
                 print_party = Contact.Party_Name
@@ -637,8 +630,7 @@ err_Handler:
         Contact.Narration = Narration
         Contact.Form_name = Form_Name
         i = list1.Add(Contact)
-        Dim FS1 As FileStream = Nothing
-        FS1 = File.Create(str_path & "\Expenses_Summery.BIN")
+        Dim FS1 As FileStream = File.Create(str_path & "\Expenses_Summery.BIN")
         FS1.Seek(0, SeekOrigin.End)
         BF = New BinaryFormatter
         BF.Serialize(FS1, list1)
