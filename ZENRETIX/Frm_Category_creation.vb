@@ -74,16 +74,16 @@ Errmsg:
         reader.Close()
         bf = Nothing
         currentContact = 0
-        Dim bb, aa As Integer
-        For aa = 0 To MyContacts.Count - 1
-            If (aa <> 0) And (currentContact < MyContacts.Count - 1) Then currentContact += 1
+        Dim max_no, i As Integer
+        For i = 0 To MyContacts.Count - 1
+            If (i <> 0) And (currentContact < MyContacts.Count - 1) Then currentContact += 1
             Dim entry As Contact
             entry = DirectCast(MyContacts(currentContact), Contact)
-            If (entry.S_NO > bb) Then
-                bb = entry.S_NO
+            If (entry.S_NO > max_no) Then
+                max_no = entry.S_NO
             End If
         Next
-        LBL_sNO.Text = bb + 1
+        LBL_sNO.Text = max_no + 1
     End Sub
     Private Sub CMd_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMd_add.Click
 
@@ -103,16 +103,16 @@ Errmsg:
         reader.Close()
         bf = Nothing
         currentContact = 0
-        Dim bb, aa As Integer
-        For aa = 0 To MyContacts.Count - 1
-            If (aa <> 0) And (currentContact < MyContacts.Count - 1) Then currentContact += 1
+        Dim max_no, i As Integer
+        For i = 0 To MyContacts.Count - 1
+            If (i <> 0) And (currentContact < MyContacts.Count - 1) Then currentContact += 1
             Dim entry As Contact
             entry = DirectCast(MyContacts(currentContact), Contact)
-            If (entry.S_NO > bb) Then
-                bb = entry.S_NO
+            If (entry.S_NO > max_no) Then
+                max_no = entry.S_NO
             End If
         Next
-        LBL_sNO.Text = bb + 1
+        LBL_sNO.Text = max_no + 1
     End Sub
     Private Sub CMD_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_Save.Click
         If TXT_CATEGORY.Text = "" Then
@@ -129,9 +129,9 @@ Errmsg:
         End If
         bf = Nothing
         reader.Close()
-        Dim entr As Integer, IntX As Integer
-        For entr = 0 To MyContacts.Count - 1
-            If (entr <> 0) And (IntX < MyContacts.Count - 1) Then IntX += 1
+        Dim i As Integer, IntX As Integer
+        For i = 0 To MyContacts.Count - 1
+            If (i <> 0) And (IntX < MyContacts.Count - 1) Then IntX += 1
             entry = DirectCast(MyContacts(IntX), Contact)
             If UCase(entry.Category_Name) = UCase(TXT_CATEGORY.Text) And Val(entry.S_NO) <> Val(LBL_sNO.Text) Then
                 MsgBox("Category is already Exist.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Northwind Inventory Management")
@@ -186,16 +186,15 @@ Errmsg:
             Exit Sub
         End If
         Dim entry As Contact
-        Dim intx As Integer
-        For intx = 0 To MyContacts.Count - 1
-            If (intx <> 0) And (currentContact < MyContacts.Count - 1) Then currentContact += 1
+        Dim i As Integer
+        For i = 0 To MyContacts.Count - 1
+            If (i <> 0) And (currentContact < MyContacts.Count - 1) Then currentContact += 1
             Grid1.Rows = Grid1.Rows + 1
-            entry = New Contact
             entry = DirectCast(MyContacts(currentContact), Contact)
-            Grid1.set_TextMatrix(intx + 1, 0, intx + 1)
-            Grid1.set_TextMatrix(intx + 1, 1, entry.Category_Name)
-            Grid1.set_TextMatrix(intx + 1, 2, entry.Description)
-            Grid1.set_TextMatrix(intx + 1, 3, entry.S_NO)
+            Grid1.set_TextMatrix(i + 1, 0, i + 1)
+            Grid1.set_TextMatrix(i + 1, 1, entry.Category_Name)
+            Grid1.set_TextMatrix(i + 1, 2, entry.Description)
+            Grid1.set_TextMatrix(i + 1, 3, entry.S_NO)
         Next
         button_setting(5)
         adding = False

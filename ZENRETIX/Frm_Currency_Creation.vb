@@ -79,52 +79,50 @@ err_line:
         GroupBox1.Location = New Point(5, 64)
         GRID1_SETTING()
 
-        Dim temp123 As Integer
+        Dim max_no As Integer
         Dim stream As System.IO.FileStream = System.IO.File.OpenRead(str_path & "\Currency_Creation.BIN")
-        Dim h As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim bf As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
         If stream.Length > 0 Then
-            MyContacts = h.Deserialize(stream)
+            MyContacts = bf.Deserialize(stream)
         End If
         stream.Close()
-        h = Nothing
+        bf = Nothing
         currentContact = 0
-        Dim p As Frm_Currency_Creation.Contact
-        For scq = 0 To MyContacts.Count - 1
-            If scq <> 0 And currentContact < MyContacts.Count - 1 Then
+        Dim entry As Frm_Currency_Creation.Contact
+        For i = 0 To MyContacts.Count - 1
+            If i <> 0 And currentContact < MyContacts.Count - 1 Then
                 currentContact += 1
             End If
-            p = Nothing
-            p = MyContacts(currentContact)
-            If p.S_no > temp123 Then
-                temp123 = p.S_no
+            entry = MyContacts(currentContact)
+            If entry.S_no > max_no Then
+                max_no = entry.S_no
             End If
         Next
-        LBL_sNO.Text = temp123 + 1
+        LBL_sNO.Text = max_no + 1
     End Sub
     Private Sub CMd_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMd_add.Click
-        Dim temp123 As Integer
+        Dim max_no As Integer
         adding = True
         Dim stream As System.IO.FileStream = System.IO.File.OpenRead(str_path & "\Currency_Creation.BIN")
-        Dim h As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim bf As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         If stream.Length > 0 Then
-            MyContacts = h.Deserialize(stream)
+            MyContacts = bf.Deserialize(stream)
         End If
         stream.Close()
-        h = Nothing
+        bf = Nothing
         currentContact = 0
-        Dim p As Frm_Currency_Creation.Contact
-        For scq = 0 To MyContacts.Count - 1
-            If scq <> 0 And currentContact < MyContacts.Count - 1 Then
+        Dim entry As Frm_Currency_Creation.Contact
+        For i = 0 To MyContacts.Count - 1
+            If i <> 0 And currentContact < MyContacts.Count - 1 Then
                 currentContact += 1
             End If
-            p = Nothing
-            p = MyContacts(currentContact)
-            If p.S_no > temp123 Then
-                temp123 = p.S_no
+            entry = MyContacts(currentContact)
+            If entry.S_no > max_no Then
+                max_no = entry.S_no
             End If
         Next
-        LBL_sNO.Text = temp123 + 1
+        LBL_sNO.Text = max_no + 1
 
         txt_currency.Text = ""
         adding = True
@@ -140,76 +138,73 @@ err_line:
             txt_currency.Focus()
             Exit Sub
         End If
-        Dim p As New Contact
+        Dim entry As New Contact
         MDI.default_currency()
         If adding = False Then
             If CheckBox1.Checked = True Then
                 If default_currency <> "" Then
-                    If MsgBox("Are you sure want to update currency with new currency " & vbCrLf & " unit to be displayed in all existing & new transactions." & vbCrLf & vbCrLf & "Click OK to update or Click Cancel to discard.", vbInformation + vbOKCancel, "Brightline Inventory Management") = 2 Then Exit Sub
+                    If MsgBox("Are you sure want to update currency with new currency " & vbCrLf & " unit to be displayed in all existing & new transactions." & vbCrLf & vbCrLf & "Click OK to update or Click Cancel to discard.", vbInformation + vbOKCancel, "Brightline Inventory Management") = MsgBoxResult.Cancel Then Exit Sub
                 End If
             End If
         Else
             If CheckBox1.Checked = True Then
                 If default_currency <> "" Then
-                    If MsgBox("Do you want to change the default currency.", vbInformation + vbOKCancel, "Brightline Inventory Management") = 2 Then Exit Sub
+                    If MsgBox("Do you want to change the default currency.", vbInformation + vbOKCancel, "Brightline Inventory Management") = MsgBoxResult.Cancel Then Exit Sub
                 End If
             End If
         End If
 
         Dim stream As System.IO.FileStream = System.IO.File.OpenRead(str_path & "\Currency_Creation.BIN")
-        Dim h As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim bf As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         If stream.Length > 0 Then
-            MyContacts = h.Deserialize(stream)
+            MyContacts = bf.Deserialize(stream)
         End If
-        h = Nothing
+        bf = Nothing
         stream.Close()
         Dim currentContact As Integer
         currentContact = 0
-        For scq = 0 To MyContacts.Count - 1
-            If scq <> 0 And currentContact < MyContacts.Count - 1 Then
+        For i = 0 To MyContacts.Count - 1
+            If i <> 0 And currentContact < MyContacts.Count - 1 Then
                 currentContact += 1
             End If
-            p = MyContacts(currentContact)
-            If UCase$(p.Currency_name) = UCase$(txt_currency.Text) And Val(p.S_no) <> Val(LBL_sNO.Text) Then
+            entry = MyContacts(currentContact)
+            If UCase$(entry.Currency_name) = UCase$(txt_currency.Text) And Val(entry.S_no) <> Val(LBL_sNO.Text) Then
                 MsgBox("Currency is already Exist.", vbExclamation, "Brightline Inventory Management")
                 txt_currency.Focus()
                 Exit Sub
             End If
-
-            p.Currency_name = p.Currency_name
-            p.S_no = p.S_no
             If CheckBox1.Checked = True Then
-                p.Default_currency = "0"
+                entry.Default_currency = "0"
                 default_currency = txt_currency.Text
             Else
-                If p.Default_currency = "1" Then
-                    default_currency = p.Currency_name
+                If entry.Default_currency = "1" Then
+                    default_currency = entry.Currency_name
                 End If
             End If
-            MyContacts(scq) = p
+            MyContacts(i) = entry
 
         Next
-        Dim r As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        p = Nothing
-        p.Currency_name = txt_currency.Text
-        p.S_no = LBL_sNO.Text
+        Dim bf_write As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        entry = Nothing
+        entry.Currency_name = txt_currency.Text
+        entry.S_no = LBL_sNO.Text
         If CheckBox1.Checked = True Then
-            p.Default_currency = "1"
+            entry.Default_currency = "1"
         End If
 
         If adding = True Then
-            Me.currentContact = MyContacts.Add(p)
+            Me.currentContact = MyContacts.Add(entry)
         Else
-            MyContacts(Me.currentContact) = p
+            MyContacts(Me.currentContact) = entry
         End If
 
         Dim stream2 As System.IO.FileStream = System.IO.File.Create(str_path & "\Currency_Creation.BIN")
         stream2.Seek(0, System.IO.SeekOrigin.End)
-        r = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        r.Serialize(stream2, MyContacts)
+        bf_write = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        bf_write.Serialize(stream2, MyContacts)
 
         stream2.Close()
-        r = Nothing
+        bf_write = Nothing
         button_setting(2)
         Panel1.Enabled = False
         MDI.default_currency()
@@ -227,12 +222,12 @@ err_line:
 
     Private Sub cmd_update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_update.Click
         Dim stream As System.IO.FileStream = System.IO.File.OpenRead(str_path & "\Currency_Creation.BIN")
-        Dim h As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim bf As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         If stream.Length > 0 Then
-            MyContacts = h.Deserialize(stream)
+            MyContacts = bf.Deserialize(stream)
         End If
         stream.Close()
-        h = Nothing
+        bf = Nothing
         currentContact = 0
         Grid1.Rows = 1
 
@@ -241,18 +236,17 @@ err_line:
             Exit Sub
         End If
 
-        Dim p As Frm_Currency_Creation.Contact
-        For scq As Integer = 0 To MyContacts.Count - 1
-            If scq <> 0 And currentContact < MyContacts.Count - 1 Then
+        Dim entry As Frm_Currency_Creation.Contact
+        For i As Integer = 0 To MyContacts.Count - 1
+            If i <> 0 And currentContact < MyContacts.Count - 1 Then
                 currentContact += 1
             End If
             Grid1.Rows = Grid1.Rows + 1
-            p = Nothing
-            p = MyContacts(currentContact)
-            Grid1.set_TextMatrix(scq + 1, 0, CStr(scq + 1))
-            Grid1.set_TextMatrix(scq + 1, 1, p.Currency_name)
-            Grid1.set_TextMatrix(scq + 1, 3, CStr(p.S_no))
-            Grid1.set_TextMatrix(scq + 1, 2, p.Default_currency)
+            entry = MyContacts(currentContact)
+            Grid1.set_TextMatrix(i + 1, 0, CStr(i + 1))
+            Grid1.set_TextMatrix(i + 1, 1, entry.Currency_name)
+            Grid1.set_TextMatrix(i + 1, 3, CStr(entry.S_no))
+            Grid1.set_TextMatrix(i + 1, 2, entry.Default_currency)
         Next
         button_setting(5)
         adding = False
@@ -276,10 +270,10 @@ err_line:
 
             Dim stream As System.IO.FileStream = System.IO.File.Create(str_path & "\Currency_Creation.BIN")
             stream.Seek(0, System.IO.SeekOrigin.End)
-            Dim h As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-            h.Serialize(stream, MyContacts)
+            Dim bf As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+            bf.Serialize(stream, MyContacts)
             stream.Close()
-            h = Nothing
+            bf = Nothing
 
             Panel1.Enabled = False
             button_setting(5)
@@ -328,7 +322,7 @@ err_line:
     End Sub
 
     Private Sub AxMSFlexGrid1_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxMSFlexGridLib.DMSFlexGridEvents_KeyDownEvent) Handles Grid1.KeyDownEvent
-        If e.keyCode = 13 Then
+        If e.keyCode = Keys.Enter Then
             SHOWDATA()
         End If
     End Sub
