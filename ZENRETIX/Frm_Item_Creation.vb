@@ -467,7 +467,7 @@ Err:
     End Sub
 
     Private Sub TXT_COLOUR_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TXT_COLOUR.KeyDown
-        If e.KeyCode = 27 Then
+        If e.KeyCode = Keys.Escape Then
         ElseIf e.KeyCode = Keys.Enter Then
             ' Enter jumps straight to the next field instead of opening the picker.
             TXT_SHADE.Focus()
@@ -489,7 +489,7 @@ Err:
     End Sub
 
     Private Sub TXT_SHADE_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TXT_SHADE.KeyDown
-        If e.KeyCode = 27 Then
+        If e.KeyCode = Keys.Escape Then
         ElseIf e.KeyCode = Keys.Enter Then
             TXT_CATEGORY.Focus()
         End If
@@ -506,7 +506,7 @@ Err:
     End Sub
 
     Private Sub TXT_CATEGORY_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TXT_CATEGORY.KeyDown
-        If e.KeyCode = 27 Then
+        If e.KeyCode = Keys.Escape Then
         ElseIf e.KeyCode = Keys.Enter Then
             TXT_PRICE.Focus()
         End If
@@ -524,7 +524,7 @@ Err:
     End Sub
 
     Private Sub TXT_PRICE_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TXT_PRICE.KeyDown
-        If e.KeyCode = 27 Then
+        If e.KeyCode = Keys.Escape Then
         ElseIf e.KeyCode = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If
@@ -566,7 +566,7 @@ Err:
     End Sub
 
     Private Sub TXT_CURRENCY_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TXT_CURRENCY.KeyDown
-        If e.KeyCode = 27 Then
+        If e.KeyCode = Keys.Escape Then
         ElseIf e.KeyCode = Keys.Enter Then
             TXT_DESCIPTION.Focus()
         End If
@@ -711,7 +711,6 @@ Err:
         Dim Formatters As BinaryFormatter
         ListBox1.Items.Clear()
         Dim fs As FileStream
-        fs = Nothing
         fs = File.OpenRead(str_path & "\Color_Creation.BIN")
         Formatters = New BinaryFormatter 'Instantiate a BinaryFormatter Object
         If fs.Length > 0 Then
@@ -756,7 +755,6 @@ Err:
         ListBox1.Items.Clear()
 
         Dim fs As FileStream
-        fs = Nothing
         fs = File.OpenRead(str_path & "\Shade_Creation.BIN")
         Formatters = New BinaryFormatter 'Instantiate a BinaryFormatter Object
         If fs.Length > 0 Then
@@ -906,7 +904,6 @@ Err:
         Dim Formatters As BinaryFormatter
         ListBox1.Items.Clear()
         Dim fs As FileStream
-        fs = Nothing
         fs = File.OpenRead(str_path & "\Category_Creation.BIN")
         Formatters = New BinaryFormatter 'Instantiate a BinaryFormatter Object
         If fs.Length > 0 Then
@@ -949,7 +946,6 @@ Err:
         Dim Formatters As BinaryFormatter
         ListBox1.Items.Clear()
         Dim fs As FileStream
-        fs = Nothing
         fs = File.OpenRead(str_path & "\Currency_Creation.BIN")
         Formatters = New BinaryFormatter 'Instantiate a BinaryFormatter Object
         If fs.Length > 0 Then
