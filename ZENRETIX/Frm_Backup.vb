@@ -66,16 +66,16 @@ E_Handler:
         Dim i As Integer
         Dim filname As String
         Dim Str2 As String
-        Dim p As String
+        Dim Folder_Name As String
 
         Dim bf As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim fs As IO.FileStream
-        p = Format(Now, "ddMMyyyyHHmmss")
+        Folder_Name = Format(Now, "ddMMyyyyHHmmss")
 
-        IO.Directory.CreateDirectory(dir2.Path & "\" & p)
+        IO.Directory.CreateDirectory(dir2.Path & "\" & Folder_Name)
         For i = 0 To File1.Items.Count - 1
             filname = Dir1.Path & "\" & File1.Items(i)
-            Str2 = dir2.Path & "\" & p & "\" & File1.Items(i)
+            Str2 = dir2.Path & "\" & Folder_Name & "\" & File1.Items(i)
 
 
             FileIO.FileSystem.CopyFile(filname, Str2, True)
@@ -137,7 +137,7 @@ Error_Handler:
         End Try
         bf = Nothing
         CurrentContact = 0
-        Dim valuen As Integer
+        Dim max_no As Integer
         Dim k As Integer
         For k = 0 To MyContacts.Count - 1
             If k <> 0 And CurrentContact < MyContacts.Count - 1 Then CurrentContact += 1
@@ -145,11 +145,11 @@ Error_Handler:
             Dim MyContact As New Contact
 
             MyContact = CType(MyContacts(CurrentContact), Contact)
-            If MyContact.S_no > valuen Then
-                valuen = MyContact.S_no
+            If MyContact.S_no > max_no Then
+                max_no = MyContact.S_no
             End If
         Next
-        lbl_sno.Text = valuen + 1
+        lbl_sno.Text = max_no + 1
         lbl_source.Text = Dir1.Path
         lbl_destination.Text = dir2.Path
     End Sub

@@ -49,7 +49,7 @@ Public Class Frm_company_creation
         End If
     End Sub
 
-    Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_company_creation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txt_tax.Enabled = False
         txt_id.Text = ""
         txt_company_address.Text = ""
@@ -83,7 +83,7 @@ Public Class Frm_company_creation
         Dim stream As FileStream
         Dim formatter As BinaryFormatter
 
-        Dim FileS As Integer
+        Dim Position As Integer
         Dim i, j As Integer
 
         If Trim(txt_id.Text) = "" Then
@@ -174,31 +174,31 @@ Public Class Frm_company_creation
             Exit Sub
         End If
 
-        Dim colNumbers As ArrayList
+        Dim Companies As ArrayList
         Dim binFormatter As BinaryFormatter
 
-        colNumbers = New ArrayList()
+        Companies = New ArrayList()
         binFormatter = New BinaryFormatter()
-        FileS = 0
+        Position = 0
         Call Create_File(Application.StartupPath & "\" & "Test.JMD")
         Dim str_file_name As String = Application.StartupPath & "\" & "Test.JMD"
         Dim myStream_2 As FileStream = File.OpenRead(str_file_name)
 
         binFormatter = New BinaryFormatter()
         If myStream_2.Length > 0 Then
-            colNumbers = DirectCast(binFormatter.Deserialize(myStream_2), ArrayList)
+            Companies = DirectCast(binFormatter.Deserialize(myStream_2), ArrayList)
         End If
         binFormatter = Nothing
-        FileS = 0
+        Position = 0
         myStream_2.Close()
 
         Dim company_record_check As New Company_Record()
         Dim max_sno As Integer
-        For i = 0 To colNumbers.Count - 1
-            If i <> 0 And FileS < colNumbers.Count - 1 Then
-                FileS = FileS + 1
+        For i = 0 To Companies.Count - 1
+            If i <> 0 And Position < Companies.Count - 1 Then
+                Position = Position + 1
             End If
-            company_record_check = CType((colNumbers(FileS)), Company_Record)
+            company_record_check = CType((Companies(Position)), Company_Record)
 
             If company_record_check.Company_Id = Trim(txt_id.Text) Then
                 MsgBox("Company ID already exist.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Sample Inventory Management")
@@ -212,7 +212,7 @@ Public Class Frm_company_creation
         Next
 
         Dim folder_name As String = "PDSL99" & Val(max_sno)
-        FileS = 0
+        Position = 0
         company_record_check = New Company_Record()
         company_record_check.s_no = max_sno + 1
         company_record_check.User_Name = txt_user.Text
@@ -220,13 +220,12 @@ Public Class Frm_company_creation
         company_record_check.Folder_Name = "PDSL99" & Val(max_sno)
         company_record_check.Company_Id = Trim(txt_id.Text)
         company_record_check.Company_name = TXT_companyname.Text
-        FileS = colNumbers.Add(company_record_check)
+        Position = Companies.Add(company_record_check)
 
-        Dim inStream_1 As FileStream = Nothing
-        inStream_1 = File.Create(Application.StartupPath & "\" & "Test.JMD")
+        Dim inStream_1 As FileStream = File.Create(Application.StartupPath & "\" & "Test.JMD")
         inStream_1.Seek(0, System.IO.SeekOrigin.End)
         binFormatter = New BinaryFormatter()
-        binFormatter.Serialize(inStream_1, colNumbers)
+        binFormatter.Serialize(inStream_1, Companies)
         inStream_1.Close()
         binFormatter = Nothing
 

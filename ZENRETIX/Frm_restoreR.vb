@@ -125,7 +125,7 @@ er:
 
     End Sub
 
-    Private Sub Frm_Backup_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Frm_restoreR_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim i As Integer
         If e.KeyCode = Keys.Escape Then
             i = MsgBox("Are You Sure Want to Exit.", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Data Doctor Inventory Management")
@@ -136,7 +136,7 @@ er:
         End If
     End Sub
 
-    Private Sub Frm_Backup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_restoreR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Adding = True
         Call Create_File(str_path & "\Restore_Register.BIN")
         Dim aFile As FileStream = File.OpenRead(str_path & "\Restore_Register.BIN")
@@ -158,7 +158,7 @@ er:
         bf = Nothing
         CurrentContact = 0
 
-        Dim my_s_no As Integer
+        Dim max_no As Integer
         Dim j As Integer
         For j = 0 To MyContacts.Count - 1
             If j = 0 Then
@@ -168,13 +168,12 @@ er:
 
                 End If
             End If
-            Dim aContact As New Contact
-            aContact = MyContacts.Item(CurrentContact)
-            If aContact.S_no > my_s_no Then
-                my_s_no = aContact.S_no
+            Dim aContact As Contact = MyContacts.Item(CurrentContact)
+            If aContact.S_no > max_no Then
+                max_no = aContact.S_no
             End If
         Next
-        Me.lbl_sno.Text = my_s_no + 1
+        Me.lbl_sno.Text = max_no + 1
         Me.lbl_source.Text = Dir1.Path
         Me.lbl_destination.Text = dir2.Path
     End Sub

@@ -303,7 +303,6 @@ Ex:
         Dim stream_grid As FileStream
         Dim contact_grid As New Frm_company_creation.Struct_Company_Creation
         Dim currentcontact As Integer
-        stream_grid = Nothing
         stream_grid = File.OpenRead(str_path & "\Company_Config.BIN")
         Dim formatter As New BinaryFormatter
         formatter.Binder = New Config_Binder
@@ -387,28 +386,28 @@ Ex:
             stringhead = ListView1.Items.Item(itm).SubItems(1).Text
 
             rectsno = New RectangleF(X2, Y, W2, 80)
-            Dim a1, a2 As Integer
+            Dim lines_filled, chars_fitted As Integer
             e.Graphics.DrawString(stringhead, foot, Brushes.Black, rectsno)
             stringhead = ListView1.Items.Item(itm).SubItems(2).Text
 
 
             rectpono = New RectangleF(X3, Y, W3, 200)
             e.Graphics.DrawString(stringhead, foot, Brushes.Black, rectpono)
-            e.Graphics.MeasureString(stringhead, foot, New SizeF(W3, 200), New StringFormat, a2, a1)
-            If a1 > maxheight Then
-                maxheight = a1
+            e.Graphics.MeasureString(stringhead, foot, New SizeF(W3, 200), New StringFormat, chars_fitted, lines_filled)
+            If lines_filled > maxheight Then
+                maxheight = lines_filled
             End If
             stringhead = ListView1.Items.Item(itm).SubItems(3).Text
 
 
             rectpartycode = New RectangleF(X4, Y, w4, 150)
             e.Graphics.DrawString(stringhead, foot, Brushes.Black, rectpartycode)
-            a1 = 0
-            a2 = 0
-            e.Graphics.MeasureString(stringhead, foot, New SizeF(w4, 150), New StringFormat, a2, a1)
+            lines_filled = 0
+            chars_fitted = 0
+            e.Graphics.MeasureString(stringhead, foot, New SizeF(w4, 150), New StringFormat, chars_fitted, lines_filled)
 
-            If a1 > maxheight Then
-                maxheight = a1
+            If lines_filled > maxheight Then
+                maxheight = lines_filled
             End If
 
             stringhead = ListView1.Items.Item(itm).SubItems(4).Text
@@ -416,21 +415,21 @@ Ex:
 
             rectqty = New RectangleF(X5, Y, w5, 100)
             e.Graphics.DrawString(stringhead, foot, Brushes.Black, rectqty)
-            a1 = 0
-            a2 = 0
-            e.Graphics.MeasureString(stringhead, foot, New SizeF(w5, 100), New StringFormat, a2, a1)
-            If a1 > maxheight Then
-                maxheight = a1
+            lines_filled = 0
+            chars_fitted = 0
+            e.Graphics.MeasureString(stringhead, foot, New SizeF(w5, 100), New StringFormat, chars_fitted, lines_filled)
+            If lines_filled > maxheight Then
+                maxheight = lines_filled
             End If
             stringhead = ListView1.Items.Item(itm).SubItems(5).Text
 
             rectitem = New RectangleF(X6, Y, w6, 100)
             e.Graphics.DrawString(stringhead, foot, Brushes.Black, rectitem)
-            a1 = 0
-            a2 = 0
-            e.Graphics.MeasureString(stringhead, foot, New SizeF(w6, 100), New StringFormat, a2, a1)
-            If a1 > maxheight Then
-                maxheight = a1
+            lines_filled = 0
+            chars_fitted = 0
+            e.Graphics.MeasureString(stringhead, foot, New SizeF(w6, 100), New StringFormat, chars_fitted, lines_filled)
+            If lines_filled > maxheight Then
+                maxheight = lines_filled
             End If
             strformat.Alignment = StringAlignment.Far
 
@@ -441,32 +440,32 @@ Ex:
 
             e.Graphics.DrawString(stringhead, foot, Brushes.Black, rectrate, strformat)
 
-            a1 = 0
-            a2 = 0
-            e.Graphics.MeasureString(stringhead, foot, New SizeF(w7, 100), New StringFormat, a2, a1)
-            If a1 > maxheight Then
-                maxheight = a1
+            lines_filled = 0
+            chars_fitted = 0
+            e.Graphics.MeasureString(stringhead, foot, New SizeF(w7, 100), New StringFormat, chars_fitted, lines_filled)
+            If lines_filled > maxheight Then
+                maxheight = lines_filled
             End If
             stringhead = ListView1.Items.Item(itm).SubItems(7).Text
 
             rectamt = New RectangleF(X8, Y, W8, 100)
             e.Graphics.DrawString(stringhead, foot, Brushes.Black, rectamt, strformat)
-            a1 = 0
-            a2 = 0
-            e.Graphics.MeasureString(stringhead, foot, New SizeF(W8, 100), New StringFormat, a2, a1)
-            If a1 > maxheight Then
-                maxheight = a1
+            lines_filled = 0
+            chars_fitted = 0
+            e.Graphics.MeasureString(stringhead, foot, New SizeF(W8, 100), New StringFormat, chars_fitted, lines_filled)
+            If lines_filled > maxheight Then
+                maxheight = lines_filled
             End If
 
             stringhead = ListView1.Items.Item(itm).SubItems(8).Text
             rectspace = New RectangleF(X9, Y, W9, 100)
 
             e.Graphics.DrawString(stringhead, foot, Brushes.Black, rectspace, strformat)
-            a1 = 0
-            a2 = 0
-            e.Graphics.MeasureString(stringhead, foot, New SizeF(W9, 100), New StringFormat, a2, a1)
-            If a1 > maxheight Then
-                maxheight = a1
+            lines_filled = 0
+            chars_fitted = 0
+            e.Graphics.MeasureString(stringhead, foot, New SizeF(W9, 100), New StringFormat, chars_fitted, lines_filled)
+            If lines_filled > maxheight Then
+                maxheight = lines_filled
             End If
 
             Dim templaste As Integer

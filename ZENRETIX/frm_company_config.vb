@@ -34,12 +34,11 @@ Public Class frm_company_config
         msk_to.Value = msk_from.Value.AddYears(1)
         Dim st As New Frm_company_creation.Struct_Company_Creation
         st = Nothing
-        Dim fs As FileStream = Nothing
-        fs = File.OpenRead(str_path & "\Company_Config.BIN")
-        Dim bn As New BinaryFormatter
-        bn.Binder = New Config_Binder
+        Dim fs As FileStream = File.OpenRead(str_path & "\Company_Config.BIN")
+        Dim bf As New BinaryFormatter
+        bf.Binder = New Config_Binder
         If fs.Length > 0 Then
-            st = bn.Deserialize(fs)
+            st = bf.Deserialize(fs)
         End If
         fs.Close()
         txt_company_name.Text = st.Config_companyname
@@ -179,8 +178,8 @@ err_comp:
                 Dim fs As FileStream
                 fs = System.IO.File.OpenWrite(str_path & "\Company_Config.BIN")
                 fs.Seek(0, SeekOrigin.End)
-                Dim bn As New BinaryFormatter
-                bn.Serialize(fs, st)
+                Dim bf As New BinaryFormatter
+                bf.Serialize(fs, st)
                 fs.Close()
                 MsgBox("Company Configuration is Successfully Modified.", MsgBoxStyle.Information, "Successfully Modified ")
                 MDI.Text = Me.txt_company_name.Text
