@@ -90,8 +90,7 @@ Err_handle:
                 currentContact = currentContact + 1
 
             End If
-            Dim MyContact As New Contact
-            MyContact = CType(MyContacts.Item(currentContact), Contact)
+            Dim MyContact As Contact = CType(MyContacts.Item(currentContact), Contact)
             If MyContact.S_no > max_no Then
                 max_no = MyContact.S_no
             End If
@@ -107,8 +106,7 @@ Err_handle:
     End Sub
 
     Private Sub CMd_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMd_add.Click
-        Dim inStream As System.IO.FileStream = Nothing
-        inStream = System.IO.File.OpenRead(str_path & "\Group_Creation.BIN")
+        Dim inStream As System.IO.FileStream = System.IO.File.OpenRead(str_path & "\Group_Creation.BIN")
         Dim reader As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         If inStream.Length > 0 Then
             MyContacts = reader.Deserialize(inStream)
@@ -121,8 +119,7 @@ Err_handle:
             If indx <> 0 And currentContact < MyContacts.Count - 1 Then
                 currentContact = currentContact + 1
             End If
-            Dim MyContact As New Contact
-            MyContact = CType(MyContacts.Item(currentContact), Contact)
+            Dim MyContact As Contact = CType(MyContacts.Item(currentContact), Contact)
             If MyContact.S_no > max_no Then
                 max_no = MyContact.S_no
             End If

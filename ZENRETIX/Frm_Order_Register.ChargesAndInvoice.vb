@@ -130,8 +130,7 @@ Partial Public Class Frm_Order_Register
     End Sub
     Private Function Chk_Credit_Status() As Boolean
         Dim MyContacts As New ArrayList()
-        Dim fileStream As FileStream = Nothing
-        fileStream = File.OpenRead(str_path + "\Summery_Report.BIN")
+        Dim fileStream As FileStream = File.OpenRead(str_path + "\Summery_Report.BIN")
         Dim formatter As New BinaryFormatter()
         If fileStream.Length > 0 Then
             MyContacts = DirectCast(formatter.Deserialize(fileStream), ArrayList)
@@ -144,8 +143,7 @@ Partial Public Class Frm_Order_Register
         currentContact = 0
         For i As Integer = 0 To MyContacts.Count - 1
             If i <> 0 And currentContact < MyContacts.Count - 1 Then currentContact += 1
-            Dim myContacter As Contacter = New Contacter
-            myContacter = DirectCast(MyContacts(currentContact), Contacter)
+            Dim myContacter As Contacter = DirectCast(MyContacts(currentContact), Contacter)
 
             If myContacter.Party_Code = TXT_BILL_TO.Text Then
                 bal += myContacter.Credit
@@ -170,8 +168,7 @@ Partial Public Class Frm_Order_Register
 
         For i As Integer = 0 To MyContacts.Count - 1
             If i <> 0 And currentContact < MyContacts.Count - 1 Then currentContact += 1
-            Dim myContacter As frm_part_create.Contact = New frm_part_create.Contact
-            myContacter = DirectCast(MyContacts(currentContact), frm_part_create.Contact)
+            Dim myContacter As frm_part_create.Contact = DirectCast(MyContacts(currentContact), frm_part_create.Contact)
 
             If myContacter.Party_Code = TXT_BILL_TO.Text Then
                 Credit_Lmt = myContacter.Credit_limit
@@ -209,7 +206,6 @@ Partial Public Class Frm_Order_Register
                 Exit Sub
             End If
             MyContacts = New ArrayList()
-            fileStream = Nothing
             fileStream = File.OpenRead(str_path + "\Order_Master.BIN")
             formatter = New BinaryFormatter()
 
@@ -222,8 +218,7 @@ Partial Public Class Frm_Order_Register
             Dim Inovice_No As Integer = 0
             For i As Integer = 0 To MyContacts.Count - 1
                 If i <> 0 And currentContact < MyContacts.Count - 1 Then currentContact += 1
-                Dim myContacter As Contact_Master = New Contact_Master
-                myContacter = DirectCast(MyContacts(currentContact), Contact_Master)
+                Dim myContacter As Contact_Master = DirectCast(MyContacts(currentContact), Contact_Master)
                 If myContacter.Invoice > Inovice_No Then Inovice_No = myContacter.Invoice
                 If myContacter.Bill_Party = TXT_BILL_TO.Text And myContacter.s_no = Val(lbl_sno.Text) Then
                     Invoice_No = myContacter.Invoice
@@ -245,8 +240,8 @@ Partial Public Class Frm_Order_Register
                 myNewContact.Deposit = Val(txt_deposit.Text)
                 myNewContact.Po_No = TXT_PONO.Text
                 myNewContact.Col_No = CInt(Grid1.TextMatrix(itemCount, 0))
-                myNewContact.Item_Code = CStr(Grid1.TextMatrix(itemCount, 1))
-                myNewContact.Item_Name = CStr(Grid1.TextMatrix(itemCount, 2))
+                myNewContact.Item_Code = Grid1.TextMatrix(itemCount, 1)
+                myNewContact.Item_Name = Grid1.TextMatrix(itemCount, 2)
                 myNewContact.Qty = CDbl(Grid1.TextMatrix(itemCount, 3))
                 myNewContact.Rate = CDbl(Grid1.TextMatrix(itemCount, 4))
                 myNewContact.Amount = CDbl(Grid1.TextMatrix(itemCount, 5))
@@ -262,7 +257,6 @@ Partial Public Class Frm_Order_Register
                 End If
             Next
 
-            fileStream = Nothing
             fileStream = File.Create(str_path + "\Order_Master.BIN")
 
             fileStream.Seek(0, SeekOrigin.End)
@@ -274,7 +268,6 @@ Partial Public Class Frm_Order_Register
             formatter = Nothing
             If Invoice_No = Nothing Then
                 str_title = "INVOICE"
-                fileStream = Nothing
                 fileStream = File.Create(str_path + "\Order_Master.BIN")
 
                 fileStream.Seek(0, SeekOrigin.End)
@@ -319,7 +312,6 @@ Partial Public Class Frm_Order_Register
         currentContact = 0
         For i As Integer = 0 To myContacts.Count - 1
             If i <> 0 And currentContact < myContacts.Count - 1 Then currentContact += 1
-            myContacter = New frm_option.Contact_Setting
             myContacter = DirectCast(myContacts(currentContact), frm_option.Contact_Setting)
             PrintTextControl.DefaultPageSettings = myContacter.Page_type
             invoice_note = myContacter.Invoice_Notes

@@ -59,8 +59,7 @@ Partial Public Class Frm_Order_Register
         'Inilialize array and print all elements to view
         Dim CS As Frm_company_creation.Struct_Company_Creation
 
-        Dim fs As FileStream = Nothing
-        fs = File.OpenRead(str_path & "\Company_Config.BIN")
+        Dim fs As FileStream = File.OpenRead(str_path & "\Company_Config.BIN")
         Dim bf As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
         bf.Binder = New Config_Binder
         Try

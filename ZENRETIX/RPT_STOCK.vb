@@ -247,8 +247,7 @@ ERRLINE:
 
         Dim Company_Config As New Frm_company_creation.Struct_Company_Creation
         Dim binaryIn As System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        Dim Myfilestream As IO.FileStream = Nothing
-        Myfilestream = System.IO.File.OpenRead(str_path + "\Company_Config.BIN")
+        Dim Myfilestream As IO.FileStream = System.IO.File.OpenRead(str_path + "\Company_Config.BIN")
         binaryIn = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         binaryIn.Binder = New Config_Binder
         Company_Config = CType(binaryIn.Deserialize(Myfilestream), Frm_company_creation.Struct_Company_Creation)

@@ -102,8 +102,8 @@ Public Class Rpt_Invoice
                 Dim C_master As New Frm_Order_Register.Contact_Master ' to hold the deserialised value
 
                 C_master = m_type.Item(current_record)
-                If CType(C_master.dated, Date) >= CType(msk_from.Text, Date) Or CType(C_master.dated, Date) >= CType(msk_from.Text, Date) Then
-                    If CType(C_master.dated, Date) <= CType(msk_to.Text, Date) Or CType(C_master.dated, Date) <= CType(msk_to.Text, Date) Then
+                If C_master.dated >= CType(msk_from.Text, Date) Then
+                    If C_master.dated <= CType(msk_to.Text, Date) Then
                         If txt_PONO.Text = "" Then
                             .Rows = .Rows + 1
                             .set_TextMatrix(.Rows - 1, 0, CStr(C_master.s_no))
@@ -112,10 +112,7 @@ Public Class Rpt_Invoice
                             .set_TextMatrix(.Rows - 1, 2, C_master.Po_No)
                             .set_TextMatrix(.Rows - 1, 3, C_master.Bill_Party)
 
-                            Dim d1 As Date
-                            d1 = C_master.dated
-
-                            .set_TextMatrix(.Rows - 1, 4, d1)
+                            .set_TextMatrix(.Rows - 1, 4, C_master.dated)
 
                             .set_TextMatrix(.Rows - 1, 5, C_master.Item_Code)
                             .set_TextMatrix(.Rows - 1, 6, C_master.Item_Name)
@@ -135,10 +132,7 @@ Public Class Rpt_Invoice
                             .set_TextMatrix(.Rows - 1, 2, C_master.Po_No)
                             .set_TextMatrix(.Rows - 1, 3, C_master.Bill_Party)
 
-                            Dim d1 As Date
-                            d1 = C_master.dated
-
-                            .set_TextMatrix(.Rows - 1, 4, d1)
+                            .set_TextMatrix(.Rows - 1, 4, C_master.dated)
 
                             .set_TextMatrix(.Rows - 1, 5, C_master.Item_Code)
                             .set_TextMatrix(.Rows - 1, 6, C_master.Item_Name)
@@ -371,8 +365,7 @@ errpart:
         factor = PageWidth / headerFont.Height
 
         Dim Struct_company As New Frm_company_creation.Struct_Company_Creation   'current object of structure
-        Dim L_buffer As FileStream = Nothing
-        L_buffer = File.OpenRead(str_path & "\Company_Config.BIN")
+        Dim L_buffer As FileStream = File.OpenRead(str_path & "\Company_Config.BIN")
 
 
         Dim m_datareader As New BinaryFormatter ' USED TO READ DATA AS BIG STREAM

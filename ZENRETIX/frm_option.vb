@@ -118,7 +118,6 @@ Public Class frm_option
         Group_Print.Location = New Point(0, 29)
         Call close_all()
         frame_company.Visible = True
-        Test = Nothing
         Test = File.OpenRead(str_path & "\Company_Setting.BIN")
         BinaryFormater = New BinaryFormatter
         adding = True
@@ -136,8 +135,7 @@ Public Class frm_option
                 CurrentContact = CurrentContact + 1
             End If
 
-            Dim New_Contact As New Contact_Setting
-            New_Contact = DirectCast(MyContacts_New.Item(CurrentContact), Contact_Setting)
+            Dim New_Contact As Contact_Setting = DirectCast(MyContacts_New.Item(CurrentContact), Contact_Setting)
             txt_invoice_Notes.Text = New_Contact.Invoice_Notes
             PrintTextControl.DefaultPageSettings = New_Contact.Page_type
             chk_decimal.Checked = New_Contact.Allow_Dec
@@ -280,7 +278,6 @@ Public Class frm_option
         CurrentContact = Val(lbl_sno.Text) - 1
         MyContacts.Item(CurrentContact) = Cust_Info
 
-        Test = Nothing
         Test = File.Create(Application.StartupPath & "\Test.JMD")
         Test.Seek(0, SeekOrigin.End)
         BinaryFormater = New BinaryFormatter
@@ -311,7 +308,6 @@ Public Class frm_option
             MyContacts_New.Item(CurrentContact) = (New_Contact)
         End If
 
-        Test = Nothing
         Test = File.Create(str_path & "\" & "Company_Setting.BIN")
         Test.Seek(0, SeekOrigin.End)
         BinaryFormater = New BinaryFormatter
