@@ -115,7 +115,6 @@ namespace AxCTGRIDLib
       return this.ocx.ColumnAvg(nColumn);
     }
 
-    // Code added to expose the sink 
     protected override void CreateSink()
     {
       // Create a new instance of our event multicaster object.
@@ -129,12 +128,11 @@ namespace AxCTGRIDLib
         this.cookie = new System.Windows.Forms.AxHost.ConnectionPointCookie(this.ocx, this.eventMulticaster, typeof(CTGRIDLib._DctGridEvents));
 
       }
-      catch (System.Exception e)
+      catch (System.Exception)
       {
       }
     }
 
-    // Code added to destroy the sink 
     protected override void DetachSink()
     {
       // Disconnect the sink...
@@ -144,12 +142,11 @@ namespace AxCTGRIDLib
         // never throws during teardown.
         this.cookie.Disconnect();
       }
-      catch (System.Exception e)
+      catch (System.Exception)
       {
       }
     }
 
-    // Code added to expose the ocx xInterface
     protected override void AttachInterfaces()
     {
       // If the cast fails, the exception is swallowed and ocx stays null. Each public method then
@@ -160,12 +157,11 @@ namespace AxCTGRIDLib
         // binding.
         this.ocx = ((CTGRIDLib._DctGrid)(this.GetOcx()));
       }
-      catch (System.Exception e)
+      catch (System.Exception)
       {
       }
     }
 
-    // Code added to expose event RaiseOnClickEvent
     internal void RaiseOnClickEvent(object sender, System.EventArgs e)
     {
       // Checking for null skips the call when no handler is subscribed. Each Raise method below
@@ -176,7 +172,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnDblClick
     internal void RaiseOnDblClick(object sender, System.EventArgs e)
     {
       if ((this.dblClick != null))
@@ -185,7 +180,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnKeyDownEvent
     internal void RaiseOnKeyDownEvent(object sender, _DctGridEvents_KeyDownEvent e)
     {
       if ((this.keyDownEvent != null))
@@ -194,7 +188,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnKeyPressEvent
     internal void RaiseOnKeyPressEvent(object sender, _DctGridEvents_KeyPressEvent e)
     {
       if ((this.keyPressEvent != null))
@@ -203,7 +196,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnKeyUpEvent
     internal void RaiseOnKeyUpEvent(object sender, _DctGridEvents_KeyUpEvent e)
     {
       if ((this.keyUpEvent != null))
@@ -212,7 +204,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnMouseDownEvent
     internal void RaiseOnMouseDownEvent(object sender, _DctGridEvents_MouseDownEvent e)
     {
       if ((this.mouseDownEvent != null))
@@ -221,7 +212,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnMouseMoveEvent
     internal void RaiseOnMouseMoveEvent(object sender, _DctGridEvents_MouseMoveEvent e)
     {
       if ((this.mouseMoveEvent != null))
@@ -232,7 +222,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnMouseUpEvent
     internal void RaiseOnMouseUpEvent(object sender, _DctGridEvents_MouseUpEvent e)
     {
       if ((this.mouseUpEvent != null))
@@ -241,7 +230,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnAfterCellEdit
     internal void RaiseOnAfterCellEdit(object sender, _DctGridEvents_AfterCellEditEvent e)
     {
       if ((this.afterCellEdit != null))
@@ -250,7 +238,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnAfterCellExit
     internal void RaiseOnAfterCellExit(object sender, _DctGridEvents_AfterCellExitEvent e)
     {
       if ((this.afterCellExit != null))
@@ -259,7 +246,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnAfterCellWrite
     internal void RaiseOnAfterCellWrite(object sender, _DctGridEvents_AfterCellWriteEvent e)
     {
       if ((this.afterCellWrite != null))
@@ -268,7 +254,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnBeforeCellEdit
     internal void RaiseOnBeforeCellEdit(object sender, _DctGridEvents_BeforeCellEditEvent e)
     {
       if ((this.beforeCellEdit != null))
@@ -277,7 +262,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnCellClick
     internal void RaiseOnCellClick(object sender, _DctGridEvents_CellClickEvent e)
     {
       if ((this.cellClick != null))
@@ -286,7 +270,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnCellDblClick
     internal void RaiseOnCellDblClick(object sender, _DctGridEvents_CellDblClickEvent e)
     {
       if ((this.cellDblClick != null))
@@ -295,7 +278,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnChange
     internal void RaiseOnChange(object sender, _DctGridEvents_ChangeEvent e)
     {
       if ((this.change != null))
@@ -304,7 +286,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnCheckClick
     internal void RaiseOnCheckClick(object sender, _DctGridEvents_CheckClickEvent e)
     {
       if ((this.checkClick != null))
@@ -313,7 +294,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnColumnResize
     internal void RaiseOnColumnResize(object sender, _DctGridEvents_ColumnResizeEvent e)
     {
       if ((this.columnResize != null))
@@ -322,7 +302,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnCtrlError
     internal void RaiseOnCtrlError(object sender, _DctGridEvents_CtrlErrorEvent e)
     {
       if ((this.ctrlError != null))
@@ -333,7 +312,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnFirstDraw
     internal void RaiseOnFirstDraw(object sender, System.EventArgs e)
     {
       if ((this.firstDraw != null))
@@ -342,7 +320,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnHeaderClick
     internal void RaiseOnHeaderClick(object sender, _DctGridEvents_HeaderClickEvent e)
     {
       if ((this.headerClick != null))
@@ -351,7 +328,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnHeaderDblClick
     internal void RaiseOnHeaderDblClick(object sender, _DctGridEvents_HeaderDblClickEvent e)
     {
       if ((this.headerDblClick != null))
@@ -360,7 +336,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnRightClick
     internal void RaiseOnRightClick(object sender, _DctGridEvents_RightClickEvent e)
     {
       if ((this.rightClick != null))
@@ -369,7 +344,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnEditComplete
     internal void RaiseOnEditComplete(object sender, _DctGridEvents_EditCompleteEvent e)
     {
       if ((this.editComplete != null))
@@ -378,7 +352,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnPreSort
     internal void RaiseOnPreSort(object sender, _DctGridEvents_PreSortEvent e)
     {
       if ((this.preSort != null))
@@ -387,7 +360,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnColumnSorted
     internal void RaiseOnColumnSorted(object sender, _DctGridEvents_ColumnSortedEvent e)
     {
       if ((this.columnSorted != null))
@@ -396,7 +368,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnNullEntry
     internal void RaiseOnNullEntry(object sender, _DctGridEvents_NullEntryEvent e)
     {
       if ((this.nullEntry != null))
@@ -405,7 +376,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnSetTips
     internal void RaiseOnSetTips(object sender, _DctGridEvents_SetTipsEvent e)
     {
       if ((this.setTips != null))
@@ -414,7 +384,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnCellOver
     internal void RaiseOnCellOver(object sender, _DctGridEvents_CellOverEvent e)
     {
       if ((this.cellOver != null))
@@ -423,7 +392,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnPrePrint
     internal void RaiseOnPrePrint(object sender, _DctGridEvents_PrePrintEvent e)
     {
       if ((this.prePrint != null))
@@ -432,7 +400,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnVirtAddItem
     internal void RaiseOnVirtAddItem(object sender, _DctGridEvents_VirtAddItemEvent e)
     {
       if ((this.virtAddItem != null))
@@ -441,7 +408,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnAppended
     internal void RaiseOnAppended(object sender, _DctGridEvents_AppendedEvent e)
     {
       if ((this.appended != null))
@@ -450,7 +416,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnDeleted
     internal void RaiseOnDeleted(object sender, _DctGridEvents_DeletedEvent e)
     {
       if ((this.deleted != null))
@@ -459,7 +424,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnCellKeyDown
     internal void RaiseOnCellKeyDown(object sender, _DctGridEvents_CellKeyDownEvent e)
     {
       if ((this.cellKeyDown != null))
@@ -468,7 +432,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnCellKeyUp
     internal void RaiseOnCellKeyUp(object sender, _DctGridEvents_CellKeyUpEvent e)
     {
       if ((this.cellKeyUp != null))
@@ -477,7 +440,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnCellKeyPress
     internal void RaiseOnCellKeyPress(object sender, _DctGridEvents_CellKeyPressEvent e)
     {
       if ((this.cellKeyPress != null))
@@ -486,7 +448,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnDBError
     internal void RaiseOnDBError(object sender, _DctGridEvents_DBErrorEvent e)
     {
       if ((this.dbError != null))
@@ -497,7 +458,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnComboItemSelected
     internal void RaiseOnComboItemSelected(object sender, _DctGridEvents_ComboItemSelectedEvent e)
     {
       if ((this.comboItemSelected != null))
@@ -506,7 +466,6 @@ namespace AxCTGRIDLib
       }
     }
 
-    // Code added to expose event RaiseOnBeforeChange
     internal void RaiseOnBeforeChange(object sender, _DctGridEvents_BeforeChangeEvent e)
     {
       if ((this.beforeChange != null))
