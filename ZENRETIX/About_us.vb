@@ -17,9 +17,8 @@ Public Class About_us
 
     Private Sub link_webpage_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link_webpage.LinkClicked
         Dim homePage As String = link_webpage.Text.Substring(e.Link.Start, e.Link.Length)
-        Dim url As String = homePage
-        If WebSiteIsAvailable(url) Then
-            Process.Start(url)
+        If WebSiteIsAvailable(homePage) Then
+            Process.Start(homePage)
         Else
             Dim msg As String = "Unable to connect to the site" & vbNewLine & homePage & vbNewLine & vbNewLine & "(Are you connected to the Internet?!?)"
             MessageBox.Show(msg, "No Response", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

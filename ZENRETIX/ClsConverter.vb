@@ -100,7 +100,6 @@ Friend Class ClsConverter
     ''' </summary>
     Function Convert(ByRef Number As Double) As Object
 
-        Dim T1 As Short
         Word = ""
         Tens_Word = ""
         Teens_Word = ""

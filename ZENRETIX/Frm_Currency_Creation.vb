@@ -291,8 +291,7 @@ err_line:
     End Sub
 
     Private Sub TXT_Currency_NAME_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_currency.KeyDown
-        Dim KEY As Windows.Forms.Keys = e.KeyCode
-        If KEY = Keys.Enter Then
+        If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If
     End Sub
@@ -304,8 +303,7 @@ err_line:
 
     End Sub
     Private Sub CheckBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CheckBox1.KeyDown
-        Dim KEY As Windows.Forms.Keys = e.KeyCode
-        If KEY = Keys.Enter Then
+        If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If
     End Sub

@@ -73,9 +73,8 @@ Partial Public Class Frm_Order_Register
     End Sub
 
     Private Sub txt_shipping_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txt_shipping.KeyPress
-        Dim tbx As TextBox, c As Char
+        Dim tbx As TextBox
         tbx = CType(sender, TextBox)
-        c = e.KeyChar
         If IsNumeric(e.KeyChar) And e.KeyChar <> "-" Then
             e.Handled = Not (IsNumeric(tbx.Text & e.KeyChar))
             ' not the decimal point, already has one?
@@ -102,9 +101,8 @@ Partial Public Class Frm_Order_Register
     End Sub
 
     Private Sub txt_deposit_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txt_deposit.KeyPress
-        Dim tbx As TextBox, c As Char
+        Dim tbx As TextBox
         tbx = CType(sender, TextBox)
-        c = e.KeyChar
         If IsNumeric(e.KeyChar) And e.KeyChar <> "-" Then
             e.Handled = Not (IsNumeric(tbx.Text & e.KeyChar))
             ' not the decimal point, already has one?

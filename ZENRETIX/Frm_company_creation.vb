@@ -596,9 +596,7 @@ Err_Save:
     Private Sub txt_tax_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_tax.KeyPress
 
         Dim thisTextBox As TextBox 'Defines the textbox being used
-        Dim currentChar As Char 'Defines the key being inputed
         thisTextBox = DirectCast(sender, TextBox)
-        currentChar = e.KeyChar
 
         'Handles digits and negative sign
         If IsNumeric(e.KeyChar) And Not e.KeyChar = "-" Then

@@ -10,7 +10,6 @@ Public Class Frm_restoreR
     Dim CurrentContact As Integer
 
     'Create a structure to hold my contact information
-    'Create a structure to hold my contact information
     <Serializable()> _
     Public Structure Contact
         Public S_no As Integer

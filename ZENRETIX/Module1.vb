@@ -366,7 +366,6 @@ err_Handler:
     End Function
     Public Sub Adding_Colour_LIST(ByVal Lstbox As ListBox, ByVal File_name As String, ByVal Field_name As String, ByVal Conta As StructFormat)
         Dim FS As FileStream = Nothing
-        Dim record_found As Boolean
         Dim l As New ArrayList
         Dim i As Integer
         Lstbox.Items.Clear()
@@ -397,7 +396,6 @@ err_Handler:
         End If
         fs.Close()
         BF = Nothing
-        Dim total_items As Integer
         Dim Child_COunt As Integer
         Dim i As Integer
         For i = 0 To list.Count - 1 'checks for whether Child or Parent
@@ -489,7 +487,6 @@ err_Handler:
         FS.Close()
         BF1 = Nothing
         S_No = 0
-        Dim mask As String
         For i = 0 To s.Count - 1
             Contact = s.Item(S_No)
             If Contact.S_NO = Val(ID) Then
@@ -559,7 +556,6 @@ err_Handler:
         End If
         FS.Close()
         BF1 = Nothing
-        Dim mask As String
         S_No = 0
         For i = 0 To s.Count - 1
             Contact = s.Item(S_No)
@@ -583,7 +579,6 @@ err_Handler:
         End If
         FS.Close()
         B = Nothing
-        Dim totalitem As Integer
         For i = 0 To L.Count - 1 'checks for whether Child or Parent
             If i <> 0 And S_NO < L.Count - 1 Then
                 S_NO = S_NO + 1
@@ -651,7 +646,6 @@ err_Handler:
         FS.Close()
         BF1 = Nothing
         S_No = 0
-        Dim mask As String
         For i = 0 To s.Count - 1
             Contact = s.Item(S_No)
             If Contact.S_No = Val(ID) Then

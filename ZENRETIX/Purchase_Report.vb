@@ -60,7 +60,6 @@ Public Class Purchase_Report
     Private Sub msk_to_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_show.Click
-        Dim i As Integer
         Dim vat As Double
         If txt_partycode.Text = "" Then
             MsgBox("Please Enter Party Code.", MsgBoxStyle.Information, "Enter Party Code")
@@ -85,7 +84,6 @@ Public Class Purchase_Report
             Exit Sub
         End Try
 
-        Dim ctnt As Frm_Mat_IN.Contact_Master
         Dim contact_grid As New ArrayList
         Dim stream_grid As FileStream
 
@@ -102,7 +100,6 @@ Public Class Purchase_Report
         Dim j As Date
         With Grid1
             .Rows = 1
-            Dim pono As String
             For z = 0 To contact_grid.Count - 1
                 If z <> 0 And currentcontact < contact_grid.Count - 1 Then
                     currentcontact = currentcontact + 1
@@ -263,8 +260,8 @@ Ex:
         Dim foot As New Font("Arial", 10)
         Dim footbold As New Font("Arial", 11, FontStyle.Bold)
         Dim Subhead As New Font("Arial", 10, FontStyle.Bold)
-        Dim I, Tempy, tempx, temph As Integer
-        Dim rectSubhead, rectfoot, rectitem, rectsno, rectpono, rectrate, rectqty, rectdis1, rectyear, rectpartycode, rectspace, rectamt As RectangleF
+        Dim I, Tempy As Integer
+        Dim rectitem, rectsno, rectpono, rectrate, rectqty, rectpartycode, rectspace, rectamt As RectangleF
         With PrintTextControl.DefaultPageSettings
             PageHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
             PageWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
@@ -302,7 +299,6 @@ Ex:
 
         Dim stream_grid As FileStream
         Dim contact_grid As New Frm_company_creation.Struct_Company_Creation
-        Dim currentcontact As Integer
         stream_grid = File.OpenRead(str_path & "\Company_Config.BIN")
         Dim formatter As New BinaryFormatter
         formatter.Binder = New Config_Binder
