@@ -213,11 +213,11 @@ Partial Public Class Frm_Order_Register
             currentContact = 0
             fileStream.Close()
             formatter = Nothing
-            Dim Inovice_No As Integer = 0
+            Dim Max_Invoice_No As Integer = 0
             For i As Integer = 0 To MyContacts.Count - 1
                 If i <> 0 And currentContact < MyContacts.Count - 1 Then currentContact += 1
                 Dim myContacter As Contact_Master = DirectCast(MyContacts(currentContact), Contact_Master)
-                If myContacter.Invoice > Inovice_No Then Inovice_No = myContacter.Invoice
+                If myContacter.Invoice > Max_Invoice_No Then Max_Invoice_No = myContacter.Invoice
                 If myContacter.Bill_Party = TXT_BILL_TO.Text And myContacter.s_no = Val(lbl_sno.Text) Then
                     Invoice_No = myContacter.Invoice
                     If Invoice_No <> Nothing Then GoTo 5
@@ -244,7 +244,7 @@ Partial Public Class Frm_Order_Register
                 myNewContact.Rate = CDbl(Grid1.TextMatrix(itemCount, 4))
                 myNewContact.Amount = CDbl(Grid1.TextMatrix(itemCount, 5))
                 myNewContact.tax_value = IIf(chk_tax.Checked, Val(TXT_tAX.Text), 0)
-                myNewContact.Invoice = Inovice_No + 1
+                myNewContact.Invoice = Max_Invoice_No + 1
                 If Adding = True Then
                     currentContact = MyContacts_New.Add(myNewContact)
                 Else
